@@ -1,0 +1,54 @@
+Partial Class frmSabtE
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    Public WithEvents panel1 As System.Windows.Forms.Panel
+    Public WithEvents panel7 As System.Windows.Forms.Panel
+    Public WithEvents Panel6 As System.Windows.Forms.Panel
+    Public WithEvents Panel2 As System.Windows.Forms.Panel
+    Public WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents Label7 As System.Windows.Forms.Label
+    Public WithEvents CheckBoxX1 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Public WithEvents txtDate As HM_FarsiCalendar.HM_FarsiCalendar
+    Public WithEvents LabelX16 As DevComponents.DotNetBar.LabelX
+    Public WithEvents txtTell As System.Windows.Forms.TextBox
+    Public WithEvents SabtEV As DevComponents.DotNetBar.ButtonX
+    Public WithEvents txtNumShasi As System.Windows.Forms.TextBox
+    Public WithEvents Timer2 As System.Windows.Forms.Timer
+    Public WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents lblSerial As DevComponents.DotNetBar.LabelX
+    Public WithEvents LabelX17 As DevComponents.DotNetBar.LabelX
+    Public WithEvents LabelX18 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents Line1 As DevComponents.DotNetBar.Controls.Line
+    Public WithEvents LabelX23 As DevComponents.DotNetBar.LabelX
+    Public WithEvents Label11 As System.Windows.Forms.Label
+    Public WithEvents Label10 As System.Windows.Forms.Label
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Public WithEvents LabelX19 As DevComponents.DotNetBar.LabelX
+    Public WithEvents Label5 As System.Windows.Forms.Label
+    Public WithEvents Label13 As System.Windows.Forms.Label
+    Public WithEvents Label12 As System.Windows.Forms.Label
+    Public WithEvents Label14 As System.Windows.Forms.Label
+    Public WithEvents Label15 As System.Windows.Forms.Label
+    Public WithEvents Label16 As System.Windows.Forms.Label
+    Public WithEvents ButtonX4 As DevComponents.DotNetBar.ButtonX
+    Public WithEvents LabelX25 As DevComponents.DotNetBar.LabelX
+    Public WithEvents Label17 As System.Windows.Forms.Label
+    Public WithEvents LabelX26 As DevComponents.DotNetBar.LabelX
+    Public WithEvents Label18 As System.Windows.Forms.Label
+    Public WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents ListB1 As DevComponents.DotNetBar.ListBoxAdv
+    Public WithEvents SabtEs As DevComponents.DotNetBar.ButtonX
+    Public WithEvents SabtEs1 As DevComponents.DotNetBar.ButtonX
+    Public WithEvents ButtonX6 As DevComponents.DotNetBar.ButtonX
+    Public WithEvents ButtonX5 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Serial As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Saat As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Tarikh As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,96 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmShasi
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmShasi))
+        Me.txtNuShasiV = New System.Windows.Forms.TextBox
+        Me.LabelX15 = New DevComponents.DotNetBar.LabelX
+        Me.Button1 = New DevComponents.DotNetBar.ButtonX
+        Me.SuspendLayout()
+        '
+        'txtNuShasiV
+        '
+        Me.txtNuShasiV.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.txtNuShasiV.Font = New System.Drawing.Font("B Zar", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.txtNuShasiV.Location = New System.Drawing.Point(17, 46)
+        Me.txtNuShasiV.MaxLength = 100
+        Me.txtNuShasiV.Name = "txtNuShasiV"
+        Me.txtNuShasiV.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.txtNuShasiV.Size = New System.Drawing.Size(215, 33)
+        Me.txtNuShasiV.TabIndex = 1
+        Me.txtNuShasiV.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'LabelX15
+        '
+        Me.LabelX15.BackColor = System.Drawing.Color.Transparent
+        '
+        '
+        '
+        Me.LabelX15.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.LabelX15.Font = New System.Drawing.Font("B Zar", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.LabelX15.Location = New System.Drawing.Point(17, 16)
+        Me.LabelX15.Name = "LabelX15"
+        Me.LabelX15.Size = New System.Drawing.Size(215, 26)
+        Me.LabelX15.TabIndex = 89
+        Me.LabelX15.Text = "لطفا شماره شاسی را وارد کنید"
+        Me.LabelX15.TextAlignment = System.Drawing.StringAlignment.Center
+        '
+        'Button1
+        '
+        Me.Button1.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.Button1.ColorTable = DevComponents.DotNetBar.eButtonColor.BlueWithBackground
+        Me.Button1.Font = New System.Drawing.Font("B Zar", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Button1.Image = My.Resources.Resources.ok_24
+        Me.Button1.Location = New System.Drawing.Point(17, 85)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(215, 42)
+        Me.Button1.Style = DevComponents.DotNetBar.eDotNetBarStyle.Office2007
+        Me.Button1.TabIndex = 90
+        Me.Button1.Text = "تأییــــــــــــــد"
+        '
+        'frmShasi
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 22.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(244, 139)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.LabelX15)
+        Me.Controls.Add(Me.txtNuShasiV)
+        Me.DoubleBuffered = True
+        Me.Font = New System.Drawing.Font("B Zar", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmShasi"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "شماره شاسی"
+        Me.ResumeLayout(false)
+        Me.PerformLayout
+
+End Sub
+    Friend WithEvents txtNuShasiV As System.Windows.Forms.TextBox
+    Friend WithEvents LabelX15 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents Button1 As DevComponents.DotNetBar.ButtonX
+End Class

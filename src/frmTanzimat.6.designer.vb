@@ -1,0 +1,56 @@
+Partial Class frmTanzimat
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    Friend WithEvents SuperTabControl1 As DevComponents.DotNetBar.SuperTabControl
+    Friend WithEvents SuperTabControlPanel1 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents SuperTabItem1 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel5 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents SuperTabItem5 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel4 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents SuperTabItem4 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel3 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents SuperTabItem3 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel2 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents SuperTabItem2 As DevComponents.DotNetBar.SuperTabItem
+    Public WithEvents txtColor As System.Windows.Forms.TextBox
+    Public WithEvents ButtonX2 As DevComponents.DotNetBar.ButtonX
+    Public WithEvents txtKhodro As System.Windows.Forms.TextBox
+    Public WithEvents ButtonX1 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Public WithEvents ButtonX3 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Public WithEvents btnSkin As DevComponents.DotNetBar.ButtonX
+    Public WithEvents ButtonX5 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btn1 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btn2 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btn3 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btn4 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btn5 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btn6 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btn7 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btn8 As DevComponents.DotNetBar.ButtonItem
+    Public WithEvents ButtonX6 As DevComponents.DotNetBar.ButtonX
+    Public WithEvents ButtonX4 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+    Public WithEvents txtSalem As System.Windows.Forms.TextBox
+    Public WithEvents ButtonX7 As DevComponents.DotNetBar.ButtonX
+    Public WithEvents txtNamM As System.Windows.Forms.TextBox
+    Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents GroupJ As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents GroupT As DevComponents.DotNetBar.Controls.GroupPanel
+    Public WithEvents btnSabtT As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents LabelX9 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX10 As DevComponents.DotNetBar.LabelX
+    Public WithEvents txtRamzTTT As System.Windows.Forms.TextBox
+    Public WithEvents txtRamzTTJ As System.Windows.Forms.TextBox
+    Public WithEvents btnSabtJ As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents LabelX7 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX8 As DevComponents.DotNetBar.LabelX
+    Public WithEvents txtRamzt As System.Windows.Forms.TextBox
+    Public WithEvents txtRamz1 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelX11 As DevComponents.DotNetBar.LabelX
+    Public WithEvents txtRamzTTF As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmTanzimat
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    Public WithEvents btnDelet As DevComponents.DotNetBar.ButtonX
+    Public WithEvents btnEdit As DevComponents.DotNetBar.ButtonX
+    Public WithEvents btnJadid As DevComponents.DotNetBar.ButtonX
+    Public WithEvents ButtonX8 As DevComponents.DotNetBar.ButtonX
+    Public WithEvents ButtonX9 As DevComponents.DotNetBar.ButtonX
+    Public WithEvents btnDel As DevComponents.DotNetBar.ButtonX
+    Public WithEvents ButtonX10 As DevComponents.DotNetBar.ButtonX
+    Public WithEvents ButtonX11 As DevComponents.DotNetBar.ButtonX
+    Public WithEvents ButtonX14 As DevComponents.DotNetBar.ButtonX
+    Public WithEvents ButtonX13 As DevComponents.DotNetBar.ButtonX
+    Public WithEvents ButtonX12 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents LabelX20 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents GroupPanel5 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents LabelX15 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents GroupPanel6 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents LabelX16 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents GroupPanel7 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents LabelX24 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX23 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX22 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX19 As DevComponents.DotNetBar.LabelX
+    Public WithEvents t4 As System.Windows.Forms.TextBox
+    Public WithEvents t3 As System.Windows.Forms.TextBox
+    Public WithEvents t2 As System.Windows.Forms.TextBox
+    Public WithEvents t1 As System.Windows.Forms.TextBox
+    Friend WithEvents Line8 As DevComponents.DotNetBar.Controls.Line
+    Friend WithEvents Line7 As DevComponents.DotNetBar.Controls.Line
+    Friend WithEvents Line6 As DevComponents.DotNetBar.Controls.Line
+    Public WithEvents t40 As System.Windows.Forms.TextBox
+    Public WithEvents t39 As System.Windows.Forms.TextBox
+    Public WithEvents t38 As System.Windows.Forms.TextBox
+    Public WithEvents t37 As System.Windows.Forms.TextBox
+    Public WithEvents t36 As System.Windows.Forms.TextBox
+    Public WithEvents t35 As System.Windows.Forms.TextBox
+    Public WithEvents t34 As System.Windows.Forms.TextBox
+    Public WithEvents t33 As System.Windows.Forms.TextBox
+    Public WithEvents t32 As System.Windows.Forms.TextBox
+    Public WithEvents t31 As System.Windows.Forms.TextBox
+    Public WithEvents t30 As System.Windows.Forms.TextBox
+    Public WithEvents t29 As System.Windows.Forms.TextBox
+    Public WithEvents t28 As System.Windows.Forms.TextBox
+    Public WithEvents t27 As System.Windows.Forms.TextBox
+    Public WithEvents t26 As System.Windows.Forms.TextBox
+    Public WithEvents t25 As System.Windows.Forms.TextBox
+    Public WithEvents t24 As System.Windows.Forms.TextBox
+    Public WithEvents t23 As System.Windows.Forms.TextBox
+    Public WithEvents t22 As System.Windows.Forms.TextBox
+    Public WithEvents t21 As System.Windows.Forms.TextBox
+End Class
