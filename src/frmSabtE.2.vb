@@ -20,26 +20,6 @@ Partial Public Class frmSabtE
         InitializeComponent()
     End Sub
 
-    <DllImport("GDI32", SetLastError:=True, ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> Private Shared Function CreateCompatibleDC(ByVal hDC As System.IntPtr) As System.IntPtr
-    End Function
-    <DllImport("GDI32", SetLastError:=True, ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> Private Shared Function CreateCompatibleBitmap(ByVal hDC As System.IntPtr, ByVal nWidth As Int32, ByVal nHeight As Int32) As System.IntPtr
-    End Function
-    <DllImport("GDI32", SetLastError:=True, ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> Private Shared Function SelectObject(ByVal hDC As System.IntPtr, ByVal hObject As System.IntPtr) As System.IntPtr
-    End Function
-    <DllImport("GDI32", SetLastError:=True, ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> Private Shared Function DeleteDC(ByVal hDC As System.IntPtr) As Int32
-    End Function
-    <DllImport("GDI32", SetLastError:=True, ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> Private Shared Function DeleteObject(ByVal hObj As System.IntPtr) As Int32
-    End Function
-    <DllImport("gdi32", SetLastError:=True, ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> Private Shared Function ExtFloodFill(ByVal hdc As System.IntPtr, _
-ByVal x As Int32, _
-ByVal y As Int32, _
-ByVal crColor As Int32, _
-ByVal wFillType As Int32) As Int32
-    End Function
-
-    <DllImport("gdi32", SetLastError:=True, ExactSpelling:=True, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> Private Shared Function CreateSolidBrush(ByVal crColor As Int32) As System.IntPtr
-    End Function
-
 
     Private Sub Fill(ByVal e As System.Windows.Forms.MouseEventArgs)
         Dim GFF As System.IntPtr = New System.IntPtr()
@@ -166,7 +146,7 @@ ByVal wFillType As Int32) As Int32
             End If
             Variabalss.Taghyir = False
             ' PictureBox1.Image must be set before New_file runs, because New_file copies it.
-            PictureBox1.Image = New Bitmap(Windows.Forms.Application.StartupPath + "\Tasavir\ImgA.jpg")
+            PictureBox1.Image = New Bitmap(Windows.Forms.Application.StartupPath + "/Tasavir/ImgA.jpg")
             TcolorPicN()
 
             ' New_file1 must run before New_file2, which copies the bitmaps New_file1 creates.

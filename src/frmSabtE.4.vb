@@ -10,10 +10,10 @@ Partial Public Class frmSabtE
 
 
     ''' <summary>
-    ''' This saves the record first, then builds and shows the report. If the insert fails, no
-    ''' report is produced.
+    ''' The saving part of SabtE, shared with SabtEs: inserts the row into SabtC and returns the
+    ''' plate text.
     ''' </summary>
-    Private Sub SabtE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SabtE.Click
+    Private Function SabtC_Insert() As String
         Dim Pelak As String
         ' The four-part plate takes priority. Entering "12", "345", "67", "8" in txtNP1 to txtNP4
         ' gives "12 ایران 345 67 8". If txtNP1 is empty, TxtP is used alone. If both are empty,
@@ -27,7 +27,6 @@ Partial Public Class frmSabtE
                 Pelak = (" ")
             End If
         End If
-        ImageGozaresh()
 
         Dim Eexe As OleDbConnection = New OleDbConnection
         Eexe.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=" & Application.StartupPath & Bank
@@ -70,12 +69,31 @@ Partial Public Class frmSabtE
             ' exist under the startup path. The file is named after the serial and is written
             ' before the insert runs. If the insert then throws, the image file stays on disk with
             ' no row for it.
-            PictureBox1.Image.Save(Application.StartupPath & "\Tasavir\" & lblSerial.Text & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+            PictureBox1.Image.Save(Application.StartupPath & "/Tasavir/" & lblSerial.Text & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
             comE.Parameters.AddWithValue("@imgE", "\Tasavir\" & lblSerial.Text & ".jpg")
             comE.Parameters.AddWithValue("@TColor", "دارای رنگ")
         End If
         comE.ExecuteNonQuery()
         Eexe.Close()
+        Return Pelak
+    End Function
+
+    Private Sub SabtEs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SabtEs.Click
+        SabtC_Insert()
+        If CheckBoxX1.CheckState = Windows.Forms.CheckState.Checked Then
+            frmShasi.MdiParent = Main
+            frmShasi.Show()
+        End If
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' This saves the record first, then builds and shows the report. If the insert fails, no
+    ''' report is produced.
+    ''' </summary>
+    Private Sub SabtE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SabtE.Click
+        Dim Pelak As String = SabtC_Insert()
+        ImageGozaresh()
 
         Dim str As String
 

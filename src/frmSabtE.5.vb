@@ -4,9 +4,11 @@ Imports CrystalDecisions.CrystalReports.Engine
 Partial Public Class frmSabtE
     Inherits DevComponents.DotNetBar.Office2007Form
 
-    Private Sub SabtEV_Click(sender As System.Object, e As System.EventArgs) Handles SabtEV.Click
-
-
+    ''' <summary>
+    ''' The saving part of SabtEV, shared with SabtEs1: updates the record idV in SabtC and returns
+    ''' the plate text.
+    ''' </summary>
+    Private Function SabtC_Update() As String
         Dim Pe As String
         If txtNP1.Text <> "" Then
             ' Example: parts "12", "345", "67" and "8" give "12 ایران 345 67 8". Only the first
@@ -21,8 +23,6 @@ Partial Public Class frmSabtE
                 Pe = " "
             End If
         End If
-
-        ImageGozaresh()
 
         Dim con As New OleDbConnection
 
@@ -66,7 +66,7 @@ Partial Public Class frmSabtE
             ' The photo is saved as the serial number plus .jpg, which replaces any earlier file
             ' for the same serial. This happens before the database update, so the file exists
             ' even if the update fails.
-            PictureBox1.Image.Save(Application.StartupPath & "\Tasavir\" & lblSerial.Text & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+            PictureBox1.Image.Save(Application.StartupPath & "/Tasavir/" & lblSerial.Text & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
             cmd.Parameters.AddWithValue("@imgE", "\Tasavir\" & lblSerial.Text & ".jpg")
             cmd.Parameters.AddWithValue("@TColor", "دارای رنگ")
         End If
@@ -74,10 +74,23 @@ Partial Public Class frmSabtE
         ' same order as its placeholder in the UPDATE text, with @ID last.
         cmd.Parameters.AddWithValue("@ID", Convert.ToString(idV))
 
-        ' An ID that matches no row updates nothing and raises no error, and the report is still
-        ' built and shown.
+        ' An ID that matches no row updates nothing and raises no error, and SabtEV still builds
+        ' and shows the report.
         cmd.ExecuteNonQuery()
         con.Close()
+        Return Pe
+    End Function
+
+    Private Sub SabtEs1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SabtEs1.Click
+        SabtC_Update()
+        frmSearch.MdiParent = Main
+        frmSearch.Show()
+        Me.Close()
+    End Sub
+
+    Private Sub SabtEV_Click(sender As System.Object, e As System.EventArgs) Handles SabtEV.Click
+        Dim Pe As String = SabtC_Update()
+        ImageGozaresh()
 
         Dim DS As New DataSet
         Dim req As String

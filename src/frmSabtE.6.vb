@@ -50,7 +50,7 @@ Partial Public Class frmSabtE
         Dim x As Double = CLng(Replace(sender.Text, ",", ""))
     End Sub
 
-    Private Sub txtMablaghK_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMablaghK.TextChanged
+    Private Sub txtMablaghK_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMablaghK.TextChanged, txtMablagh.TextChanged
         ' Same grouping as the net-price box. Typing here also recomputes that box.
         sender.Text = Format(Val(sender.Text.Trim.Replace(",", "")), "#,0")
         sender.SelectionStart = sender.TextLength
@@ -103,6 +103,20 @@ Partial Public Class frmSabtE
         End If
     End Sub
 
+    Private Sub cmbNcar_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbNcar.SelectedIndexChanged
+        ' Same rule as the colour box: rename (X13) and delete (X12) for a picked model.
+        CarN = cmbNcar.Text
+        If CarN = "" Then
+            ButtonX12.Visible = False
+            ButtonX13.Visible = False
+            ButtonX5.Visible = False
+        Else
+            ButtonX12.Visible = True
+            ButtonX13.Visible = True
+            ButtonX5.Visible = False
+        End If
+    End Sub
+
     Private Sub ButtonX7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX7.Click
         Dim cn As New OleDb.OleDbConnection
         cn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=" & Application.StartupPath & Bank
@@ -123,6 +137,48 @@ Partial Public Class frmSabtE
         Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
         addItemsTovzihat(day)
         txtTovzihat.AutoCompleteCustomSource = day
+    End Sub
+
+    Private Sub ButtonX5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX5.Click
+        ' Adds the typed car model as ButtonX7 adds a remark.
+        Dim cn As New OleDb.OleDbConnection
+        cn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=" & Application.StartupPath & Bank
+        cn.Open()
+        Dim cmd As New OleDb.OleDbCommand
+        cmd.Connection = cn
+        cmd.CommandText = "insert into NovCar (nCaar) values( @nCaar)"
+        cmd.Parameters.AddWithValue("@nCaar", cmbNcar.Text)
+        cmd.ExecuteNonQuery()
+        cn.Close()
+        cmbNcar.SelectedIndex = -1
+        cmbNcar.Text = ""
+        cmbNcar.Focus()
+        cmbNcar.AutoCompleteMode = AutoCompleteMode.Suggest
+        cmbNcar.AutoCompleteSource = AutoCompleteSource.CustomSource
+        Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
+        addItemsKhodro(day)
+        cmbNcar.AutoCompleteCustomSource = day
+    End Sub
+
+    Private Sub ButtonX6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX6.Click
+        ' Adds the typed colour as ButtonX7 adds a remark.
+        Dim cn As New OleDb.OleDbConnection
+        cn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=" & Application.StartupPath & Bank
+        cn.Open()
+        Dim cmd As New OleDb.OleDbCommand
+        cmd.Connection = cn
+        cmd.CommandText = "insert into NovColor (Collor) values( @Collor)"
+        cmd.Parameters.AddWithValue("@Collor", cmbNcolor.Text)
+        cmd.ExecuteNonQuery()
+        cn.Close()
+        cmbNcolor.SelectedIndex = -1
+        cmbNcolor.Text = ""
+        cmbNcolor.Focus()
+        cmbNcolor.AutoCompleteMode = AutoCompleteMode.Suggest
+        cmbNcolor.AutoCompleteSource = AutoCompleteSource.CustomSource
+        Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
+        addItemsColor(day)
+        cmbNcolor.AutoCompleteCustomSource = day
     End Sub
 
     Private Sub txtTovzihat_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTovzihat.SelectedIndexChanged
@@ -642,5 +698,26 @@ Partial Public Class frmSabtE
         Else
             txtNP3.MaxLength = 1
         End If
+    End Sub
+
+    Private Sub btnEnseraf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnseraf.Click
+        Me.Close()
+    End Sub
+
+    Private Sub BtnBazneshani_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBazneshani.Click
+        ' Puts the blank diagram stored in ImgAsli back into the picture.
+        loadpics()
+    End Sub
+
+    Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
+        ' Typing mode: each key of frmKeyboard is added to txtShBcolor.
+        virayeshKeyboard = False
+        frmKeyboard.MdiParent = Main
+        frmKeyboard.Show()
+    End Sub
+
+    Private Sub ButtonX3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
+        ' The caption ("سالم") replaces the findings text.
+        txtShBcolor.Text = sender.Text
     End Sub
 End Class

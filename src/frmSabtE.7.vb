@@ -48,7 +48,7 @@ Partial Public Class frmSabtE
         sender.SelectionStart = 0
         sender.SelectionLength = sender.Text.Length()
     End Sub
-    Private Sub txtMablaghK_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMablaghK.KeyPress
+    Private Sub txtMablaghK_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMablaghK.KeyPress, txtMablagh.KeyPress
         If e.KeyChar = Chr(13) Then 'Enter
 
             Me.txtNam.Focus()
@@ -102,6 +102,19 @@ Partial Public Class frmSabtE
             Else
                 ButtonX6.Visible = False
             End If
+        End If
+    End Sub
+
+    ' Enter moves on from the plate along cmbNcar, cmbNcolor and the findings box.
+    Private Sub cmbNcar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbNcar.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            cmbNcolor.Focus()
+        End If
+    End Sub
+
+    Private Sub cmbNcolor_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbNcolor.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtShBcolor.Focus()
         End If
     End Sub
 End Class

@@ -80,6 +80,22 @@ Partial Public Class frmSabtE
         End If
     End Sub
 
+    ''' <summary>
+    ''' Enter moves on to the plate, which starts at txtNP4. Digits go through, as in the plate
+    ''' boxes.
+    ''' </summary>
+    Private Sub txtTell_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTell.KeyPress
+        If e.KeyChar = Chr(13) Then
+            txtNP4.Focus()
+        End If
+        Dim ChP As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
+        If e.KeyChar <> Chr(8) Then
+            If ChP.IndexOf(e.KeyChar) <> -1 Then
+                e.Handled = True
+            End If
+        End If
+    End Sub
+
     Private Sub txtNP1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNP1.KeyPress
         If e.KeyChar = Chr(13) Then
             cmbNcar.Focus()

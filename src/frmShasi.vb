@@ -75,6 +75,7 @@ Public Class frmShasi
 
         frmSabtE.MdiParent = Main
         Taghyir = False
+        virayesh = False
         frmSabtE.Show()
         Me.Close()
 

@@ -31,11 +31,7 @@ Partial Public Class frmTanzimat
     Public WithEvents t52 As System.Windows.Forms.TextBox
     Public WithEvents t51 As System.Windows.Forms.TextBox
 
-    ''' <summary>
-    ''' Runs as a handler only if it is wired to the form's Load event elsewhere, since this Sub has
-    ''' no Handles clause.
-    ''' </summary>
-    Private Sub frmTanzimat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmTanzimat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Moves the form 20 pixels down from wherever it was placed, every time this runs.
         Me.Location = New Point(Me.Location.X, Me.Location.Y + 20)
         SuperTabControl1.SelectedTab = SuperTabItem1
@@ -100,51 +96,6 @@ Partial Public Class frmTanzimat
         Dim KhodroCollection As New AutoCompleteStringCollection()
         addItemsKhodro(KhodroCollection)
         txtKhodro.AutoCompleteCustomSource = KhodroCollection
-    End Sub
-    ''' <summary>
-    ''' Fills Strings with the second column of every NovColor row, in whatever order Jet returns
-    ''' them, since there is no ORDER BY.
-    ''' </summary>
-    Public Sub addItemsColor(ByVal Strings As AutoCompleteStringCollection)
-            Dim myConnection As OleDb.OleDbConnection = New OleDbConnection("provider=microsoft.jet.oledb.4.0;data source=" + System.Windows.Forms.Application.StartupPath + Variabalss.Bank)
-        Dim myCommand As OleDbCommand = New OleDbCommand()
-        Dim table As New DataTable
-        myConnection.Open()
-        myCommand.Connection = myConnection
-        myCommand.CommandText = "SELECT * From NovColor"
-        table.Load(myCommand.ExecuteReader)
-        ' On an empty table the collection is neither cleared nor filled, so it keeps any earlier
-        ' items; callers pass a new collection, so it stays empty.
-        If (table.Rows.Count > 0) Then
-            Strings.Clear()
-            For i As Integer = 0 To (table.Rows.Count - 1)
-                ' Column index 1 is read and column 0 is skipped; a null cell becomes an empty
-                ' suggestion because DBNull.ToString returns "".
-                Strings.Add(table.Rows(i).Item(1).ToString())
-            Next
-        End If
-        ' Close is reached only when Open and the query succeed; an exception leaves this method
-        ' before this line.
-        myConnection.Close()
-    End Sub
-    ''' <summary>
-    ''' Same as addItemsColor, but for the model names in NovCar.
-    ''' </summary>
-    Public Sub addItemsKhodro(ByVal Strings1 As AutoCompleteStringCollection)
-            Dim myConnection As OleDb.OleDbConnection = New OleDbConnection("provider=microsoft.jet.oledb.4.0;data source=" + System.Windows.Forms.Application.StartupPath + Variabalss.Bank)
-            Dim myCommand As OleDbCommand = New OleDbCommand()
-            Dim table As New DataTable
-            myConnection.Open()
-            myCommand.Connection = myConnection
-            myCommand.CommandText = "SELECT * From NovCar"
-            table.Load(myCommand.ExecuteReader)
-        If (table.Rows.Count > 0) Then
-            Strings1.Clear()
-            For i As Integer = 0 To (table.Rows.Count - 1)
-                Strings1.Add(table.Rows(i).Item(1).ToString())
-            Next
-        End If
-        myConnection.Close()
     End Sub
  
     ''' <summary>

@@ -3,33 +3,33 @@ Partial Class frmTanzimat
 
     Friend WithEvents LabelX17 As DevComponents.DotNetBar.LabelX
     Friend WithEvents GroupPanel8 As DevComponents.DotNetBar.Controls.GroupPanel
-    Friend WithEvents Line13 As Karshenasi.Line
+    Friend WithEvents Line13 As DevComponents.DotNetBar.Controls.Line
     Friend WithEvents CheckBoxX5 As DevComponents.DotNetBar.Controls.CheckBoxX
     Friend WithEvents lstFont5 As DevComponents.DotNetBar.Controls.ComboBoxEx
-    Friend WithEvents Line5 As Karshenasi.Line
+    Friend WithEvents Line5 As DevComponents.DotNetBar.Controls.Line
     Friend WithEvents LabelX18 As DevComponents.DotNetBar.LabelX
     Friend WithEvents GroupPanel3 As DevComponents.DotNetBar.Controls.GroupPanel
-    Friend WithEvents Line12 As Karshenasi.Line
+    Friend WithEvents Line12 As DevComponents.DotNetBar.Controls.Line
     Friend WithEvents CheckBoxX4 As DevComponents.DotNetBar.Controls.CheckBoxX
     Friend WithEvents lstFont4 As DevComponents.DotNetBar.Controls.ComboBoxEx
-    Friend WithEvents Line4 As Karshenasi.Line
+    Friend WithEvents Line4 As DevComponents.DotNetBar.Controls.Line
     Friend WithEvents LabelX13 As DevComponents.DotNetBar.LabelX
     Friend WithEvents GroupPanel4 As DevComponents.DotNetBar.Controls.GroupPanel
-    Friend WithEvents Line11 As Karshenasi.Line
+    Friend WithEvents Line11 As DevComponents.DotNetBar.Controls.Line
     Friend WithEvents CheckBoxX3 As DevComponents.DotNetBar.Controls.CheckBoxX
     Friend WithEvents lstFont3 As DevComponents.DotNetBar.Controls.ComboBoxEx
-    Friend WithEvents Line3 As Karshenasi.Line
+    Friend WithEvents Line3 As DevComponents.DotNetBar.Controls.Line
     Friend WithEvents LabelX14 As DevComponents.DotNetBar.LabelX
     Friend WithEvents GroupPanel2 As DevComponents.DotNetBar.Controls.GroupPanel
-    Friend WithEvents Line10 As Karshenasi.Line
+    Friend WithEvents Line10 As DevComponents.DotNetBar.Controls.Line
     Friend WithEvents CheckBoxX2 As DevComponents.DotNetBar.Controls.CheckBoxX
     Friend WithEvents lstFont2 As DevComponents.DotNetBar.Controls.ComboBoxEx
-    Friend WithEvents Line2 As Karshenasi.Line
+    Friend WithEvents Line2 As DevComponents.DotNetBar.Controls.Line
     Friend WithEvents LabelX21 As DevComponents.DotNetBar.LabelX
     Friend WithEvents GroupPanel1 As DevComponents.DotNetBar.Controls.GroupPanel
-    Friend WithEvents Line9 As Karshenasi.Line
+    Friend WithEvents Line9 As DevComponents.DotNetBar.Controls.Line
     Friend WithEvents CheckBoxX1 As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents Line1 As Karshenasi.Line
+    Friend WithEvents Line1 As DevComponents.DotNetBar.Controls.Line
     Friend WithEvents LabelX12 As DevComponents.DotNetBar.LabelX
     Friend WithEvents lstFont1 As DevComponents.DotNetBar.Controls.ComboBoxEx
 

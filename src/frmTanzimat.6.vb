@@ -80,13 +80,13 @@ Partial Public Class frmTanzimat
             Com.CommandText = "update keybordd set b102=@Keyy, M102=@KeyyM"
             K102 = txtMatn.Text
         ElseIf K103 = "" Then
-            Com.CommandText = "update viewForm set b103=@Keyy, M103=@KeyyM"
+            Com.CommandText = "update keybordd set b103=@Keyy, M103=@KeyyM"
             K103 = txtMatn.Text
         ElseIf K104 = "" Then
             Com.CommandText = "update keybordd set b104=@Keyy, M104=@KeyyM"
             K104 = txtMatn.Text
         ElseIf K105 = "" Then
-            Com.CommandText = "update keybordd set b105=@Keyy, M9105=@KeyyM"
+            Com.CommandText = "update keybordd set b105=@Keyy, M105=@KeyyM"
             K105 = txtMatn.Text
         ElseIf K106 = "" Then
             Com.CommandText = "update keybordd set b106=@Keyy, M106=@KeyyM"

@@ -1,0 +1,3 @@
+Public Class frmRptVeiw
+
+End Class
