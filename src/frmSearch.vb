@@ -43,7 +43,7 @@ Public Class frmSearch
         LabelX8.Text = DataGridView1.RowCount
     End Sub
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
-        If e.ColumnIndex = 0 And DataGridView1.RowCount <> 0 Then
+        If e.ColumnIndex = 2 And DataGridView1.RowCount <> 0 Then
 
             Dim delRq As String
 

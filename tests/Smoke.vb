@@ -1,7 +1,0 @@
-Imports Xunit
-Public Class Smoke
-    <Fact>
-    Public Sub Works()
-        Assert.Equal(2, 1 + 1)
-    End Sub
-End Class
