@@ -1,12 +1,15 @@
 Imports System.IO
 Imports System.Threading
 
+<Assembly: AssemblyFixture(GetType(Karshenasi.Tests.UiFixture))>
+
 ''' <summary>
 ''' Runs every test body on one thread with a message loop, as the program's forms expect, gives
 ''' each test a fresh copy of the database and pictures, and answers the message boxes a job shows.
 ''' </summary>
 Friend Module TestEnv
     Private host As Control
+    Private uiThread As Thread
 
     ''' <summary>The program's default form instances (My.Forms).</summary>
     Public ReadOnly Property Forms As Karshenasi.My.MyProject.MyForms
@@ -25,15 +28,15 @@ Friend Module TestEnv
     Public Sub OnUi(ByVal action As Action)
         If host Is Nothing Then
             Dim ready As New ManualResetEvent(False)
-            Dim t As New Thread(Sub()
+            uiThread = New Thread(Sub()
                                     host = New Control()
                                     host.CreateControl()
                                     ready.Set()
                                     Application.Run()
                                 End Sub)
-            t.IsBackground = True
-            t.SetApartmentState(ApartmentState.STA)
-            t.Start()
+            uiThread.IsBackground = True
+            uiThread.SetApartmentState(ApartmentState.STA)
+            uiThread.Start()
             ready.WaitOne()
         End If
         Dim failure As Exception = Nothing
@@ -45,6 +48,13 @@ Friend Module TestEnv
                         End Try
                     End Sub)
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>Ends the forms' thread, so that Mono's shutdown finds no thread to abort.</summary>
+    Public Sub StopUi()
+        If host Is Nothing Then Return
+        host.BeginInvoke(New Action(AddressOf Application.ExitThread))
+        uiThread.Join(5000)
     End Sub
 
     ''' <summary>
@@ -117,3 +127,11 @@ Friend Module TestEnv
         Return Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible)
     End Function
 End Module
+
+''' <summary>Stops the forms' thread after the last test.</summary>
+Public NotInheritable Class UiFixture
+    Implements IDisposable
+    Public Sub Dispose() Implements IDisposable.Dispose
+        StopUi()
+    End Sub
+End Class
