@@ -321,6 +321,14 @@ Namespace Global.DevComponents.DotNetBar.Controls
     Public Class CheckBoxX
         Inherits CheckBox
         Public ReadOnly Property BackgroundStyle As New ElementStyle
+        ' DotNetBar changes the state on mouse up, after the control's Click: Click handlers see the old state.
+        Protected Overrides Sub OnClick(ByVal e As EventArgs)
+            Dim auto As Boolean = AutoCheck
+            AutoCheck = False
+            MyBase.OnClick(e)
+            AutoCheck = auto
+            If auto Then Checked = Not Checked
+        End Sub
         Public Property Style As eDotNetBarStyle
         Public Property CheckValue As Object
         Public Property TextColor As Color
