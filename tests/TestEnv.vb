@@ -58,15 +58,17 @@ Friend Module TestEnv
     End Sub
 
     ''' <summary>
-    ''' Closes the forms an earlier test left open (Main and Logo are only hidden: closing Main ends
-    ''' the program) and restores the shipped database and Tasavir folder.
+    ''' Closes the forms an earlier test left open (Main is only hidden: closing it ends the
+    ''' program) and restores the shipped database and Tasavir folder.
     ''' </summary>
     Public Sub Fresh()
         OnUi(Sub()
                  Karshenasi.Variabalss.virayesh = False
                  For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                     If TypeOf f Is Karshenasi.Main OrElse TypeOf f Is Karshenasi.Logo Then f.Hide() Else f.Close()
+                     If TypeOf f Is Karshenasi.Main Then f.Hide() Else If Not TypeOf f Is Karshenasi.Logo Then f.Close()
                  Next
+                 ' A new splash, so that showing it runs the start again.
+                 Forms.Logo = Nothing
              End Sub)
         File.Copy(Path.Combine(Dir, "Karshenasi.clean.mdb"), Path.Combine(Dir, "Karshenasi.mdb"), True)
         Dim pics As String = Path.Combine(Dir, "Tasavir")
