@@ -1,31 +1,9 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>Jobs 3 (update code), 4 (login), 5 (Main window) and the cm/twips conversion at start-up.</summary>
 Public Class AccessTests
-    Implements IDisposable
     Public Sub New()
         Fresh()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Fresh()
-        OnUi(Sub() Forms.Logo = Nothing)
-    End Sub
-
-    ''' <summary>Starts the program's splash afresh and waits for the form it routes to.</summary>
-    Private Shared Sub StartLogo()
-        Forms.Logo = Nothing
-        Forms.Logo.Show()
-        Dim until As Date = Now.AddSeconds(10)
-        Do While OpenForm(Of Karshenasi.frmFaalsazi)() Is Nothing AndAlso Now < until
-            Pump(100)
-        Loop
-        Assert.NotNull(OpenForm(Of Karshenasi.frmFaalsazi)())
-    End Sub
-
-    Private Shared Sub Mouse(ByVal c As Control, ByVal name As String)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
     End Sub
 
     <Fact>
@@ -49,9 +27,9 @@ Public Class AccessTests
         OnUi(Sub()
                  Forms.frmVorod.Show()
                  Dim f = Forms.frmVorod
-                 Mouse(f.ButtonX12, "OnMouseDown")
+                 Raise(f.ButtonX12, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
                  Assert.Equal(ChrW(0), f.txtRamzv.PasswordChar)
-                 Mouse(f.ButtonX12, "OnMouseUp")
+                 Raise(f.ButtonX12, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
                  Assert.Equal("*"c, f.txtRamzv.PasswordChar)
              End Sub)
         For Each wrong In {"", "pass"}
@@ -78,7 +56,7 @@ Public Class AccessTests
         Dim bmp As New Bitmap(3, 2)
         bmp.Save(ms, Imaging.ImageFormat.Png)
         Query("UPDATE viewForm SET NamMarkaz = 'Centre X', ImageBack = X'" & BitConverter.ToString(ms.ToArray()).Replace("-", "") & "'")
-        OnUi(Sub() StartLogo())
+        OnUi(Sub() Start())
         Boxes(Sub()
                   Dim main = Forms.Main
                   Assert.Equal("Centre X", main.btnNamN.Text)
@@ -99,7 +77,7 @@ Public Class AccessTests
     Public Sub StartConvertsLayoutBetweenCmAndTwips()
         Query("UPDATE viewForm SET t1Top = '3', t1Left = '25', t10Heigth = '0.5'")
         OnUi(Sub()
-                 StartLogo()
+                 Start()
                  Assert.Equal(1500.0, Val(Karshenasi.t1Topp))
                  Assert.Equal(12500.0, Val(Karshenasi.t1Leftt))
                  Assert.Equal(250.0, Val(Karshenasi.t10Heigthh))
@@ -108,7 +86,7 @@ Public Class AccessTests
         Assert.Equal("3", Query("SELECT t1Top FROM viewForm").Rows(0)(0).ToString())
         Query("UPDATE viewForm SET t1Top = '2000', t1Left = '12500', t10Heigth = '250', t1FontS = '12'")
         OnUi(Sub()
-                 StartLogo()
+                 Start()
                  Assert.Equal(2000.0, Val(Karshenasi.t1Topp))
                  Assert.Equal(12500.0, Val(Karshenasi.t1Leftt))
                  Assert.Equal(250.0, Val(Karshenasi.t10Heigthh))

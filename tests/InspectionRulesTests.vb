@@ -11,7 +11,7 @@ Public Class InspectionRulesTests
     <Fact>
     Public Sub NextSerialIsPaddedToSevenDigits()
         OnUi(Sub()
-                 Start()
+                 StartMain()
                  For Each c In {":0000001", "0000009:0000010", "41:0000042", "0999999:1000000"}
                      If c.Split(":"c)(0) <> "" Then Query("INSERT INTO SabtC (numShasi, Serial) VALUES ('P', '" & c.Split(":"c)(0) & "')")
                      Dim f = NewCase("P")
@@ -24,7 +24,7 @@ Public Class InspectionRulesTests
     <Fact>
     Public Sub PricesAreGroupedAndNetIsTotalMinusCard()
         OnUi(Sub()
-                 Start()
+                 StartMain()
                  Dim f = NewCase("M1")
                  f.txtMablagh.Text = "10000000"
                  f.txtMablaghK.Text = "2500000"
@@ -37,7 +37,7 @@ Public Class InspectionRulesTests
     <Fact>
     Public Sub ReportFollowsPageOrientationAndOptions()
         OnUi(Sub()
-                 Start()
+                 StartMain()
                  Dim pics As String = Path.Combine(Application.StartupPath, "Tasavir")
                  For Each name In {"A4.jpg", "A4P.jpg", "A5.jpg"}
                      File.Copy(Path.Combine(pics, "ImgA.jpg"), Path.Combine(pics, name))

@@ -7,18 +7,6 @@ Public Class InspectionTests
         Fresh()
     End Sub
 
-    ''' <summary>Runs the program's start (upgrade, settings) and shows Main, as after activation.</summary>
-    Friend Shared Sub Start()
-        Dim logo As New Karshenasi.Logo
-        logo.Show()
-        Dim until As Date = Now.AddSeconds(15)
-        Do While OpenForm(Of Karshenasi.frmFaalsazi)() Is Nothing AndAlso Now < until
-            Pump(100)
-        Loop
-        Forms.frmFaalsazi.Close()
-        Forms.Main.Show()
-    End Sub
-
     ''' <summary>Main's new-inspection button, the chassis number and its confirm button: the inspection form.</summary>
     Friend Shared Function NewCase(ByVal chassis As String) As Karshenasi.frmSabtE
         Forms.Main.btnShasi.PerformClick()
@@ -37,10 +25,6 @@ Public Class InspectionTests
         f.ButtonX3.PerformClick()
         f.txtTovzihat.Text = "بدون تصادف"
         Pump(300)
-    End Sub
-
-    Friend Shared Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
-        c.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
     ''' <summary>Pixels of img in the box (x0,y0)-(x1,y1) close to colour c.</summary>
@@ -62,7 +46,7 @@ Public Class InspectionTests
     <Fact>
     Public Sub ChassisNumberOpensTheInspectionFormAndEmptyIsRefused()
         OnUi(Sub()
-                 Start()
+                 StartMain()
                  Assert.Null(NewCase(""))
                  Assert.NotNull(OpenForm(Of Karshenasi.frmShasi)())
                  Dim f = NewCase("NAS123")
@@ -80,7 +64,7 @@ Public Class InspectionTests
         Query("INSERT INTO NovCar (nCaar) VALUES ('پراید')")
         Query("INSERT INTO NovColor (Collor) VALUES ('سفید')")
         OnUi(Sub()
-                 Start()
+                 StartMain()
                  Query("INSERT INTO Tovzihatt (Tovzih) VALUES ('تعویض درب')")
                  Dim f = NewCase("NAS9")
                  Dim pc As New Globalization.PersianCalendar
@@ -108,7 +92,7 @@ Public Class InspectionTests
     <Fact>
     Public Sub DiagramTakesStampsHatchingColoursHistoryAndReset()
         OnUi(Sub()
-                 Start()
+                 StartMain()
                  Dim f = NewCase("D1")
                  Dim pic = f.PictureBox1
                  Dim original As New Bitmap(pic.Image)
@@ -145,7 +129,7 @@ Public Class InspectionTests
     <Fact>
     Public Sub ListsOfModelsColoursAndRemarksAreAddedRenamedAndDeleted()
         OnUi(Sub()
-                 Start()
+                 StartMain()
                  Dim f = NewCase("L1")
                  For Each l In {New With {.Box = f.cmbNcar, .Add = f.ButtonX5, .Ren = f.ButtonX13, .Del = f.ButtonX12, .Sql = "SELECT nCaar FROM NovCar"},
                                 New With {.Box = f.cmbNcolor, .Add = f.ButtonX6, .Ren = f.ButtonX11, .Del = f.ButtonX10, .Sql = "SELECT Collor FROM NovColor"},
@@ -179,7 +163,7 @@ Public Class InspectionTests
     Public Sub SaveAndPrintStoresTheRowAndDiagramAndShowsTheReport()
         Dim report As ReportDocument = Nothing
         OnUi(Sub()
-                 Start()
+                 StartMain()
                  Dim f = NewCase("S1")
                  Fill(f)
                  Raise(f.Label1, "OnClick", EventArgs.Empty)
@@ -218,7 +202,7 @@ Public Class InspectionTests
     <Fact>
     Public Sub ArchiveDoubleClickLoadsTheRecordForUpdateAndPrint()
         OnUi(Sub()
-                 Start()
+                 StartMain()
                  Dim f = NewCase("E1")
                  Fill(f)
                  Raise(f.Label1, "OnClick", EventArgs.Empty)

@@ -19,15 +19,7 @@ Public Class SettingsToolsTests
     Private Function Settings(ByVal tab As Func(Of Karshenasi.frmTanzimat, DevComponents.DotNetBar.SuperTabItem)) As Karshenasi.frmTanzimat
         Dim f As Karshenasi.frmTanzimat = Nothing
         OnUi(Sub()
-                 Forms.Logo = Nothing
-                 Forms.Logo.Show()
-                 Dim until As Date = Now.AddSeconds(10)
-                 Do While OpenForm(Of Karshenasi.frmFaalsazi)() Is Nothing AndAlso Now < until
-                     Pump(100)
-                 Loop
-                 Forms.frmFaalsazi.Close()
-                 Forms.Logo = Nothing
-                 Forms.Main.Show()
+                 StartMain()
                  Forms.Main.btnTanzimat.PerformClick()
                  f = Forms.frmTanzimat
                  f.SuperTabControl1.SelectedTab = tab(f)

@@ -7,12 +7,7 @@ Public Class StartTests
     <Fact>
     Public Sub StartUpgradesTheDatabaseAndAsksForActivation()
         OnUi(Sub()
-                 Forms.Logo.Show()
-                 Dim until As Date = Now.AddSeconds(10)
-                 Do While OpenForm(Of Karshenasi.frmFaalsazi)() Is Nothing AndAlso Now < until
-                     Pump(100)
-                 Loop
-                 Assert.NotNull(OpenForm(Of Karshenasi.frmFaalsazi)())
+                 Start()
                  Assert.Equal(Karshenasi.Variabalss.SText2, OpenForm(Of Karshenasi.frmFaalsazi)().txtSText2.Text)
              End Sub)
         Dim view = Query("SELECT * FROM viewForm")

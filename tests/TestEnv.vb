@@ -65,16 +65,37 @@ Friend Module TestEnv
         OnUi(Sub()
                  Karshenasi.Variabalss.virayesh = False
                  For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                     If TypeOf f Is Karshenasi.Main Then f.Hide() Else If Not TypeOf f Is Karshenasi.Logo Then f.Close()
+                     If TypeOf f Is Karshenasi.Main Then f.Hide() Else f.Close()
                  Next
-                 ' A new splash, so that showing it runs the start again.
-                 Forms.Logo = Nothing
              End Sub)
         File.Copy(Path.Combine(Dir, "Karshenasi.clean.mdb"), Path.Combine(Dir, "Karshenasi.mdb"), True)
         Dim pics As String = Path.Combine(Dir, "Tasavir")
         If Directory.Exists(pics) Then Directory.Delete(pics, True)
         Directory.CreateDirectory(pics)
         File.Copy(Path.Combine(Dir, "ImgA.clean.jpg"), Path.Combine(pics, "ImgA.jpg"))
+    End Sub
+
+    ''' <summary>Shows a new splash and lets the start run until it routes to the activation form.</summary>
+    Public Sub Start()
+        Forms.Logo = Nothing
+        Forms.Logo.Show()
+        Dim until As Date = Now.AddSeconds(10)
+        Do While OpenForm(Of Karshenasi.frmFaalsazi)() Is Nothing AndAlso Now < until
+            Pump(100)
+        Loop
+        Assert.NotNull(OpenForm(Of Karshenasi.frmFaalsazi)())
+    End Sub
+
+    ''' <summary>The start, then Main as the program shows it once activated.</summary>
+    Public Sub StartMain()
+        Start()
+        Forms.frmFaalsazi.Close()
+        Forms.Main.Show()
+    End Sub
+
+    ''' <summary>Raises a control's event through its protected On... method, as the mouse or keyboard would.</summary>
+    Public Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
     ''' <summary>Lets the forms' timers and painting run for the given time.</summary>
