@@ -55,7 +55,7 @@ Public Class AccessTests
         Dim ms As New MemoryStream
         Dim bmp As New Bitmap(3, 2)
         bmp.Save(ms, Imaging.ImageFormat.Png)
-        Query("UPDATE viewForm SET NamMarkaz = 'Centre X', ImageBack = X'" & BitConverter.ToString(ms.ToArray()).Replace("-", "") & "'")
+        Query("UPDATE viewForm SET NamMarkaz = 'Centre X', ImageBack = ?", ms.ToArray())
         OnUi(Sub() Start())
         Boxes(Sub()
                   Dim main = Forms.Main

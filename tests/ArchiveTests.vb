@@ -13,9 +13,9 @@ Public Class ArchiveTests
 
     Private Sub Add(ByVal name As String, ByVal shasi As String, ByVal tarikh As String, ByVal p1 As String, ByVal p2 As String,
                     ByVal p3 As String, ByVal p4 As String, ByVal serial As String, ByVal mablagh As String, ByVal kart As String)
-        Query(String.Format("INSERT INTO SabtC (Tarikh, Saat, NamFamil, NamFamilNotSpace, numShasi, Pelak, Pelak1, Pelak2, Pelak3, Pelak4, Pelak5, Serial, MablaghD, MablaghDK) " &
-              "VALUES ('{0}', '10:00', '{1}', '{2}', '{3}', '{4} ایران {5} {6} {7}', '{4}', '{5}', '{6}', '{7}', '', '{8}', '{9}', '{10}'); SELECT 1",
-              tarikh, name, name.Replace(" ", ""), shasi, p1, p2, p3, p4, serial, mablagh, kart))
+        Query("INSERT INTO SabtC (Tarikh, Saat, NamFamil, NamFamilNotSpace, numShasi, Pelak, Pelak1, Pelak2, Pelak3, Pelak4, Pelak5, Serial, MablaghD, MablaghDK) " &
+              "VALUES (?, '10:00', ?, ?, ?, ?, ?, ?, ?, ?, '', ?, ?, ?)",
+              tarikh, name, name.Replace(" ", ""), shasi, p1 & " ایران " & p2 & " " & p3 & " " & p4, p1, p2, p3, p4, serial, mablagh, kart)
     End Sub
 
     Private Function Search(ByVal ParamArray steps() As Object) As List(Of String)

@@ -13,7 +13,7 @@ Public Class InspectionRulesTests
         OnUi(Sub()
                  StartMain()
                  For Each c In {":0000001", "0000009:0000010", "41:0000042", "0999999:1000000"}
-                     If c.Split(":"c)(0) <> "" Then Query("INSERT INTO SabtC (numShasi, Serial) VALUES ('P', '" & c.Split(":"c)(0) & "')")
+                     If c.Split(":"c)(0) <> "" Then Query("INSERT INTO SabtC (numShasi, Serial) VALUES ('P', ?)", c.Split(":"c)(0))
                      Dim f = NewCase("P")
                      Assert.Equal(c.Split(":"c)(1), f.lblSerial.Text)
                      f.btnEnseraf.PerformClick()

@@ -134,10 +134,13 @@ Friend Module TestEnv
         Return texts
     End Function
 
-    ''' <summary>Rows of a query against the program's database.</summary>
-    Public Function Query(ByVal sql As String) As DataTable
+    ''' <summary>Rows of a query against the program's database, its ? taking values in order.</summary>
+    Public Function Query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
         Dim cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(Dir, "Karshenasi.mdb"))
         Dim cm As New Mono.Data.Sqlite.SqliteCommand(sql, cn)
+        For Each v In values
+            cm.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = v})
+        Next
         Dim t As New DataTable
         cn.Open()
         t.Load(cm.ExecuteReader)
