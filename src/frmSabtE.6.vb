@@ -140,45 +140,35 @@ Partial Public Class frmSabtE
     End Sub
 
     Private Sub ButtonX5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX5.Click
-        ' Adds the typed car model as ButtonX7 adds a remark.
-        Dim cn As New OleDb.OleDbConnection
-        cn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=" & Application.StartupPath & Bank
-        cn.Open()
-        Dim cmd As New OleDb.OleDbCommand
-        cmd.Connection = cn
-        cmd.CommandText = "insert into NovCar (nCaar) values( @nCaar)"
-        cmd.Parameters.AddWithValue("@nCaar", cmbNcar.Text)
-        cmd.ExecuteNonQuery()
-        cn.Close()
-        cmbNcar.SelectedIndex = -1
-        cmbNcar.Text = ""
-        cmbNcar.Focus()
-        cmbNcar.AutoCompleteMode = AutoCompleteMode.Suggest
-        cmbNcar.AutoCompleteSource = AutoCompleteSource.CustomSource
-        Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
-        addItemsKhodro(day)
-        cmbNcar.AutoCompleteCustomSource = day
+        AddNew(cmbNcar, "insert into NovCar (nCaar) values( @nCaar)", AddressOf addItemsKhodro)
     End Sub
 
     Private Sub ButtonX6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX6.Click
-        ' Adds the typed colour as ButtonX7 adds a remark.
+        AddNew(cmbNcolor, "insert into NovColor (Collor) values( @Collor)", AddressOf addItemsColor)
+    End Sub
+
+    ''' <summary>
+    ''' Adds the typed car model or colour as ButtonX7 adds a remark: inserts it, clears the box and
+    ''' rebuilds its suggestions with fill.
+    ''' </summary>
+    Private Sub AddNew(ByVal box As ComboBox, ByVal sql As String, ByVal fill As Action(Of AutoCompleteStringCollection))
         Dim cn As New OleDb.OleDbConnection
         cn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=" & Application.StartupPath & Bank
         cn.Open()
         Dim cmd As New OleDb.OleDbCommand
         cmd.Connection = cn
-        cmd.CommandText = "insert into NovColor (Collor) values( @Collor)"
-        cmd.Parameters.AddWithValue("@Collor", cmbNcolor.Text)
+        cmd.CommandText = sql
+        cmd.Parameters.AddWithValue("@name", box.Text)
         cmd.ExecuteNonQuery()
         cn.Close()
-        cmbNcolor.SelectedIndex = -1
-        cmbNcolor.Text = ""
-        cmbNcolor.Focus()
-        cmbNcolor.AutoCompleteMode = AutoCompleteMode.Suggest
-        cmbNcolor.AutoCompleteSource = AutoCompleteSource.CustomSource
+        box.SelectedIndex = -1
+        box.Text = ""
+        box.Focus()
+        box.AutoCompleteMode = AutoCompleteMode.Suggest
+        box.AutoCompleteSource = AutoCompleteSource.CustomSource
         Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
-        addItemsColor(day)
-        cmbNcolor.AutoCompleteCustomSource = day
+        fill(day)
+        box.AutoCompleteCustomSource = day
     End Sub
 
     Private Sub txtTovzihat_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTovzihat.SelectedIndexChanged
