@@ -17,6 +17,8 @@ Public Class frmKeyboard
             AddHandler btn.Click, AddressOf btn_Click
             Me.Controls.Add(btn)
         Next
+        ' The form holds all six rows of keys, whatever size the font scaling left it.
+        Me.ClientSize = New Size(4 + 19 * 60, 4 + 6 * 43)
     End Sub
 
     Private Sub btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -182,6 +182,7 @@ Partial Public Class frmSabtE
         Dim custumSourcenc As New AutoCompleteStringCollection()
         addItemsColor(custumSourcenc)
         Me.cmbNcolor.AutoCompleteCustomSource = custumSourcenc
+        ListItems(Me.cmbNcolor)
 
 
         Me.cmbNcar.AutoCompleteMode = AutoCompleteMode.Suggest
@@ -191,6 +192,7 @@ Partial Public Class frmSabtE
         Dim custumSourceCar As New AutoCompleteStringCollection()
         addItemsKhodro(custumSourceCar)
         Me.cmbNcar.AutoCompleteCustomSource = custumSourceCar
+        ListItems(Me.cmbNcar)
 
         Me.txtTovzihat.AutoCompleteMode = AutoCompleteMode.Suggest
 
@@ -199,6 +201,7 @@ Partial Public Class frmSabtE
         Dim custumSourceTV As New AutoCompleteStringCollection()
         addItemsTovzihat(custumSourceTV)
         Me.txtTovzihat.AutoCompleteCustomSource = custumSourceTV
+        ListItems(Me.txtTovzihat)
         ' These shared values are cleared on every load, in both modes.
         Variabalss.Tovzihh = ""
         Variabalss.CarN = ""

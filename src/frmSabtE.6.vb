@@ -137,6 +137,7 @@ Partial Public Class frmSabtE
         Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
         addItemsTovzihat(day)
         txtTovzihat.AutoCompleteCustomSource = day
+        ListItems(txtTovzihat)
     End Sub
 
     Private Sub ButtonX5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX5.Click
@@ -169,6 +170,15 @@ Partial Public Class frmSabtE
         Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
         fill(day)
         box.AutoCompleteCustomSource = day
+        ListItems(box)
+    End Sub
+
+    ''' <summary>Gives box's list the entries of its suggestions, so that a pick from it selects an item.</summary>
+    Private Sub ListItems(ByVal box As ComboBox)
+        box.Items.Clear()
+        For Each s As String In box.AutoCompleteCustomSource
+            box.Items.Add(s)
+        Next
     End Sub
 
     Private Sub txtTovzihat_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTovzihat.SelectedIndexChanged
@@ -225,6 +235,7 @@ Partial Public Class frmSabtE
         Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
         addItemsTovzihat(day)
         txtTovzihat.AutoCompleteCustomSource = day
+        ListItems(txtTovzihat)
     End Sub
 
     Private Sub ButtonX9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX9.Click
@@ -259,6 +270,7 @@ Partial Public Class frmSabtE
         Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
         addItemsTovzihat(day)
         txtTovzihat.AutoCompleteCustomSource = day
+        ListItems(txtTovzihat)
     End Sub
 
 
@@ -296,6 +308,7 @@ Partial Public Class frmSabtE
         Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
         addItemsColor(day)
         cmbNcolor.AutoCompleteCustomSource = day
+        ListItems(cmbNcolor)
 
     End Sub
 
@@ -332,6 +345,7 @@ Partial Public Class frmSabtE
         Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
         addItemsKhodro(day)
         cmbNcar.AutoCompleteCustomSource = day
+        ListItems(cmbNcar)
     End Sub
 
 
@@ -404,6 +418,7 @@ Partial Public Class frmSabtE
         Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
         addItemsKhodro(day)
         cmbNcar.AutoCompleteCustomSource = day
+        ListItems(cmbNcar)
     End Sub
 
     Private Sub ButtonX10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX10.Click
@@ -436,6 +451,7 @@ Partial Public Class frmSabtE
         Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
         addItemsColor(day)
         cmbNcolor.AutoCompleteCustomSource = day
+        ListItems(cmbNcolor)
     End Sub
 
     Private Sub ButtonItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -707,7 +723,7 @@ Partial Public Class frmSabtE
     End Sub
 
     Private Sub ButtonX3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
-        ' The caption ("سالم") replaces the findings text.
-        txtShBcolor.Text = sender.Text
+        ' The Salem text stored in settings replaces the findings text.
+        txtShBcolor.Text = SalemS
     End Sub
 End Class

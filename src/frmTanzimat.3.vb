@@ -207,6 +207,7 @@ Partial Public Class frmTanzimat
 
             ' Column 1 holds the theme index, 0 to 7. This mapping must match the IndexStyle
             ' values set in btn1_Click. An index outside 0 to 7 leaves btnSkin's text unchanged.
+            IndexStyle = dt.Rows(0).Item(1)
             If dt.Rows(0).Item(1) = 0 Then
                 btnSkin.Text = "Office2007Blue"
             ElseIf dt.Rows(0).Item(1) = 1 Then

@@ -138,15 +138,17 @@ Public Class InspectionTests
                      l.Add.PerformClick()
                      Assert.Equal("اول", Query(l.Sql).Rows(0)(0))
                      Assert.Contains("اول", l.Box.AutoCompleteCustomSource.Cast(Of String))
-                     l.Box.Text = "اول"
-                     Raise(l.Box, "OnSelectedIndexChanged", EventArgs.Empty)
+                     l.Box.SelectedItem = "اول"
+                     Assert.True(l.Ren.Visible And l.Del.Visible And Not l.Add.Visible, l.Sql)
                      l.Box.Text = "دوم"
                      l.Ren.PerformClick()
                      Assert.Equal("دوم", Query(l.Sql).Rows(0)(0))
-                     l.Box.Text = "دوم"
-                     Raise(l.Box, "OnSelectedIndexChanged", EventArgs.Empty)
+                     l.Box.Text = "سوم"
+                     Assert.True(l.Add.Visible, l.Sql)
+                     l.Box.SelectedItem = "دوم"
                      l.Del.PerformClick()
                      Assert.True(Query(l.Sql).Rows.Count = 0, l.Sql)
+                     Assert.Equal({"", "0"}, {l.Box.Text, l.Box.Items.Count.ToString()})
                  Next
                  Forms.Main.btnTanzimat.PerformClick()
                  Forms.frmTanzimat.SuperTabControl1.SelectedTab = Forms.frmTanzimat.SuperTabItem3
@@ -162,6 +164,7 @@ Public Class InspectionTests
     <Fact>
     Public Sub SaveAndPrintStoresTheRowAndDiagramAndShowsTheReport()
         Dim report As ReportDocument = Nothing
+        Query("UPDATE viewForm SET Salem = ?", "بدون رنگ شدگی")
         OnUi(Sub()
                  StartMain()
                  Dim f = NewCase("S1")
@@ -169,14 +172,14 @@ Public Class InspectionTests
                  Raise(f.Label1, "OnClick", EventArgs.Empty)
                  Dim e As New MouseEventArgs(MouseButtons.Left, 1, 60, 60, 0)
                  Raise(f.PictureBox1, "OnMouseDown", e) : Raise(f.PictureBox1, "OnMouseClick", e)
-                 Assert.Equal("سالم", f.txtShBcolor.Text)
+                 Assert.Equal("بدون رنگ شدگی", f.txtShBcolor.Text)
                  f.SabtE.PerformClick()
                  Assert.Null(OpenForm(Of Karshenasi.frmSabtE)())
                  Assert.NotNull(OpenForm(Of Karshenasi.frmShasi)())
                  Assert.NotNull(OpenForm(Of Karshenasi.frmRptVeiw)())
                  report = Forms.frmRptVeiw.CrystalReportViewer1.ReportSource
                  For Each t In {"txtRptName:", "txtRptTel:", "txtRptShasi:S1", "txtRptSerial:0000001",
-                                "txtRptBazdid:سالم", "txtRptNamCar:پراید", "txtRptColorCar:سفید", "txtRptPelak:67 ایران 345 ب 12"}
+                                "txtRptBazdid:بدون رنگ شدگی", "txtRptNamCar:پراید", "txtRptColorCar:سفید", "txtRptPelak:67 ایران 345 ب 12"}
                      Assert.Equal(t.Split(":"c)(1), CType(Obj(report, t.Split(":"c)(0)), TextObject).Text)
                  Next
                  f = NewCase("S2")
@@ -193,7 +196,7 @@ Public Class InspectionTests
         Assert.Equal(2, rows.Rows.Count)
         Assert.Equal("علی رضایی", rows.Rows(0)("NamFamil"))
         Assert.Equal("67 ایران 345 ب 12", rows.Rows(0)("Pelak"))
-        Assert.Equal("سالم", rows.Rows(0)("shBcolor"))
+        Assert.Equal("بدون رنگ شدگی", rows.Rows(0)("shBcolor"))
         Assert.Equal("\Tasavir\0000001.jpg", rows.Rows(0)("imgE"))
         Assert.True(File.Exists(Path.Combine(Application.StartupPath, "Tasavir", "0000001.jpg")))
         Assert.Equal({"S2", "0000002", ""}, {rows.Rows(1)("numShasi").ToString(), rows.Rows(1)("Serial").ToString(), rows.Rows(1)("imgE").ToString()})

@@ -66,10 +66,28 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub AppearanceSavesSkinCentreBackgroundAndGreeting()
+        Query("UPDATE viewForm SET Skine = ?", 1)
         OnUi(Sub()
                  F.Show()
                  F.SuperTabControl1.SelectedTab = F.SuperTabItem2
              End Sub)
+        Assert.Single(Boxes(Sub()
+                                F.txtNamM.Text = "Centre Y"
+                                F.PictureBox1.Image = New Bitmap(4, 3)
+                                F.ButtonX4.PerformClick()
+                                Assert.Equal("Centre Y", Forms.Main.btnNamN.Text)
+                                Assert.Equal(New Size(4, 3), Forms.Main.BackgroundImage.Size)
+                                F.SuperTabControl1.SelectedTab = F.SuperTabItem3
+                                F.txtSalem.Text = "Hello"
+                                F.ButtonX7.PerformClick()
+                            End Sub))
+        Dim row = Query("SELECT NamMarkaz, ImageBack, Salem, Skine FROM viewForm").Rows(0)
+        Assert.Equal("Centre Y", row(0).ToString())
+        Assert.Equal(New Size(4, 3), Image.FromStream(New IO.MemoryStream(CType(row(1), Byte()))).Size)
+        Assert.Equal("Hello", row(2).ToString())
+        Assert.Equal("Hello", Karshenasi.SalemS)
+        Assert.Equal(1, CInt(row(3)))
+        OnUi(Sub() F.SuperTabControl1.SelectedTab = F.SuperTabItem2)
         For i = 0 To 7
             Dim style As Integer
             Assert.Single(Boxes(Sub()
@@ -82,20 +100,5 @@ Public Class SettingsTests
                                 End Sub))
             Assert.Equal(style, CInt(Query("SELECT Skine FROM viewForm").Rows(0)(0)))
         Next
-        Assert.Single(Boxes(Sub()
-                                F.txtNamM.Text = "Centre Y"
-                                F.PictureBox1.Image = New Bitmap(4, 3)
-                                F.ButtonX4.PerformClick()
-                                Assert.Equal("Centre Y", Forms.Main.btnNamN.Text)
-                                Assert.Equal(New Size(4, 3), Forms.Main.BackgroundImage.Size)
-                                F.SuperTabControl1.SelectedTab = F.SuperTabItem3
-                                F.txtSalem.Text = "Hello"
-                                F.ButtonX7.PerformClick()
-                            End Sub))
-        Dim row = Query("SELECT NamMarkaz, ImageBack, Salem FROM viewForm").Rows(0)
-        Assert.Equal("Centre Y", row(0).ToString())
-        Assert.Equal(New Size(4, 3), Image.FromStream(New IO.MemoryStream(CType(row(1), Byte()))).Size)
-        Assert.Equal("Hello", row(2).ToString())
-        Assert.Equal("Hello", Karshenasi.SalemS)
     End Sub
 End Class

@@ -70,6 +70,9 @@ Public Class SettingsToolsTests
                  f.txtMatnN.Text = "رنگ شده"
                  f.ButtonX1.PerformClick()
                  f.ButtonX17.PerformClick()
+                 For Each c As Control In Forms.frmKeyboard.Controls
+                     Assert.True(Forms.frmKeyboard.ClientRectangle.Contains(c.Bounds), c.Name)
+                 Next
                  Dim key = CType(Forms.frmKeyboard.Controls("btn97"), Button)
                  Assert.Equal("رنگ", key.Text)
                  key.PerformClick()
