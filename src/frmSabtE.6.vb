@@ -228,6 +228,8 @@ Partial Public Class frmSabtE
         ' Each change ends by clearing the box and rebuilding its suggestions from the table, so
         ' stale entries drop out.
         txtTovzihat.SelectedIndex = -1
+        ' Typing the new name left no item selected, so the line above did not clear Tovzihh.
+        Tovzihh = ""
         txtTovzihat.Text = ""
         txtTovzihat.Focus()
         txtTovzihat.AutoCompleteMode = AutoCompleteMode.Suggest
@@ -301,6 +303,8 @@ Partial Public Class frmSabtE
             cn.Close()
         End If
         cmbNcolor.SelectedIndex = -1
+        ' Typing the new name left no item selected, so the line above did not clear ColorN.
+        ColorN = ""
         cmbNcolor.Text = ""
         cmbNcolor.Focus()
         cmbNcolor.AutoCompleteMode = AutoCompleteMode.Suggest
@@ -338,6 +342,8 @@ Partial Public Class frmSabtE
             cn.Close()
         End If
         cmbNcar.SelectedIndex = -1
+        ' Typing the new name left no item selected, so the line above did not clear CarN.
+        CarN = ""
         cmbNcar.Text = ""
         cmbNcar.Focus()
         cmbNcar.AutoCompleteMode = AutoCompleteMode.Suggest

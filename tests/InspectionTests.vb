@@ -140,10 +140,10 @@ Public Class InspectionTests
                      Assert.Contains("اول", l.Box.AutoCompleteCustomSource.Cast(Of String))
                      l.Box.SelectedItem = "اول"
                      Assert.True(l.Ren.Visible And l.Del.Visible And Not l.Add.Visible, l.Sql)
-                     l.Box.Text = "دوم"
+                     TypeInto(l.Box, "دوم")
                      l.Ren.PerformClick()
                      Assert.Equal("دوم", Query(l.Sql).Rows(0)(0))
-                     l.Box.Text = "سوم"
+                     TypeInto(l.Box, "سوم")
                      Assert.True(l.Add.Visible, l.Sql)
                      l.Box.SelectedItem = "دوم"
                      l.Del.PerformClick()

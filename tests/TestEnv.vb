@@ -98,6 +98,16 @@ Friend Module TestEnv
         c.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
+    ''' <summary>
+    ''' Types text into a combo box through its edit box, as the keyboard does: under Mono the key
+    ''' press there leaves no item selected without raising SelectedIndexChanged.
+    ''' </summary>
+    Public Sub TypeInto(ByVal box As ComboBox, ByVal text As String)
+        Dim edit As TextBox = GetType(ComboBox).GetField("textbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
+        Raise(edit, "OnKeyPress", New KeyPressEventArgs(text(0)))
+        edit.Text = text
+    End Sub
+
     ''' <summary>Lets the forms' timers and painting run for the given time.</summary>
     Public Sub Pump(ByVal ms As Integer)
         Dim until As Date = Now.AddMilliseconds(ms)
