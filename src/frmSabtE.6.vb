@@ -216,15 +216,17 @@ Partial Public Class frmSabtE
             oda = New OleDbDataAdapter(SqlString, cn)
             oda.SelectCommand.Parameters.AddWithValue("@Tovzih", Tovzihh)
             oda.Fill(ds, "Tovzihatt")
-            ' Rows(0) needs at least one row whose text equals the value picked earlier; if that
-            ' entry was renamed or deleted meanwhile, this line throws. With duplicates, only the
-            ' first row's ID (first column) is changed.
-            Dim s As Integer = CInt(ds.Tables("Tovzihatt").Rows(0).Item(0))
-            cmd.CommandText = "update Tovzihatt set Tovzih=@Tovzih where ID like '" & s & "'"
-            cmd.Parameters.AddWithValue("@Tovzih", txtTovzihat.Text)
-            cmd.ExecuteNonQuery()
-            cn.Close()
+            ' If that entry was renamed or deleted meanwhile, no row equals the value picked
+            ' earlier and nothing is changed. With duplicates, only the first row's ID (first
+            ' column) is changed.
+            If (ds.Tables("Tovzihatt").Rows.Count > 0) Then
+                Dim s As Integer = CInt(ds.Tables("Tovzihatt").Rows(0).Item(0))
+                cmd.CommandText = "update Tovzihatt set Tovzih=@Tovzih where ID like '" & s & "'"
+                cmd.Parameters.AddWithValue("@Tovzih", txtTovzihat.Text)
+                cmd.ExecuteNonQuery()
+            End If
         End If
+        cn.Close()
         ' Each change ends by clearing the box and rebuilding its suggestions from the table, so
         ' stale entries drop out.
         txtTovzihat.SelectedIndex = -1
@@ -261,9 +263,9 @@ Partial Public Class frmSabtE
                 Dim d As Integer = CInt(ds.Tables("Tovzihatt").Rows(0).Item(0))
                 cmd.CommandText = "Delete From Tovzihatt Where id =" & d & ""
                 cmd.ExecuteNonQuery()
-                cn.Close()
             End If
         End If
+        cn.Close()
         txtTovzihat.SelectedIndex = -1
         txtTovzihat.Text = ""
         txtTovzihat.Focus()
@@ -294,14 +296,16 @@ Partial Public Class frmSabtE
             oda = New OleDbDataAdapter(SqlString, cn)
             oda.SelectCommand.Parameters.AddWithValue("@Collor", ColorN)
             oda.Fill(ds, "NovColor")
-            ' Needs at least one NovColor row equal to ColorN, the colour picked earlier; with
-            ' none, Rows(0) throws. Only the first match gets the new text from cmbNcolor.
-            Dim s As Integer = CInt(ds.Tables("NovColor").Rows(0).Item(0))
-            cmd.CommandText = "update NovColor set Collor=@Collor where ID like '" & s & "'"
-            cmd.Parameters.AddWithValue("@Collor", cmbNcolor.Text)
-            cmd.ExecuteNonQuery()
-            cn.Close()
+            ' With no NovColor row equal to ColorN, the colour picked earlier, nothing is changed.
+            ' Only the first match gets the new text from cmbNcolor.
+            If (ds.Tables("NovColor").Rows.Count > 0) Then
+                Dim s As Integer = CInt(ds.Tables("NovColor").Rows(0).Item(0))
+                cmd.CommandText = "update NovColor set Collor=@Collor where ID like '" & s & "'"
+                cmd.Parameters.AddWithValue("@Collor", cmbNcolor.Text)
+                cmd.ExecuteNonQuery()
+            End If
         End If
+        cn.Close()
         cmbNcolor.SelectedIndex = -1
         ' Typing the new name left no item selected, so the line above did not clear ColorN.
         ColorN = ""
@@ -333,14 +337,16 @@ Partial Public Class frmSabtE
             oda = New OleDbDataAdapter(SqlString, cn)
             oda.SelectCommand.Parameters.AddWithValue("@nCaar", CarN)
             oda.Fill(ds, "NovCar")
-            ' Needs at least one NovCar row equal to CarN; with none, Rows(0) throws. Only the
-            ' first match is renamed to cmbNcar.Text.
-            Dim s As Integer = CInt(ds.Tables("NovCar").Rows(0).Item(0))
-            cmd.CommandText = "update NovCar set nCaar=@nCaar where ID like '" & s & "'"
-            cmd.Parameters.AddWithValue("@nCaar", cmbNcar.Text)
-            cmd.ExecuteNonQuery()
-            cn.Close()
+            ' With no NovCar row equal to CarN, nothing is changed. Only the first match is
+            ' renamed to cmbNcar.Text.
+            If (ds.Tables("NovCar").Rows.Count > 0) Then
+                Dim s As Integer = CInt(ds.Tables("NovCar").Rows(0).Item(0))
+                cmd.CommandText = "update NovCar set nCaar=@nCaar where ID like '" & s & "'"
+                cmd.Parameters.AddWithValue("@nCaar", cmbNcar.Text)
+                cmd.ExecuteNonQuery()
+            End If
         End If
+        cn.Close()
         cmbNcar.SelectedIndex = -1
         ' Typing the new name left no item selected, so the line above did not clear CarN.
         CarN = ""
@@ -413,9 +419,9 @@ Partial Public Class frmSabtE
                 Dim d As Integer = CInt(ds.Tables("NovCar").Rows(0).Item(0))
                 cmd.CommandText = "Delete From NovCar Where id =" & d & ""
                 cmd.ExecuteNonQuery()
-                cn.Close()
             End If
         End If
+        cn.Close()
         cmbNcar.SelectedIndex = -1
         cmbNcar.Text = ""
         cmbNcar.Focus()
@@ -446,9 +452,9 @@ Partial Public Class frmSabtE
                 Dim d As Integer = CInt(ds.Tables("NovColor").Rows(0).Item(0))
                 cmd.CommandText = "Delete From NovColor Where id =" & d & ""
                 cmd.ExecuteNonQuery()
-                cn.Close()
             End If
         End If
+        cn.Close()
         cmbNcolor.SelectedIndex = -1
         cmbNcolor.Text = ""
         cmbNcolor.Focus()

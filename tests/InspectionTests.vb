@@ -145,6 +145,13 @@ Public Class InspectionTests
                      Assert.Equal("دوم", Query(l.Sql).Rows(0)(0))
                      TypeInto(l.Box, "سوم")
                      Assert.True(l.Add.Visible, l.Sql)
+                     ' Renaming an entry that was removed meanwhile changes nothing.
+                     l.Add.PerformClick()
+                     l.Box.SelectedItem = "سوم"
+                     Query("DELETE FROM " & l.Sql.Split(" "c)(3) & " WHERE " & l.Sql.Split(" "c)(1) & " = 'سوم'")
+                     TypeInto(l.Box, "چهارم")
+                     l.Ren.PerformClick()
+                     Assert.Equal({"دوم"}, Query(l.Sql).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()))
                      l.Box.SelectedItem = "دوم"
                      l.Del.PerformClick()
                      Assert.True(Query(l.Sql).Rows.Count = 0, l.Sql)
