@@ -169,8 +169,8 @@ Partial Public Class frmSabtE
 
         ' The drawing pen takes the colour shown in panel11.
         p.Color = Me.panel11.BackColor
-        ' The cursor file is resolved against the current working directory, not StartupPath.
-        PictureBox1.Cursor = New Cursor("cross.cur")
+        ' The cursor file is read from the program's folder (StartupPath).
+        PictureBox1.Cursor = New Cursor(Windows.Forms.Application.StartupPath & "\cross.cur")
         Dim addstring As New Add_string(Me.font_Renamed, Me.text_Renamed)
         addstring.Tag = Me
 
@@ -217,7 +217,7 @@ Partial Public Class frmSabtE
         cmd.CommandText = "update ImgAsli set imgA=@stimage"
         ' OleDb binds parameters by position, not by name, so the order of AddWithValue calls must
         ' match the order of placeholders.
-        cmd.Parameters.AddWithValue("@stimage", ConvertImageToByte("H:\vbprojects\Karshenasi - Copy\Karshenasi\Image\KH.bmp"))
+        cmd.Parameters.AddWithValue("@stimage", ConvertImageToByte(Windows.Forms.Application.StartupPath & "\Tasavir\ImgA.jpg"))
         cmd.ExecuteNonQuery()
         con.Close()
     End Function

@@ -193,6 +193,8 @@ Partial Public Class frmSabtE
 
     Private Sub PictureBox1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
         Try
+            ' The image shown before this move; a preview that the move replaces is disposed below.
+            Dim shown As Image = PictureBox1.Image
             Select Case action
                 Case "متن"
 
@@ -210,6 +212,8 @@ Partial Public Class frmSabtE
                             linearBr = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, sz.Width, sz.Height), Color.FromArgb(147, panel11.BackColor), Color.FromArgb(147, panel11.BackColor), System.Drawing.Drawing2D.LinearGradientMode.BackwardDiagonal)
                         End If
                         graf.DrawString(text_Renamed, font_Renamed, linearBr, e.X - W, e.Y - H)
+                        graf.Dispose()
+                        linearBr.Dispose()
                         PictureBox1.Image = BMP
                     End If
 
@@ -219,6 +223,7 @@ Partial Public Class frmSabtE
                     If e.Button = System.Windows.Forms.MouseButtons.Left Then
                         linearBr = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, 4, 4), panel11.BackColor, panel11.BackColor, System.Drawing.Drawing2D.LinearGradientMode.BackwardDiagonal)
                         g.FillEllipse(linearBr, e.X - (p.Width \ 2), e.Y - (p.Width \ 2), p.Width, p.Width)
+                        linearBr.Dispose()
                     End If
                     PictureBox1.Image = bmp_image
 
@@ -227,6 +232,7 @@ Partial Public Class frmSabtE
                     ' Each move draws a segment from the previous point and makes the pointer the
                     ' new start, which builds one freehand stroke between MouseDown and MouseUp.
                     g.DrawLine(p, start_pnt, New Point(e.X, e.Y))
+                    linearBr.Dispose()
                     start_pnt = New Point(e.X, e.Y)
                     PictureBox1.Image = bmp_image
 
@@ -235,6 +241,7 @@ Partial Public Class frmSabtE
                     Dim BMP As Bitmap = New Bitmap(bmp_image)
                     Dim graf As Graphics = Graphics.FromImage(BMP)
                     graf.DrawLine(p, start_pnt, New Point(e.X, start_pnt.Y))
+                    graf.Dispose()
                     ' Min and Abs let the box be dragged in either direction. Example: a start at
                     ' X=100 and the pointer at X=60 give start_pnt_X=60 and width_Renamed=40.
                     start_pnt_X = Math.Min(e.X, start_pnt.X)
@@ -251,8 +258,11 @@ Partial Public Class frmSabtE
                             (System.Drawing.Drawing2D.HatchStyle.BackwardDiagonal, _
                             System.Drawing.Color.DarkRed, System.Drawing.Color.Transparent)
                     graf.FillRectangle(hb, New Rectangle(start_pnt_X, start_pnt_Y, width_Renamed, height_Renamed))
+                    graf.Dispose()
+                    hb.Dispose()
                     PictureBox1.Image = BMP
             End Select
+            If shown IsNot PictureBox1.Image AndAlso shown IsNot bmp_image Then shown.Dispose()
 
         Catch ex As Exception
         End Try
@@ -277,9 +287,11 @@ Partial Public Class frmSabtE
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click, Label2.Click, Label8.Click, Label3.Click, Label7.Click, Label4.Click, Label11.Click, Label10.Click, Label6.Click, Label9.Click, Label5.Click, Label14.Click, Label17.Click, Label18.Click, Label25.Click, Label24.Click, Label23.Click, Label22.Click, Label21.Click, Label20.Click, Label31.Click, Label30.Click, Label29.Click, Label28.Click, Label27.Click, Label26.Click, Label32.Click, Label33.Click, Label45.Click, Label44.Click, Label43.Click, Label42.Click, Label41.Click, Label40.Click, Label47.Click, Label46.Click
         W = sender.width / 2
         H = sender.Height / 2
-        ' The cursor file is read from a relative path, so it resolves against the current working
-        ' directory.
-        PictureBox1.Cursor = New System.Windows.Forms.Cursor("cross1.cur")
+        ' The cursor file is read from the program's folder. The cursor it replaces is released,
+        ' unless it is the shared hand cursor.
+        Dim oldCursor As Cursor = PictureBox1.Cursor
+        PictureBox1.Cursor = New System.Windows.Forms.Cursor(Application.StartupPath & "\cross1.cur")
+        If oldCursor IsNot Cursors.Hand Then oldCursor.Dispose()
 
         action = "متن"
         If (sender.name = "Label17" Or sender.name = "Label18") Then
@@ -350,7 +362,9 @@ Partial Public Class frmSabtE
     ''' </summary>
     Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
         action = "نقطه شروع1"
-        PictureBox1.Cursor = New System.Windows.Forms.Cursor("cross.cur")
+        Dim oldCursor As Cursor = PictureBox1.Cursor
+        PictureBox1.Cursor = New System.Windows.Forms.Cursor(Application.StartupPath & "\cross.cur")
+        If oldCursor IsNot Cursors.Hand Then oldCursor.Dispose()
         SetBacColorAlaem()
         sender.backcolor = Color.Silver
     End Sub

@@ -93,6 +93,8 @@ Public Class InspectionTests
     Public Sub DiagramTakesStampsHatchingColoursHistoryAndReset()
         OnUi(Sub()
                  StartMain()
+                 ' Started from another folder than its own, the form still finds its cursors.
+                 Environment.CurrentDirectory = Path.GetTempPath()
                  Dim f = NewCase("D1")
                  Dim pic = f.PictureBox1
                  Dim original As New Bitmap(pic.Image)
@@ -101,20 +103,28 @@ Public Class InspectionTests
                                    Raise(pic, "OnMouseDown", e) : Raise(pic, "OnMouseClick", e) : Raise(pic, "OnMouseUp", e)
                                End Sub
                  Dim count = Function(x0 As Integer, y0 As Integer, x1 As Integer, y1 As Integer, c As Color) Near(pic.Image, x0, y0, x1, y1, c)
+                 ' A preview shown by one move is disposed by the next.
+                 Dim moveFrees = Function(x As Integer, y As Integer) As Boolean
+                                     Raise(pic, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, x, y, 0))
+                                     Dim shown = pic.Image
+                                     Raise(pic, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, x, y, 0))
+                                     Return Record.Exception(Function() shown.Width) IsNot Nothing
+                                 End Function
                  Raise(f.panel3, "OnClick", EventArgs.Empty)
                  Assert.Equal(Color.Cyan, f.panel11.BackColor)
                  Raise(f.Label1, "OnClick", EventArgs.Empty)
                  clickAt(60, 60, MouseButtons.Left)
                  Assert.True(count(45, 45, 75, 75, Color.Cyan) > 0)
+                 Assert.True(moveFrees(60, 60), "text")
                  Raise(f.Label3, "OnClick", EventArgs.Empty)
                  clickAt(100, 100, MouseButtons.Left) : clickAt(200, 100, MouseButtons.Left) : clickAt(200, 200, MouseButtons.Left)
                  clickAt(5, 5, MouseButtons.Right)
                  Assert.True(count(160, 110, 195, 150, Color.DarkRed) > 20)
                  Raise(f.Label4, "OnClick", EventArgs.Empty)
                  clickAt(50, 250, MouseButtons.Left)
-                 Raise(pic, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 150, 250, 0))
+                 Assert.True(moveFrees(150, 250), "width")
                  clickAt(150, 250, MouseButtons.Left)
-                 Raise(pic, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 150, 350, 0))
+                 Assert.True(moveFrees(150, 350), "height")
                  clickAt(150, 350, MouseButtons.Left)
                  Assert.True(count(55, 255, 145, 345, Color.DarkRed) > 100)
                  Assert.Equal(8, f.ListB1.Items.Count)
@@ -123,6 +133,10 @@ Public Class InspectionTests
                  f.BtnBazneshani.PerformClick()
                  Assert.Equal(0, count(45, 45, 75, 75, Color.Cyan) + count(55, 255, 145, 345, Color.DarkRed))
                  Assert.Equal(original.GetPixel(120, 150), New Bitmap(pic.Image).GetPixel(120, 150))
+                 Query("UPDATE ImgAsli SET imgA = NULL")
+                 Raise(f.ButtonX4, "OnClick", EventArgs.Empty)
+                 Assert.Equal(File.ReadAllBytes(Path.Combine(Application.StartupPath, "Tasavir", "ImgA.jpg")), Query("SELECT imgA FROM ImgAsli").Rows(0)(0))
+                 Environment.CurrentDirectory = Application.StartupPath
              End Sub)
     End Sub
 
