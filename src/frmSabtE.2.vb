@@ -217,9 +217,12 @@ Partial Public Class frmSabtE
         cmd.CommandText = "update ImgAsli set imgA=@stimage"
         ' OleDb binds parameters by position, not by name, so the order of AddWithValue calls must
         ' match the order of placeholders.
-        cmd.Parameters.AddWithValue("@stimage", ConvertImageToByte(Windows.Forms.Application.StartupPath & "\Tasavir\ImgA.jpg"))
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.Parameters.AddWithValue("@stimage", ConvertImageToByte(Windows.Forms.Application.StartupPath & "\Tasavir\ImgA.jpg"))
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
     End Function
 
     ''' <summary>
@@ -239,6 +242,7 @@ Partial Public Class frmSabtE
         Dim lngImageLength As Long = fiImageInfo.Length
         ' ReadBytes takes an Integer, so a file of 2 GB or more overflows this conversion.
         bytes = br.ReadBytes(lngImageLength)
+        br.Close()
         Return bytes
     End Function
     Public Sub loadpics()

@@ -73,8 +73,11 @@ Partial Public Class frmSabtE
             comE.Parameters.AddWithValue("@imgE", "\Tasavir\" & lblSerial.Text & ".jpg")
             comE.Parameters.AddWithValue("@TColor", "دارای رنگ")
         End If
-        comE.ExecuteNonQuery()
-        Eexe.Close()
+        Try
+            comE.ExecuteNonQuery()
+        Finally
+            Eexe.Close()
+        End Try
         Return Pelak
     End Function
 

@@ -76,8 +76,11 @@ Partial Public Class frmSabtE
 
         ' An ID that matches no row updates nothing and raises no error, and SabtEV still builds
         ' and shows the report.
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Return Pe
     End Function
 
