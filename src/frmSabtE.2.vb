@@ -31,6 +31,7 @@ Partial Public Class frmSabtE
         Dim lret As Integer = 0
         Dim lWidth As Integer = 0
         Dim lHeight As Integer = 0
+        g.Dispose()
         bmp_image = New Bitmap(PictureBox1.Image)
         g = Graphics.FromImage(bmp_image)
         Dim gg As Graphics = Nothing
@@ -94,6 +95,7 @@ Partial Public Class frmSabtE
         GC.Collect()
 
         ' bmp_image and g are rebuilt from the filled image, so later drawing builds on this fill.
+        bmp_image.Dispose()
         bmp_image = New Bitmap(PictureBox1.Image)
         g = Graphics.FromImage(bmp_image)
 
@@ -309,6 +311,8 @@ Partial Public Class frmSabtE
         g.FillRectangle(Brushes.White, New Rectangle(0, 0, _
         bmp_image.Width, bmp_image.Height))
         ' bmp_image ends as a copy of the current diagram, with g drawing into that copy.
+        g.Dispose()
+        Me.bmp_image.Dispose()
         Me.bmp_image = New Bitmap(PictureBox1.Image)
         g = Graphics.FromImage(bmp_image)
 
@@ -439,7 +443,8 @@ Partial Public Class frmSabtE
         Me.bmp_imag16 = New Bitmap(Me.PictureBox1.Width, _
         Me.PictureBox1.Height)
         ' Each slot takes a copy of the next one. bmp_image16 keeps its own bitmap, so slots 15
-        ' and 16 end with equal content.
+        ' and 16 end with equal content. The blank bitmaps they held before are then released.
+        Dim blank() As Bitmap = {bmp_image1, bmp_image2, bmp_image3, bmp_image4, bmp_image5, bmp_image6, bmp_image7, bmp_image8, bmp_image9, bmp_image10, bmp_image11, bmp_image12, bmp_image13, bmp_image14, bmp_image15}
         Me.bmp_image1 = New Bitmap(Me.bmp_image2)
         Me.bmp_image2 = New Bitmap(Me.bmp_image3)
         Me.bmp_image3 = New Bitmap(Me.bmp_image4)
@@ -455,6 +460,9 @@ Partial Public Class frmSabtE
         Me.bmp_image13 = New Bitmap(Me.bmp_image14)
         Me.bmp_image14 = New Bitmap(Me.bmp_image15)
         Me.bmp_image15 = New Bitmap(Me.bmp_image16)
+        For Each b As Bitmap In blank
+            b.Dispose()
+        Next
 
 
     End Sub

@@ -662,7 +662,8 @@ Partial Public Class frmSabtE
 
         PictureBox1.Image = bmp_image
         ' g is made from the chosen bitmap, so later drawing lands on that diagram and not the one
-        ' shown before.
+        ' shown before. The Graphics of the bitmap shown before is released first.
+        g.Dispose()
         g = Graphics.FromImage(bmp_image)
         ListB1.Enabled = True
     End Sub
