@@ -54,7 +54,7 @@ Partial Public Class frmSabtE
             Me.txtNam.Focus()
         End If
         ' Blocklist, not allowlist: any character not listed here, such as digits, is accepted.
-        Dim _Charlist As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?| /\" & Chr(46) & "!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
+        Dim _Charlist As String = "abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ~`@#$%^&*()_-={[}]:;'.><?| /\" & Chr(46) & "!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
         ' Backspace is always let through, so the amount can still be edited.
         If e.KeyChar = Chr(8) Then
 

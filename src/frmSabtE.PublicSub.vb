@@ -88,7 +88,7 @@ Partial Public Class frmSabtE
         If e.KeyChar = Chr(13) Then
             txtNP4.Focus()
         End If
-        Dim ChP As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
+        Dim ChP As String = "abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
         If e.KeyChar <> Chr(8) Then
             If ChP.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
@@ -100,7 +100,7 @@ Partial Public Class frmSabtE
         If e.KeyChar = Chr(13) Then
             cmbNcar.Focus()
         End If
-        Dim ChP As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
+        Dim ChP As String = "abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
         If e.KeyChar <> Chr(8) Then
             If ChP.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
@@ -115,7 +115,7 @@ Partial Public Class frmSabtE
         If e.KeyChar = Chr(13) Then
             txtNP3.Focus()
         End If
-        Dim ChP As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
+        Dim ChP As String = "abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
         If e.KeyChar <> Chr(8) Then
             If ChP.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
@@ -140,7 +140,7 @@ Partial Public Class frmSabtE
         If e.KeyChar = Chr(13) Then
             txtNP1.Focus()
         End If
-        Dim ChP As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
+        Dim ChP As String = "abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
         If e.KeyChar <> Chr(8) Then
             If ChP.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
@@ -169,7 +169,7 @@ Partial Public Class frmSabtE
             PictureBox1.Image.Save(ms, System.Drawing.Imaging.ImageFormat.Bmp)
         Catch
         End Try
-        Dim arrImage() As Byte = ms.GetBuffer
+        Dim arrImage() As Byte = ms.ToArray
         ms.Close()
         Dim cn As New OleDb.OleDbConnection("provider=microsoft.jet.oledb.4.0;data source=" & Application.StartupPath & Bank)
         Dim cm As New OleDb.OleDbCommand
