@@ -114,11 +114,13 @@ Partial Public Class frmSabtE
             PictureBox1.Image = bmp_image
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
 
-        ' Every click ends here, outside the Try, so a snapshot is stored even when no mode drew
-        ' anything or drawing threw. Slots fill in order from 1 to 15, one per click, and the
-        ' list's item count decides which slot is next.
+        ' Every click that drew without error ends here, outside the Try, so a snapshot is stored
+        ' even when no mode drew anything; a drawing error is shown and stores none. Slots fill in
+        ' order from 1 to 15, one per click, and the list's item count decides which slot is next.
         If ListB1.Items.Count.ToString() = 0 Then
             bmp_image1 = New Bitmap(bmp_image)
             ListB1.Items.Add("تصویر 1")
