@@ -195,7 +195,8 @@ Partial Public Class frmSabtE
 
     Private Sub PictureBox1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
         Try
-            ' The image shown before this move; a preview that the move replaces is disposed below.
+            ' The image shown before this move. If the move replaces it and it is not bmp_image (an
+            ' earlier preview), it is disposed below.
             Dim shown As Image = PictureBox1.Image
             Select Case action
                 Case "متن"
