@@ -88,7 +88,7 @@ Public Class frmSearch
         Command.CommandText = "select * from SabtC where Tarikh like ?"
         Command.Parameters.AddWithValue("?", FarsiDate.FarsiToday.ToString)
         dt.Load(Command.ExecuteReader)
-        ' On a day with no rows, none of the labels or hidden amount boxes are written.
+        ' On a day with no rows, the labels and hidden amount boxes are set to zero.
         If dt.Rows.Count > 0 Then
             Dim i As Integer
 
@@ -101,17 +101,17 @@ Public Class frmSearch
                 Mablagh = Mablagh + dt.Rows(i)("MablaghD").ToString
                 MablaghK = MablaghK + dt.Rows(i)("MablaghDK").ToString
             Next
-            lblTe.Text = dt.Rows.Count
-            txtMablagh.Text = Mablagh
-            txtMablaghK.Text = MablaghK
-            ' Cash is the total minus the card amount. For example, a total of 1,500,000 and a
-            ' card amount of 600,000 give 900,000 in txtMablaghN.
-            txtMablaghN.Text = txtMablagh.Text - txtMablaghK.Text
-
-            lblMe.Text = txtMablagh.Text
-            lblN.Text = txtMablaghN.Text
-            lblK.Text = txtMablaghK.Text
         End If
+        lblTe.Text = dt.Rows.Count
+        txtMablagh.Text = Mablagh
+        txtMablaghK.Text = MablaghK
+        ' Cash is the total minus the card amount. For example, a total of 1,500,000 and a
+        ' card amount of 600,000 give 900,000 in txtMablaghN.
+        txtMablaghN.Text = txtMablagh.Text - txtMablaghK.Text
+
+        lblMe.Text = txtMablagh.Text
+        lblN.Text = txtMablaghN.Text
+        lblK.Text = txtMablaghK.Text
         connection.Close()
     End Sub
 

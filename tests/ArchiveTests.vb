@@ -78,6 +78,8 @@ Public Class ArchiveTests
         Assert.Equal("SH2,SH3", String.Join(",", Query("SELECT numShasi FROM SabtC ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
         Assert.Equal("2:SH2,SH3", Shown())
         OnUi(Sub() Assert.Equal({"1", "500,000", "0", "500,000"}, {f.lblTe.Text, f.lblMe.Text, f.lblK.Text, f.lblN.Text}))
+        Assert.Single(Boxes(clickDelete, DialogResult.Yes))
+        OnUi(Sub() Assert.Equal({"0", "0", "0", "0"}, {f.lblTe.Text, f.lblMe.Text, f.lblK.Text, f.lblN.Text}))
     End Sub
 
     <Fact>
