@@ -289,8 +289,8 @@ Public Class Logo
             Upd1.Dispose()
         End If
         ' All sixteen report-layout columns are added in one ALTER, so t11Top stands in for the
-        ' whole group. The defaults are text; the Top values 20 and 20.7 are below 30, which keeps
-        ' them in the centimetre branch of StartM.
+        ' whole group. StartM reads every position in the unit that t1Top shows, so a database
+        ' kept in twips (t1Top of 30 or more) gets the centimetre defaults in twips.
         If Dt1.Columns("t11Top") Is Nothing Then
             oComm.Connection = oConn
             oComm.CommandText = "ALTER TABLE viewForm ADD COLUMN t11Top TEXT(50), t11Left TEXT(50), t11Width TEXT(50), t11Heigth TEXT(50), t11FontN TEXT(50), t11FontS TEXT(50), t11FontB TEXT(50),t12Top TEXT(50), t12Left TEXT(50), t12Width TEXT(50), t12Heigth TEXT(50), t12FontN TEXT(50), t12FontS TEXT(50), t12FontB TEXT(50),NameRpt TEXT(50), TelRpt TEXT(50)"
@@ -308,17 +308,18 @@ Public Class Logo
             Dim UpdCmd1 As New OleDbCommand
             UpdCmd1.Connection = Upd1
             UpdCmd1.CommandText = "update viewForm set t11Top=@t11Top, t11Left=@t11Left, t11Width=@t11Width, t11Heigth=@t11Heigth, t11FontB=@t11FontB, t11FontS=@t11FontS, t11FontN=@t11FontN, t12Top=@t12Top, t12Left=@t12Left, t12Width=@t12Width, t12Heigth=@t12Heigth, t12FontB=@t12FontB, t12FontS=@t12FontS, t12FontN=@t12FontN, NameRpt=@NameRpt, TelRpt=@TelRpt"
-            UpdCmd1.Parameters.AddWithValue("@t11Top", "20")
-            UpdCmd1.Parameters.AddWithValue("@t11Left", "25")
-            UpdCmd1.Parameters.AddWithValue("@t11Width", "3.5")
-            UpdCmd1.Parameters.AddWithValue("@t11Heigth", "0.6")
+            Dim Twip As Boolean = Dt1.Rows(0).Item("t1Top") >= 30
+            UpdCmd1.Parameters.AddWithValue("@t11Top", IIf(Twip, 20 * TwipCm, "20"))
+            UpdCmd1.Parameters.AddWithValue("@t11Left", IIf(Twip, 25 * TwipCm, "25"))
+            UpdCmd1.Parameters.AddWithValue("@t11Width", IIf(Twip, 3.5 * TwipCm, "3.5"))
+            UpdCmd1.Parameters.AddWithValue("@t11Heigth", IIf(Twip, 0.6 * TwipCm, "0.6"))
             UpdCmd1.Parameters.AddWithValue("@t11FontB", "1")
             UpdCmd1.Parameters.AddWithValue("@t11FontS", "10")
             UpdCmd1.Parameters.AddWithValue("@t11FontN", "B Zar")
-            UpdCmd1.Parameters.AddWithValue("@t12Top", "20.7")
-            UpdCmd1.Parameters.AddWithValue("@t12Left", "25")
-            UpdCmd1.Parameters.AddWithValue("@t12Width", "3.5")
-            UpdCmd1.Parameters.AddWithValue("@t12Heigth", "0.6")
+            UpdCmd1.Parameters.AddWithValue("@t12Top", IIf(Twip, 20.7 * TwipCm, "20.7"))
+            UpdCmd1.Parameters.AddWithValue("@t12Left", IIf(Twip, 25 * TwipCm, "25"))
+            UpdCmd1.Parameters.AddWithValue("@t12Width", IIf(Twip, 3.5 * TwipCm, "3.5"))
+            UpdCmd1.Parameters.AddWithValue("@t12Heigth", IIf(Twip, 0.6 * TwipCm, "0.6"))
             UpdCmd1.Parameters.AddWithValue("@t12FontB", "1")
             UpdCmd1.Parameters.AddWithValue("@t12FontS", "10")
             UpdCmd1.Parameters.AddWithValue("@t12FontN", "B Zar")

@@ -72,7 +72,7 @@ Public Class AccessTests
               End Sub)
     End Sub
 
-    ''' <summary>Below 30 the stored values are cm and become twips; from 30 on they are twips, stored back in cm.</summary>
+    ''' <summary>Below 30 the stored values are cm and become twips; from 30 on they are twips, stored back in cm, the new t11/t12 defaults too.</summary>
     <Fact>
     Public Sub StartConvertsLayoutBetweenCmAndTwips()
         Query("UPDATE viewForm SET t1Top = '3', t1Left = '25', t10Heigth = '0.5'")
@@ -95,5 +95,13 @@ Public Class AccessTests
         Dim row = Query("SELECT t1Top, t1Left, t10Heigth, t1FontS FROM viewForm").Rows(0)
         Assert.Equal({4.0, 25.0, 0.5}, {Val(row(0)), Val(row(1)), Val(row(2))})
         Assert.Equal("12", row(3).ToString())
+        Fresh()
+        Query("UPDATE viewForm SET t1Top = '2000'")
+        OnUi(Sub()
+                 Start()
+                 Assert.Equal({10000.0, 10350.0}, {Val(Karshenasi.t11Topp), Val(Karshenasi.t12Topp)})
+             End Sub)
+        row = Query("SELECT t11Top, t12Top, t12Heigth FROM viewForm").Rows(0)
+        Assert.Equal({20.0, 20.7, 0.6}, {Val(row(0)), Val(row(1)), Val(row(2))})
     End Sub
 End Class
