@@ -137,9 +137,9 @@ Partial Public Class frmTanzimat
         Dim dfP As String = Application.StartupPath & "\Karshenasi.mdb"
         Dim dto As String = lblMasir.Text & "\Karshenasi.mdb"
         ' File.Copy below does not overwrite, so any earlier backup database and its Tasavir
-        ' folder are removed first.
+        ' folder, where there is one, are removed first.
         If File.Exists(dto) = True Then
-            IO.Directory.Delete(lblMasir.Text & "\Tasavir\", True)
+            If IO.Directory.Exists(lblMasir.Text & "\Tasavir\") Then IO.Directory.Delete(lblMasir.Text & "\Tasavir\", True)
             File.Delete(dto)
         End If
         ' Nothing is copied unless the program's own database exists. The images are copied before
@@ -171,14 +171,15 @@ Partial Public Class frmTanzimat
     Private Sub ButtonX15_Click(sender As Object, e As EventArgs) Handles ButtonX15.Click
         Dim dfP As String = Application.StartupPath & "\Karshenasi.mdb"
         Dim dto As String = lblMasir.Text & "\Karshenasi.mdb"
-        ' A restore needs a backup database in the chosen folder. The local images and database
-        ' are deleted before copying, because File.Copy would not overwrite them.
+        ' A restore needs a backup database in the chosen folder. The local database, and the
+        ' local images when the folder holds a Tasavir to replace them, are deleted before
+        ' copying, because File.Copy would not overwrite them.
         If File.Exists(dto) = True Then
             If File.Exists(dfP) = True Then
-                IO.Directory.Delete(Application.StartupPath & "\Tasavir\", True)
+                If IO.Directory.Exists(lblMasir.Text & "\Tasavir") Then IO.Directory.Delete(Application.StartupPath & "\Tasavir\", True)
                 File.Delete(dfP)
             End If
-            My.Computer.FileSystem.CopyDirectory(lblMasir.Text & "\Tasavir", Application.StartupPath & "\Tasavir", True)
+            If IO.Directory.Exists(lblMasir.Text & "\Tasavir") Then My.Computer.FileSystem.CopyDirectory(lblMasir.Text & "\Tasavir", Application.StartupPath & "\Tasavir", True)
             File.Copy(dto, dfP)
             DevComponents.DotNetBar.MessageBoxEx.Show("بازگردانی با موفقیت انجام شد", "بازگردانی", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else

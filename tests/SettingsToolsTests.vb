@@ -129,6 +129,19 @@ Public Class SettingsToolsTests
         Assert.Equal(File.ReadAllBytes(Path.Combine(Application.StartupPath, "Karshenasi.mdb")), File.ReadAllBytes(Path.Combine(backup, "Karshenasi.mdb")))
         Assert.True(File.Exists(Path.Combine(backup, "Tasavir", "ImgA.jpg")))
         Assert.True(File.Exists(Path.Combine(Application.StartupPath, "Tasavir", "ImgA.jpg")))
+        ' A folder holding a database but no Tasavir takes a new backup and gives back its database, keeping the local images.
+        Directory.Delete(Path.Combine(backup, "Tasavir"), True)
+        Query("INSERT INTO SabtC (Serial) VALUES ('0000001')")
+        texts = Boxes(Sub()
+                          f.lblMasir.Text = backup
+                          f.ButtonX18.PerformClick()
+                          Directory.Delete(Path.Combine(backup, "Tasavir"), True)
+                          Query("DELETE FROM SabtC")
+                          f.ButtonX15.PerformClick()
+                      End Sub)
+        Assert.Equal({"پشتیبان گیری با موفقیت انجام شد", "بازگردانی با موفقیت انجام شد"}, texts)
+        Assert.Equal(1, Query("SELECT * FROM SabtC").Rows.Count)
+        Assert.True(File.Exists(Path.Combine(Application.StartupPath, "Tasavir", "ImgA.jpg")))
     End Sub
 
     <Fact>
