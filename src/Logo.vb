@@ -59,6 +59,7 @@ Public Class Logo
         ' ReadBytes takes an Integer, so the Long length is narrowed, and a file over 2 GB would
         ' overflow here.
         ImageByte = BinaryReader.ReadBytes(numBytes)
+        BinaryReader.Close()
         Return ImageByte
     End Function
     Private Sub Logo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -246,6 +247,7 @@ Public Class Logo
         StyleManagerSCommand1.Connection = StyleManagerS1
         StyleManagerSCommand1.CommandText = "SELECT * From viewForm"
         Dt1.Load(StyleManagerSCommand1.ExecuteReader)
+        StyleManagerS1.Close()
 
         Dim oConn = New OleDbConnection("provider=microsoft.jet.oledb.4.0;data source=" & Application.StartupPath & Bank)
         Dim oComm As New OleDbCommand
@@ -255,14 +257,15 @@ Public Class Logo
         ' later user edits.
         If Dt1.Columns("UpdateCode") Is Nothing Then
             oComm.CommandText = "ALTER TABLE viewForm ADD COLUMN UpdateCode TEXT(25)"
-            ' A failed ALTER is swallowed. The UPDATE that follows then runs against a column that
-            ' may not exist.
+            ' A failed ALTER is swallowed, though the connection is closed. The UPDATE that follows
+            ' then runs against a column that may not exist.
             Try
                 oConn.Open()
                 oComm.ExecuteNonQuery()
-                oConn.Close()
             Catch ex1 As OleDbException
             Catch ex As Exception
+            Finally
+                oConn.Close()
             End Try
 
         End If
@@ -271,9 +274,10 @@ Public Class Logo
             Try
                 oConn.Open()
                 oComm.ExecuteNonQuery()
-                oConn.Close()
             Catch ex1 As OleDbException
             Catch ex As Exception
+            Finally
+                oConn.Close()
             End Try
 
             Dim Upd1 As New OleDbConnection
@@ -297,9 +301,10 @@ Public Class Logo
             Try
                 oConn.Open()
                 oComm.ExecuteNonQuery()
-                oConn.Close()
             Catch ex1 As OleDbException
             Catch ex As Exception
+            Finally
+                oConn.Close()
             End Try
 
             Dim Upd1 As New OleDbConnection
@@ -335,9 +340,10 @@ Public Class Logo
             Try
                 oConn.Open()
                 oComm.ExecuteNonQuery()
-                oConn.Close()
             Catch ex1 As OleDbException
             Catch ex As Exception
+            Finally
+                oConn.Close()
             End Try
 
             Dim Upd1 As New OleDbConnection
@@ -361,6 +367,7 @@ Public Class Logo
         StyleManagerSCommand1.Connection = StyleManagerS1
         StyleManagerSCommand1.CommandText = "SELECT * From ImgAsli"
         Dt1.Load(StyleManagerSCommand1.ExecuteReader)
+        StyleManagerS1.Close()
 
         Dim oConn = New OleDbConnection("provider=microsoft.jet.oledb.4.0;data source=" & Application.StartupPath & Bank)
         Dim oComm As New OleDbCommand
@@ -371,9 +378,10 @@ Public Class Logo
             Try
                 oConn.Open()
                 oComm.ExecuteNonQuery()
-                oConn.Close()
             Catch ex1 As OleDbException
             Catch ex As Exception
+            Finally
+                oConn.Close()
             End Try
             UpdateImageAddress()
         Else
@@ -413,6 +421,7 @@ Public Class Logo
         Dim StyleManagerSCommand2 As New OleDbCommand
         Dim Dt2 As New DataTable
         StyleManagerS1.Open()
+        Try
         StyleManagerSCommand1.Connection = StyleManagerS1
         StyleManagerSCommand1.CommandText = "SELECT * From viewForm"
         Dt1.Load(StyleManagerSCommand1.ExecuteReader)
@@ -751,9 +760,11 @@ Public Class Logo
         End If
 
 
+        Finally
         ' One connection serves both reads, so it stays open until the keyboard settings are
-        ' loaded.
+        ' loaded, and it is closed on every path.
         StyleManagerS1.Close()
+        End Try
 
     End Sub
 
@@ -879,12 +890,11 @@ Public Class Logo
         Debug.Print("Save Cm Tanzimat Aval")
     End Function
     ''' <summary>
-    ''' The timer is disabled only after StartM returns, so if StartM throws, the timer stays
-    ''' enabled and StartM runs again on the next tick.
+    ''' The timer is disabled before StartM runs, so StartM runs once, even when it throws.
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        StartM()
         Timer2.Enabled = False
+        StartM()
     End Sub
 
     ''' <summary>
