@@ -84,6 +84,7 @@ Public Class frmSearch
         Dim Command As New System.Data.OleDb.OleDbCommand
         Dim dt As New DataTable
         connection.Open()
+        Try
         Command.Connection = connection
         Command.CommandText = "select * from SabtC where Tarikh like ?"
         Command.Parameters.AddWithValue("?", FarsiDate.FarsiToday.ToString)
@@ -112,7 +113,9 @@ Public Class frmSearch
         lblMe.Text = txtMablagh.Text
         lblN.Text = txtMablaghN.Text
         lblK.Text = txtMablaghK.Text
+        Finally
         connection.Close()
+        End Try
     End Sub
 
     Private Sub txtMablagh_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMablagh.TextChanged
@@ -211,7 +214,7 @@ Public Class frmSearch
         Else
             txtDate.Text = ""
             txtDate.Enabled = False
-            If chkNsh.CheckState = CheckState.Checked Or chkNam.CheckState = CheckState.Checked Or chkPe.CheckState = CheckState.Checked Then
+            If chkNsh.CheckState = CheckState.Checked Or chkNam.CheckState = CheckState.Checked Or chkPe.CheckState = CheckState.Checked Or chkSr.CheckState = CheckState.Checked Then
                 ButtonX2.Enabled = True
             Else
                 ButtonX2.Enabled = False

@@ -64,8 +64,11 @@ Partial Public Class frmTanzimat
         CMd2.CommandText = "insert into NovColor (Collor) values( @Collor)"
         CMd2.Parameters.AddWithValue("@Collor", txtColor.Text)
         ' The text is inserted exactly as typed, including an empty string.
-        CMd2.ExecuteNonQuery()
-        cnnStr.Close()
+        Try
+            CMd2.ExecuteNonQuery()
+        Finally
+            cnnStr.Close()
+        End Try
         ' Clearing and refocusing lets the user type the next colour straight away.
         txtColor.Text = ""
         txtColor.Focus()
@@ -86,8 +89,11 @@ Partial Public Class frmTanzimat
         ' Same positional parameter binding as the colour insert.
         CMd2.CommandText = "insert into NovCar (nCaar) values( @nCaar)"
         CMd2.Parameters.AddWithValue("@nCaar", txtKhodro.Text)
-        CMd2.ExecuteNonQuery()
-        cnnStr.Close()
+        Try
+            CMd2.ExecuteNonQuery()
+        Finally
+            cnnStr.Close()
+        End Try
         txtKhodro.Text = ""
         txtKhodro.Focus()
         txtKhodro.AutoCompleteMode = AutoCompleteMode.Suggest

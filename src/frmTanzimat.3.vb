@@ -16,6 +16,7 @@ Partial Public Class frmTanzimat
         con.Open()
         com.Connection = con
         com.CommandText = "SELECT * From viewForm"
+        Try
         dt.Load(com.ExecuteReader)
         If (dt.Rows.Count > 0) Then
 
@@ -244,8 +245,10 @@ Partial Public Class frmTanzimat
                 txtMatn.Enabled = False
                 ButtonX1.Enabled = False
             End If
-            con.Close()
         End If
+        Finally
+        con.Close()
+        End Try
 
     End Sub
 
@@ -356,7 +359,8 @@ Partial Public Class frmTanzimat
     Private Sub ButtonX4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX4.Click
 
         Dim memstr As New MemoryStream
-        ' If no picture is loaded, Save fails, the error is ignored, and the stream stays empty.
+        ' If no picture is loaded, Save fails, the error is ignored, the stream stays empty, and
+        ' the stored picture is kept.
         Try
             ' The picture is always stored as BMP, whatever its source format was.
             PictureBox1.Image.Save(memstr, System.Drawing.Imaging.ImageFormat.Bmp)
@@ -375,11 +379,12 @@ Partial Public Class frmTanzimat
         ' There is no WHERE clause, so every row is updated. The table is treated as a single
         ' settings row, and only row 0 is read back.
         ComBank2.CommandText = "update viewForm set Skine=@Skine, NamMarkaz=@NamMarkaz, ImageBack=@ImageBack"
+        If bytePic.Length = 0 Then ComBank2.CommandText = "update viewForm set Skine=@Skine, NamMarkaz=@NamMarkaz"
         ' OLE DB passes parameters by position, not by name. Their order must match the order of
         ' the placeholders in the SQL.
         ComBank2.Parameters.AddWithValue("@Skine", IndexStyle)
         ComBank2.Parameters.AddWithValue("@NamMarkaz", txtNamM.Text)
-        ComBank2.Parameters.Add("@ImageBack", OleDbType.Binary).Value = bytePic
+        If bytePic.Length > 0 Then ComBank2.Parameters.Add("@ImageBack", OleDbType.Binary).Value = bytePic
         ComBank2.ExecuteNonQuery()
         ConBank2.Close()
 

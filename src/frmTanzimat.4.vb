@@ -86,8 +86,11 @@ Partial Public Class frmTanzimat
             Cmd.Connection = CN
             Cmd.CommandText = "update viewForm set Ramz=@Ramz"
             Cmd.Parameters.AddWithValue("@Ramz", "")
-            Cmd.ExecuteNonQuery()
-            CN.Close()
+            Try
+                Cmd.ExecuteNonQuery()
+            Finally
+                CN.Close()
+            End Try
             DevComponents.DotNetBar.MessageBoxEx.Show("کلمه عبور با موفقیت حذف شد", "اطلاعات", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             Me.GroupJ.Visible = False
@@ -118,8 +121,11 @@ Partial Public Class frmTanzimat
             Cmd.Connection = CN
             Cmd.CommandText = "update viewForm set Ramz=@Ramz"
             Cmd.Parameters.AddWithValue("@Ramz", txtRamz1.Text)
-            Cmd.ExecuteNonQuery()
-            CN.Close()
+            Try
+                Cmd.ExecuteNonQuery()
+            Finally
+                CN.Close()
+            End Try
             Variabalss.RamzFeli = txtRamz1.Text
             DevComponents.DotNetBar.MessageBoxEx.Show("کلمه عبور با موفقیت ثبت شد", "اطلاعات", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Me.GroupJ.Visible = False
@@ -218,8 +224,11 @@ Partial Public Class frmTanzimat
                 Cmd.Connection = CN
                 Cmd.CommandText = "update viewForm set Ramz=@Ramz"
                 Cmd.Parameters.AddWithValue("@Ramz", txtRamzTTJ.Text)
-                Cmd.ExecuteNonQuery()
-                CN.Close()
+                Try
+                    Cmd.ExecuteNonQuery()
+                Finally
+                    CN.Close()
+                End Try
                 Variabalss.RamzFeli = txtRamzTTJ.Text
                 DevComponents.DotNetBar.MessageBoxEx.Show("کلمه عبور با موفقیت تغییر داده شد", "اطلاعات", MessageBoxButtons.OK, MessageBoxIcon.Information)
 

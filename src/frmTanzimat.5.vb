@@ -226,8 +226,11 @@ Partial Public Class frmTanzimat
         End If
         ' All values go in as text, so Jet converts them to the column types. Text that a numeric
         ' column can't take makes this call fail before anything is saved.
-        cmdUpdt.ExecuteNonQuery()
-        CnnMdfAcc1.Close()
+        Try
+            cmdUpdt.ExecuteNonQuery()
+        Finally
+            CnnMdfAcc1.Close()
+        End Try
         cmdUpdt.Dispose()
         CnnMdfAcc1.Dispose()
         '/////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////

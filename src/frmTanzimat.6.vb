@@ -125,8 +125,11 @@ Partial Public Class frmTanzimat
         ' to match their order in the SET clause.
         Com.Parameters.AddWithValue("@KeyyM", txtMatnN.Text)
 
-        Com.ExecuteNonQuery()
-        Bank.Close()
+        Try
+            Com.ExecuteNonQuery()
+        Finally
+            Bank.Close()
+        End Try
         ' Clearing both boxes raises their TextChanged handlers, which disable ButtonX1 until both
         ' are filled in again.
         txtMatn.Text = ""

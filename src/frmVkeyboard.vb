@@ -29,10 +29,13 @@ Public Class frmVkeyboard
         ' same order as the placeholders.
         com.Parameters.AddWithValue("@Keyy", txtMatn.Text)
         com.Parameters.AddWithValue("@KeyyM", txtMatnN.Text)
-        ' If this throws, nothing below runs: the cached caption keeps its old value and the
-        ' dialog stays open.
-        com.ExecuteNonQuery()
-        con.Close()
+        ' If this throws, the connection is closed but nothing below runs: the cached caption
+        ' keeps its old value and the dialog stays open.
+        Try
+            com.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' The string is compared as a number, so "12" matches Case 12. Values outside 1 to 114
         ' match no case and leave the cache unchanged, although the database row was still
         ' written. Only the caption is cached here; the display text is not.
