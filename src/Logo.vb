@@ -59,6 +59,7 @@ Public Class Logo
         ' ReadBytes takes an Integer, so the Long length is narrowed, and a file over 2 GB would
         ' overflow here.
         ImageByte = BinaryReader.ReadBytes(numBytes)
+        BinaryReader.Close()
         Return ImageByte
     End Function
     Private Sub Logo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -246,6 +247,7 @@ Public Class Logo
         StyleManagerSCommand1.Connection = StyleManagerS1
         StyleManagerSCommand1.CommandText = "SELECT * From viewForm"
         Dt1.Load(StyleManagerSCommand1.ExecuteReader)
+        StyleManagerS1.Close()
 
         Dim oConn = New OleDbConnection("provider=microsoft.jet.oledb.4.0;data source=" & Application.StartupPath & Bank)
         Dim oComm As New OleDbCommand
@@ -255,14 +257,15 @@ Public Class Logo
         ' later user edits.
         If Dt1.Columns("UpdateCode") Is Nothing Then
             oComm.CommandText = "ALTER TABLE viewForm ADD COLUMN UpdateCode TEXT(25)"
-            ' A failed ALTER is swallowed. The UPDATE that follows then runs against a column that
-            ' may not exist.
+            ' A failed ALTER is swallowed, though the connection is closed. The UPDATE that follows
+            ' then runs against a column that may not exist.
             Try
                 oConn.Open()
                 oComm.ExecuteNonQuery()
-                oConn.Close()
             Catch ex1 As OleDbException
             Catch ex As Exception
+            Finally
+                oConn.Close()
             End Try
 
         End If
@@ -271,9 +274,10 @@ Public Class Logo
             Try
                 oConn.Open()
                 oComm.ExecuteNonQuery()
-                oConn.Close()
             Catch ex1 As OleDbException
             Catch ex As Exception
+            Finally
+                oConn.Close()
             End Try
 
             Dim Upd1 As New OleDbConnection
@@ -289,17 +293,18 @@ Public Class Logo
             Upd1.Dispose()
         End If
         ' All sixteen report-layout columns are added in one ALTER, so t11Top stands in for the
-        ' whole group. The defaults are text; the Top values 20 and 20.7 are below 30, which keeps
-        ' them in the centimetre branch of StartM.
+        ' whole group. StartM reads every position in the unit that t1Top shows, so a database
+        ' kept in twips (t1Top of 30 or more) gets the centimetre defaults in twips.
         If Dt1.Columns("t11Top") Is Nothing Then
             oComm.Connection = oConn
             oComm.CommandText = "ALTER TABLE viewForm ADD COLUMN t11Top TEXT(50), t11Left TEXT(50), t11Width TEXT(50), t11Heigth TEXT(50), t11FontN TEXT(50), t11FontS TEXT(50), t11FontB TEXT(50),t12Top TEXT(50), t12Left TEXT(50), t12Width TEXT(50), t12Heigth TEXT(50), t12FontN TEXT(50), t12FontS TEXT(50), t12FontB TEXT(50),NameRpt TEXT(50), TelRpt TEXT(50)"
             Try
                 oConn.Open()
                 oComm.ExecuteNonQuery()
-                oConn.Close()
             Catch ex1 As OleDbException
             Catch ex As Exception
+            Finally
+                oConn.Close()
             End Try
 
             Dim Upd1 As New OleDbConnection
@@ -308,17 +313,18 @@ Public Class Logo
             Dim UpdCmd1 As New OleDbCommand
             UpdCmd1.Connection = Upd1
             UpdCmd1.CommandText = "update viewForm set t11Top=@t11Top, t11Left=@t11Left, t11Width=@t11Width, t11Heigth=@t11Heigth, t11FontB=@t11FontB, t11FontS=@t11FontS, t11FontN=@t11FontN, t12Top=@t12Top, t12Left=@t12Left, t12Width=@t12Width, t12Heigth=@t12Heigth, t12FontB=@t12FontB, t12FontS=@t12FontS, t12FontN=@t12FontN, NameRpt=@NameRpt, TelRpt=@TelRpt"
-            UpdCmd1.Parameters.AddWithValue("@t11Top", "20")
-            UpdCmd1.Parameters.AddWithValue("@t11Left", "25")
-            UpdCmd1.Parameters.AddWithValue("@t11Width", "3.5")
-            UpdCmd1.Parameters.AddWithValue("@t11Heigth", "0.6")
+            Dim Twip As Boolean = Dt1.Rows(0).Item("t1Top") >= 30
+            UpdCmd1.Parameters.AddWithValue("@t11Top", IIf(Twip, 20 * TwipCm, "20"))
+            UpdCmd1.Parameters.AddWithValue("@t11Left", IIf(Twip, 25 * TwipCm, "25"))
+            UpdCmd1.Parameters.AddWithValue("@t11Width", IIf(Twip, 3.5 * TwipCm, "3.5"))
+            UpdCmd1.Parameters.AddWithValue("@t11Heigth", IIf(Twip, 0.6 * TwipCm, "0.6"))
             UpdCmd1.Parameters.AddWithValue("@t11FontB", "1")
             UpdCmd1.Parameters.AddWithValue("@t11FontS", "10")
             UpdCmd1.Parameters.AddWithValue("@t11FontN", "B Zar")
-            UpdCmd1.Parameters.AddWithValue("@t12Top", "20.7")
-            UpdCmd1.Parameters.AddWithValue("@t12Left", "25")
-            UpdCmd1.Parameters.AddWithValue("@t12Width", "3.5")
-            UpdCmd1.Parameters.AddWithValue("@t12Heigth", "0.6")
+            UpdCmd1.Parameters.AddWithValue("@t12Top", IIf(Twip, 20.7 * TwipCm, "20.7"))
+            UpdCmd1.Parameters.AddWithValue("@t12Left", IIf(Twip, 25 * TwipCm, "25"))
+            UpdCmd1.Parameters.AddWithValue("@t12Width", IIf(Twip, 3.5 * TwipCm, "3.5"))
+            UpdCmd1.Parameters.AddWithValue("@t12Heigth", IIf(Twip, 0.6 * TwipCm, "0.6"))
             UpdCmd1.Parameters.AddWithValue("@t12FontB", "1")
             UpdCmd1.Parameters.AddWithValue("@t12FontS", "10")
             UpdCmd1.Parameters.AddWithValue("@t12FontN", "B Zar")
@@ -334,9 +340,10 @@ Public Class Logo
             Try
                 oConn.Open()
                 oComm.ExecuteNonQuery()
-                oConn.Close()
             Catch ex1 As OleDbException
             Catch ex As Exception
+            Finally
+                oConn.Close()
             End Try
 
             Dim Upd1 As New OleDbConnection
@@ -360,6 +367,7 @@ Public Class Logo
         StyleManagerSCommand1.Connection = StyleManagerS1
         StyleManagerSCommand1.CommandText = "SELECT * From ImgAsli"
         Dt1.Load(StyleManagerSCommand1.ExecuteReader)
+        StyleManagerS1.Close()
 
         Dim oConn = New OleDbConnection("provider=microsoft.jet.oledb.4.0;data source=" & Application.StartupPath & Bank)
         Dim oComm As New OleDbCommand
@@ -370,9 +378,10 @@ Public Class Logo
             Try
                 oConn.Open()
                 oComm.ExecuteNonQuery()
-                oConn.Close()
             Catch ex1 As OleDbException
             Catch ex As Exception
+            Finally
+                oConn.Close()
             End Try
             UpdateImageAddress()
         Else
@@ -412,6 +421,7 @@ Public Class Logo
         Dim StyleManagerSCommand2 As New OleDbCommand
         Dim Dt2 As New DataTable
         StyleManagerS1.Open()
+        Try
         StyleManagerSCommand1.Connection = StyleManagerS1
         StyleManagerSCommand1.CommandText = "SELECT * From viewForm"
         Dt1.Load(StyleManagerSCommand1.ExecuteReader)
@@ -750,9 +760,11 @@ Public Class Logo
         End If
 
 
+        Finally
         ' One connection serves both reads, so it stays open until the keyboard settings are
-        ' loaded.
+        ' loaded, and it is closed on every path.
         StyleManagerS1.Close()
+        End Try
 
     End Sub
 
@@ -878,12 +890,11 @@ Public Class Logo
         Debug.Print("Save Cm Tanzimat Aval")
     End Function
     ''' <summary>
-    ''' The timer is disabled only after StartM returns, so if StartM throws, the timer stays
-    ''' enabled and StartM runs again on the next tick.
+    ''' The timer is disabled before StartM runs, so StartM runs once, even when it throws.
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        StartM()
         Timer2.Enabled = False
+        StartM()
     End Sub
 
     ''' <summary>

@@ -84,11 +84,12 @@ Public Class frmSearch
         Dim Command As New System.Data.OleDb.OleDbCommand
         Dim dt As New DataTable
         connection.Open()
+        Try
         Command.Connection = connection
         Command.CommandText = "select * from SabtC where Tarikh like ?"
         Command.Parameters.AddWithValue("?", FarsiDate.FarsiToday.ToString)
         dt.Load(Command.ExecuteReader)
-        ' On a day with no rows, none of the labels or hidden amount boxes are written.
+        ' On a day with no rows, the labels and hidden amount boxes are set to zero.
         If dt.Rows.Count > 0 Then
             Dim i As Integer
 
@@ -101,18 +102,20 @@ Public Class frmSearch
                 Mablagh = Mablagh + dt.Rows(i)("MablaghD").ToString
                 MablaghK = MablaghK + dt.Rows(i)("MablaghDK").ToString
             Next
-            lblTe.Text = dt.Rows.Count
-            txtMablagh.Text = Mablagh
-            txtMablaghK.Text = MablaghK
-            ' Cash is the total minus the card amount. For example, a total of 1,500,000 and a
-            ' card amount of 600,000 give 900,000 in txtMablaghN.
-            txtMablaghN.Text = txtMablagh.Text - txtMablaghK.Text
-
-            lblMe.Text = txtMablagh.Text
-            lblN.Text = txtMablaghN.Text
-            lblK.Text = txtMablaghK.Text
         End If
+        lblTe.Text = dt.Rows.Count
+        txtMablagh.Text = Mablagh
+        txtMablaghK.Text = MablaghK
+        ' Cash is the total minus the card amount. For example, a total of 1,500,000 and a
+        ' card amount of 600,000 give 900,000 in txtMablaghN.
+        txtMablaghN.Text = txtMablagh.Text - txtMablaghK.Text
+
+        lblMe.Text = txtMablagh.Text
+        lblN.Text = txtMablaghN.Text
+        lblK.Text = txtMablaghK.Text
+        Finally
         connection.Close()
+        End Try
     End Sub
 
     Private Sub txtMablagh_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMablagh.TextChanged
@@ -211,7 +214,7 @@ Public Class frmSearch
         Else
             txtDate.Text = ""
             txtDate.Enabled = False
-            If chkNsh.CheckState = CheckState.Checked Or chkNam.CheckState = CheckState.Checked Or chkPe.CheckState = CheckState.Checked Then
+            If chkNsh.CheckState = CheckState.Checked Or chkNam.CheckState = CheckState.Checked Or chkPe.CheckState = CheckState.Checked Or chkSr.CheckState = CheckState.Checked Then
                 ButtonX2.Enabled = True
             Else
                 ButtonX2.Enabled = False
