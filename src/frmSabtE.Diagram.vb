@@ -8,7 +8,7 @@ Partial Public Class frmSabtE
 
             Select Case action
                 Case "متن"
-                    If (Not String.IsNullOrEmpty(text_Renamed)) Then
+                    If (Not String.IsNullOrEmpty(symbol_text)) Then
                         PictureBox1.Image = bmp_image
                         If Taviz = True Then
                             ' Equal start and end colours make the gradient a solid fill. Label17
@@ -20,7 +20,7 @@ Partial Public Class frmSabtE
                         End If
                         ' Offsetting by half the label's size centres the text on the pointer.
                         ' Example: a 40×20 label with a click at (100,50) draws at (80,40).
-                        g.DrawString(text_Renamed, font_Renamed, linearBr, e.X - W, e.Y - H)
+                        g.DrawString(symbol_text, symbol_font, linearBr, e.X - W, e.Y - H)
                         ' Taghyir records that the drawing has been changed.
                         If Taghyir = False Then
                             Taghyir = True
@@ -100,10 +100,10 @@ Partial Public Class frmSabtE
                     hb = New System.Drawing.Drawing2D.HatchBrush _
                             (System.Drawing.Drawing2D.HatchStyle.BackwardDiagonal, System.Drawing.Color.DarkRed, System.Drawing.Color.Transparent)
                     ' The rectangle uses the values from the last MouseMove, not this click's
-                    ' position. start_pnt_X and width_Renamed were fixed in width mode, and
-                    ' start_pnt_Y and height_Renamed in height mode.
+                    ' position. start_pnt_X and rect_width were fixed in width mode, and
+                    ' start_pnt_Y and rect_height in height mode.
                     g.FillRectangle(hb, New Rectangle(start_pnt_X, start_pnt_Y, _
-                        width_Renamed, height_Renamed))
+                        rect_width, rect_height))
                     action = "شروع مربع"
                     If Taghyir = False Then
                         Taghyir = True
@@ -201,9 +201,9 @@ Partial Public Class frmSabtE
             Select Case action
                 Case "متن"
 
-                    If (Not String.IsNullOrEmpty(text_Renamed)) Then
+                    If (Not String.IsNullOrEmpty(symbol_text)) Then
                         PictureBox1.Image = bmp_image
-                        Dim sz As SizeF = g.MeasureString(text_Renamed, font_Renamed)
+                        Dim sz As SizeF = g.MeasureString(symbol_text, symbol_font)
                         ' The preview is drawn on a copy at alpha 147, so bmp_image changes only
                         ' when a click commits the text.
                         Dim BMP As Bitmap = New Bitmap(bmp_image)
@@ -214,7 +214,7 @@ Partial Public Class frmSabtE
                         Else
                             linearBr = New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, sz.Width, sz.Height), Color.FromArgb(147, panel11.BackColor), Color.FromArgb(147, panel11.BackColor), System.Drawing.Drawing2D.LinearGradientMode.BackwardDiagonal)
                         End If
-                        graf.DrawString(text_Renamed, font_Renamed, linearBr, e.X - W, e.Y - H)
+                        graf.DrawString(symbol_text, symbol_font, linearBr, e.X - W, e.Y - H)
                         graf.Dispose()
                         linearBr.Dispose()
                         PictureBox1.Image = BMP
@@ -246,21 +246,21 @@ Partial Public Class frmSabtE
                     graf.DrawLine(p, start_pnt, New Point(e.X, start_pnt.Y))
                     graf.Dispose()
                     ' Min and Abs let the box be dragged in either direction. Example: a start at
-                    ' X=100 and the pointer at X=60 give start_pnt_X=60 and width_Renamed=40.
+                    ' X=100 and the pointer at X=60 give start_pnt_X=60 and rect_width=40.
                     start_pnt_X = Math.Min(e.X, start_pnt.X)
-                    width_Renamed = Math.Abs(e.X - start_pnt.X)
+                    rect_width = Math.Abs(e.X - start_pnt.X)
                     PictureBox1.Image = BMP
                 Case "طول مربع"
                     PictureBox1.Image = bmp_image
                     Dim BMP As Bitmap = New Bitmap(bmp_image)
                     Dim graf As Graphics = Graphics.FromImage(BMP)
-                    height_Renamed = Math.Abs(e.Y - start_pnt.Y)
+                    rect_height = Math.Abs(e.Y - start_pnt.Y)
                     start_pnt_Y = Math.Min(e.Y, start_pnt.Y)
                     Dim hb As System.Drawing.Drawing2D.HatchBrush
                     hb = New System.Drawing.Drawing2D.HatchBrush _
                             (System.Drawing.Drawing2D.HatchStyle.BackwardDiagonal, _
                             System.Drawing.Color.DarkRed, System.Drawing.Color.Transparent)
-                    graf.FillRectangle(hb, New Rectangle(start_pnt_X, start_pnt_Y, width_Renamed, height_Renamed))
+                    graf.FillRectangle(hb, New Rectangle(start_pnt_X, start_pnt_Y, rect_width, rect_height))
                     graf.Dispose()
                     hb.Dispose()
                     PictureBox1.Image = BMP
@@ -281,10 +281,10 @@ Partial Public Class frmSabtE
         W = labelname.Width / 2
         H = labelname.Height / 2
         action = "متن"
-        Dim mform As New Add_string(font_Renamed, text_Renamed)
+        Dim mform As New Add_string(symbol_font, symbol_text)
         mform.Tag = Me
-        font_Renamed = labelname.Font
-        text_Renamed = labelname.Text
+        symbol_font = labelname.Font
+        symbol_text = labelname.Text
     End Function
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click, Label2.Click, Label8.Click, Label3.Click, Label7.Click, Label4.Click, Label11.Click, Label10.Click, Label6.Click, Label9.Click, Label5.Click, Label14.Click, Label17.Click, Label18.Click, Label25.Click, Label24.Click, Label23.Click, Label22.Click, Label21.Click, Label20.Click, Label31.Click, Label30.Click, Label29.Click, Label28.Click, Label27.Click, Label26.Click, Label32.Click, Label33.Click, Label45.Click, Label44.Click, Label43.Click, Label42.Click, Label41.Click, Label40.Click, Label47.Click, Label46.Click
@@ -307,10 +307,10 @@ Partial Public Class frmSabtE
 
         End If
 
-        Dim mform As New Add_string(font_Renamed, text_Renamed)
+        Dim mform As New Add_string(symbol_font, symbol_text)
         mform.Tag = Me
-        font_Renamed = sender.Font
-        text_Renamed = sender.Text
+        symbol_font = sender.Font
+        symbol_text = sender.Text
         SetBacColorAlaem()
         sender.backcolor = Color.Silver
     End Sub

@@ -71,10 +71,10 @@ Partial Public Class frmSabtE
         End If
         ' Any key in this list is swallowed: lowercase Latin letters, punctuation and the Persian
         ' letters. Digits and uppercase Latin letters still go through.
-        Dim ValidEng As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
+        Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
         ' Backspace is never blocked, so the chassis number can always be corrected.
         If e.KeyChar <> Chr(8) Then
-            If ValidEng.IndexOf(e.KeyChar) <> -1 Then
+            If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
         End If
@@ -134,9 +134,9 @@ Partial Public Class frmSabtE
         txtTovzihat.Focus()
         txtTovzihat.AutoCompleteMode = AutoCompleteMode.Suggest
         txtTovzihat.AutoCompleteSource = AutoCompleteSource.CustomSource
-        Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
-        addItemsTovzihat(day)
-        txtTovzihat.AutoCompleteCustomSource = day
+        Dim suggestions As AutoCompleteStringCollection = New AutoCompleteStringCollection
+        addItemsTovzihat(suggestions)
+        txtTovzihat.AutoCompleteCustomSource = suggestions
         ListItems(txtTovzihat)
     End Sub
 
@@ -167,9 +167,9 @@ Partial Public Class frmSabtE
         box.Focus()
         box.AutoCompleteMode = AutoCompleteMode.Suggest
         box.AutoCompleteSource = AutoCompleteSource.CustomSource
-        Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
-        fill(day)
-        box.AutoCompleteCustomSource = day
+        Dim suggestions As AutoCompleteStringCollection = New AutoCompleteStringCollection
+        fill(suggestions)
+        box.AutoCompleteCustomSource = suggestions
         ListItems(box)
     End Sub
 
@@ -236,9 +236,9 @@ Partial Public Class frmSabtE
         txtTovzihat.Focus()
         txtTovzihat.AutoCompleteMode = AutoCompleteMode.Suggest
         txtTovzihat.AutoCompleteSource = AutoCompleteSource.CustomSource
-        Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
-        addItemsTovzihat(day)
-        txtTovzihat.AutoCompleteCustomSource = day
+        Dim suggestions As AutoCompleteStringCollection = New AutoCompleteStringCollection
+        addItemsTovzihat(suggestions)
+        txtTovzihat.AutoCompleteCustomSource = suggestions
         ListItems(txtTovzihat)
     End Sub
 
@@ -271,9 +271,9 @@ Partial Public Class frmSabtE
         txtTovzihat.Focus()
         txtTovzihat.AutoCompleteMode = AutoCompleteMode.Suggest
         txtTovzihat.AutoCompleteSource = AutoCompleteSource.CustomSource
-        Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
-        addItemsTovzihat(day)
-        txtTovzihat.AutoCompleteCustomSource = day
+        Dim suggestions As AutoCompleteStringCollection = New AutoCompleteStringCollection
+        addItemsTovzihat(suggestions)
+        txtTovzihat.AutoCompleteCustomSource = suggestions
         ListItems(txtTovzihat)
     End Sub
 
@@ -313,9 +313,9 @@ Partial Public Class frmSabtE
         cmbNcolor.Focus()
         cmbNcolor.AutoCompleteMode = AutoCompleteMode.Suggest
         cmbNcolor.AutoCompleteSource = AutoCompleteSource.CustomSource
-        Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
-        addItemsColor(day)
-        cmbNcolor.AutoCompleteCustomSource = day
+        Dim suggestions As AutoCompleteStringCollection = New AutoCompleteStringCollection
+        addItemsColor(suggestions)
+        cmbNcolor.AutoCompleteCustomSource = suggestions
         ListItems(cmbNcolor)
 
     End Sub
@@ -354,9 +354,9 @@ Partial Public Class frmSabtE
         cmbNcar.Focus()
         cmbNcar.AutoCompleteMode = AutoCompleteMode.Suggest
         cmbNcar.AutoCompleteSource = AutoCompleteSource.CustomSource
-        Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
-        addItemsKhodro(day)
-        cmbNcar.AutoCompleteCustomSource = day
+        Dim suggestions As AutoCompleteStringCollection = New AutoCompleteStringCollection
+        addItemsKhodro(suggestions)
+        cmbNcar.AutoCompleteCustomSource = suggestions
         ListItems(cmbNcar)
     End Sub
 
@@ -427,9 +427,9 @@ Partial Public Class frmSabtE
         cmbNcar.Focus()
         cmbNcar.AutoCompleteMode = AutoCompleteMode.Suggest
         cmbNcar.AutoCompleteSource = AutoCompleteSource.CustomSource
-        Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
-        addItemsKhodro(day)
-        cmbNcar.AutoCompleteCustomSource = day
+        Dim suggestions As AutoCompleteStringCollection = New AutoCompleteStringCollection
+        addItemsKhodro(suggestions)
+        cmbNcar.AutoCompleteCustomSource = suggestions
         ListItems(cmbNcar)
     End Sub
 
@@ -460,9 +460,9 @@ Partial Public Class frmSabtE
         cmbNcolor.Focus()
         cmbNcolor.AutoCompleteMode = AutoCompleteMode.Suggest
         cmbNcolor.AutoCompleteSource = AutoCompleteSource.CustomSource
-        Dim day As AutoCompleteStringCollection = New AutoCompleteStringCollection
-        addItemsColor(day)
-        cmbNcolor.AutoCompleteCustomSource = day
+        Dim suggestions As AutoCompleteStringCollection = New AutoCompleteStringCollection
+        addItemsColor(suggestions)
+        cmbNcolor.AutoCompleteCustomSource = suggestions
         ListItems(cmbNcolor)
     End Sub
 

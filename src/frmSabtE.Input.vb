@@ -54,12 +54,12 @@ Partial Public Class frmSabtE
             Me.txtNam.Focus()
         End If
         ' Blocklist, not allowlist: any character not listed here, such as digits, is accepted.
-        Dim _Charlist As String = "abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ~`@#$%^&*()_-={[}]:;'.><?| /\" & Chr(46) & "!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
+        Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ~`@#$%^&*()_-={[}]:;'.><?| /\" & Chr(46) & "!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
         ' Backspace is always let through, so the amount can still be edited.
         If e.KeyChar = Chr(8) Then
 
         Else
-            If _Charlist.IndexOf(e.KeyChar) <> -1 Then
+            If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
         End If

@@ -124,26 +124,26 @@ Partial Public Class frmSabtE
                 ' gives 42 and then "0000042". A value of 8 or more digits matches no branch, so
                 ' lblSerial keeps its previous text.
                 If Len(LabelX17.Text) = 1 Then
-                    Dim abc As String = Val(Variabalss.SerialA) + 1
-                    lblSerial.Text = "000000" + abc
+                    Dim nextSerial As String = Val(Variabalss.SerialA) + 1
+                    lblSerial.Text = "000000" + nextSerial
                 ElseIf Len(LabelX17.Text) = 2 Then
-                    Dim abc As String = Val(Variabalss.SerialA) + 1
-                    lblSerial.Text = "00000" + abc
+                    Dim nextSerial As String = Val(Variabalss.SerialA) + 1
+                    lblSerial.Text = "00000" + nextSerial
                 ElseIf Len(LabelX17.Text) = 3 Then
-                    Dim abc As String = Val(Variabalss.SerialA) + 1
-                    lblSerial.Text = "0000" + abc
+                    Dim nextSerial As String = Val(Variabalss.SerialA) + 1
+                    lblSerial.Text = "0000" + nextSerial
                 ElseIf Len(LabelX17.Text) = 4 Then
-                    Dim abc As String = Val(Variabalss.SerialA) + 1
-                    lblSerial.Text = "000" + abc
+                    Dim nextSerial As String = Val(Variabalss.SerialA) + 1
+                    lblSerial.Text = "000" + nextSerial
                 ElseIf Len(LabelX17.Text) = 5 Then
-                    Dim abc As String = Val(Variabalss.SerialA) + 1
-                    lblSerial.Text = "00" + abc
+                    Dim nextSerial As String = Val(Variabalss.SerialA) + 1
+                    lblSerial.Text = "00" + nextSerial
                 ElseIf Len(LabelX17.Text) = 6 Then
-                    Dim abc As String = Val(Variabalss.SerialA) + 1
-                    lblSerial.Text = "0" + abc
+                    Dim nextSerial As String = Val(Variabalss.SerialA) + 1
+                    lblSerial.Text = "0" + nextSerial
                 ElseIf Len(LabelX17.Text) = 7 Then
-                    Dim abc As String = Val(Variabalss.SerialA) + 1
-                    lblSerial.Text = abc
+                    Dim nextSerial As String = Val(Variabalss.SerialA) + 1
+                    lblSerial.Text = nextSerial
                 End If
             End If
             Variabalss.Taghyir = False
@@ -173,7 +173,7 @@ Partial Public Class frmSabtE
         p.Color = Me.panel11.BackColor
         ' The cursor file is read from the program's folder (StartupPath).
         PictureBox1.Cursor = New Cursor(Windows.Forms.Application.StartupPath & "\cross.cur")
-        Dim addstring As New Add_string(Me.font_Renamed, Me.text_Renamed)
+        Dim addstring As New Add_string(Me.symbol_font, Me.symbol_text)
         addstring.Tag = Me
 
 

@@ -70,11 +70,11 @@ Partial Public Class frmSabtE
         If e.KeyChar = Chr(13) Then
             txtTell.Focus()
         End If
-        Dim ChP As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!1234567890~`@#$%^&*()_-+={[}]:;!><?/|\"
+        Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!1234567890~`@#$%^&*()_-+={[}]:;!><?/|\"
         ' Backspace always gets through, so the user can delete text even though other keys are
         ' filtered.
         If e.KeyChar <> Chr(8) Then
-            If ChP.IndexOf(e.KeyChar) <> -1 Then
+            If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
         End If
@@ -88,9 +88,9 @@ Partial Public Class frmSabtE
         If e.KeyChar = Chr(13) Then
             txtNP4.Focus()
         End If
-        Dim ChP As String = "abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
+        Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
         If e.KeyChar <> Chr(8) Then
-            If ChP.IndexOf(e.KeyChar) <> -1 Then
+            If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
         End If
@@ -100,9 +100,9 @@ Partial Public Class frmSabtE
         If e.KeyChar = Chr(13) Then
             cmbNcar.Focus()
         End If
-        Dim ChP As String = "abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
+        Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
         If e.KeyChar <> Chr(8) Then
-            If ChP.IndexOf(e.KeyChar) <> -1 Then
+            If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
         End If
@@ -115,9 +115,9 @@ Partial Public Class frmSabtE
         If e.KeyChar = Chr(13) Then
             txtNP3.Focus()
         End If
-        Dim ChP As String = "abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
+        Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
         If e.KeyChar <> Chr(8) Then
-            If ChP.IndexOf(e.KeyChar) <> -1 Then
+            If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
         End If
@@ -129,9 +129,9 @@ Partial Public Class frmSabtE
         End If
         ' This box uses the same blocked list as the name field. txtNP1, txtNP2 and txtNP4 share a
         ' different list that lets digits through.
-        Dim ChP As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!1234567890~`@#$%^&*()_-+={[}]:;!><?/|\"
+        Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!1234567890~`@#$%^&*()_-+={[}]:;!><?/|\"
         If e.KeyChar <> Chr(8) Then
-            If ChP.IndexOf(e.KeyChar) <> -1 Then
+            If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
         End If
@@ -140,9 +140,9 @@ Partial Public Class frmSabtE
         If e.KeyChar = Chr(13) Then
             txtNP1.Focus()
         End If
-        Dim ChP As String = "abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
+        Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
         If e.KeyChar <> Chr(8) Then
-            If ChP.IndexOf(e.KeyChar) <> -1 Then
+            If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
         End If

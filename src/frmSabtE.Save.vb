@@ -28,55 +28,55 @@ Partial Public Class frmSabtE
             End If
         End If
 
-        Dim Eexe As OleDbConnection = New OleDbConnection
-        Eexe.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=" & Application.StartupPath & Bank
-        Eexe.Open()
-        Dim comE As OleDbCommand
-        comE = New OleDbCommand
-        comE.Connection = Eexe
+        Dim con As OleDbConnection = New OleDbConnection
+        con.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=" & Application.StartupPath & Bank
+        con.Open()
+        Dim cmd As OleDbCommand
+        cmd = New OleDbCommand
+        cmd.Connection = con
         ' OLE DB binds these parameters by position, not by name, so the AddWithValue calls must
         ' follow the column list order exactly. The names after @ only serve as labels.
-        comE.CommandText = "insert into SabtC (Tarikh, Saat, NamFamil, Ncolor, Ncar, numShasi, Pelak, shBcolor, Tovzihat, MablaghD, MablaghDN, MablaghDK, Pelak1, Pelak2, Pelak3, Pelak4, Pelak5, Tell, Serial, NamFamilNotSpace, imgE, TColor) values (@Tarikh, @Saat, @NamFamil, @Ncolor, @Ncar, @numShasi, @Pelak, @shBcolor, @Tovzihat, @MablaghD, @MablaghDN, @MablaghDK, @Pelak1, @Pelak2, @Pelak3, @Pelak4, @Pelak5 , @Tell, @Serial, @NamFamilNotSpace, @imgE, @TColor)"
-        comE.Parameters.AddWithValue("@Tarikh", txtDate.Text)
-        comE.Parameters.AddWithValue("@Saat", lblSaat.Text)
-        comE.Parameters.AddWithValue("@NamFamil", txtNam.Text)
-        comE.Parameters.AddWithValue("@Ncolor", cmbNcolor.Text)
-        comE.Parameters.AddWithValue("@Ncar", cmbNcar.Text)
-        comE.Parameters.AddWithValue("@numShasi", lblShasi.Text)
-        comE.Parameters.AddWithValue("@Pelak", Pelak)
-        comE.Parameters.AddWithValue("@shBcolor", txtShBcolor.Text)
-        comE.Parameters.AddWithValue("@Tovzihat", txtTovzihat.Text)
-        comE.Parameters.AddWithValue("@MablaghD", txtMablagh.Text)
-        comE.Parameters.AddWithValue("@MablaghDN", txtMablaghN.Text)
-        comE.Parameters.AddWithValue("@MablaghDK", txtMablaghK.Text)
-        comE.Parameters.AddWithValue("@Pelak1", txtNP1.Text)
-        comE.Parameters.AddWithValue("@Pelak2", txtNP2.Text)
-        comE.Parameters.AddWithValue("@Pelak3", txtNP3.Text)
-        comE.Parameters.AddWithValue("@Pelak4", txtNP4.Text)
-        comE.Parameters.AddWithValue("@Pelak5", TxtP.Text)
-        comE.Parameters.AddWithValue("@Tell", txtTell.Text)
-        comE.Parameters.AddWithValue("@serial", lblSerial.Text)
+        cmd.CommandText = "insert into SabtC (Tarikh, Saat, NamFamil, Ncolor, Ncar, numShasi, Pelak, shBcolor, Tovzihat, MablaghD, MablaghDN, MablaghDK, Pelak1, Pelak2, Pelak3, Pelak4, Pelak5, Tell, Serial, NamFamilNotSpace, imgE, TColor) values (@Tarikh, @Saat, @NamFamil, @Ncolor, @Ncar, @numShasi, @Pelak, @shBcolor, @Tovzihat, @MablaghD, @MablaghDN, @MablaghDK, @Pelak1, @Pelak2, @Pelak3, @Pelak4, @Pelak5 , @Tell, @Serial, @NamFamilNotSpace, @imgE, @TColor)"
+        cmd.Parameters.AddWithValue("@Tarikh", txtDate.Text)
+        cmd.Parameters.AddWithValue("@Saat", lblSaat.Text)
+        cmd.Parameters.AddWithValue("@NamFamil", txtNam.Text)
+        cmd.Parameters.AddWithValue("@Ncolor", cmbNcolor.Text)
+        cmd.Parameters.AddWithValue("@Ncar", cmbNcar.Text)
+        cmd.Parameters.AddWithValue("@numShasi", lblShasi.Text)
+        cmd.Parameters.AddWithValue("@Pelak", Pelak)
+        cmd.Parameters.AddWithValue("@shBcolor", txtShBcolor.Text)
+        cmd.Parameters.AddWithValue("@Tovzihat", txtTovzihat.Text)
+        cmd.Parameters.AddWithValue("@MablaghD", txtMablagh.Text)
+        cmd.Parameters.AddWithValue("@MablaghDN", txtMablaghN.Text)
+        cmd.Parameters.AddWithValue("@MablaghDK", txtMablaghK.Text)
+        cmd.Parameters.AddWithValue("@Pelak1", txtNP1.Text)
+        cmd.Parameters.AddWithValue("@Pelak2", txtNP2.Text)
+        cmd.Parameters.AddWithValue("@Pelak3", txtNP3.Text)
+        cmd.Parameters.AddWithValue("@Pelak4", txtNP4.Text)
+        cmd.Parameters.AddWithValue("@Pelak5", TxtP.Text)
+        cmd.Parameters.AddWithValue("@Tell", txtTell.Text)
+        cmd.Parameters.AddWithValue("@serial", lblSerial.Text)
         ' This holds the name with every space removed, so "a b c" is stored as "abc". Other
         ' whitespace is kept.
-        comE.Parameters.AddWithValue("@NamFamilNotSpace", txtNam.Text.Replace(" ", ""))
+        cmd.Parameters.AddWithValue("@NamFamilNotSpace", txtNam.Text.Replace(" ", ""))
 
         ' With no photo, both image columns get empty strings rather than nulls.
         If Taghyir = False Then
-            comE.Parameters.AddWithValue("@imgE", "")
-            comE.Parameters.AddWithValue("@TColor", "")
+            cmd.Parameters.AddWithValue("@imgE", "")
+            cmd.Parameters.AddWithValue("@TColor", "")
         Else
             ' When Taghyir is set, PictureBox1 must hold an image and the Tasavir folder must
             ' exist under the startup path. The file is named after the serial and is written
             ' before the insert runs. If the insert then throws, the image file stays on disk with
             ' no row for it.
             PictureBox1.Image.Save(Application.StartupPath & "/Tasavir/" & lblSerial.Text & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
-            comE.Parameters.AddWithValue("@imgE", "\Tasavir\" & lblSerial.Text & ".jpg")
-            comE.Parameters.AddWithValue("@TColor", "دارای رنگ")
+            cmd.Parameters.AddWithValue("@imgE", "\Tasavir\" & lblSerial.Text & ".jpg")
+            cmd.Parameters.AddWithValue("@TColor", "دارای رنگ")
         End If
         Try
-            comE.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
         Finally
-            Eexe.Close()
+            con.Close()
         End Try
         Return Pelak
     End Function

@@ -54,11 +54,11 @@ Partial Public Class frmSabtE
     Public g As Graphics
     Dim linearBr As Drawing2D.LinearGradientBrush
     Dim RangSatl As Integer
-    Public font_Renamed As Font
+    Public symbol_font As Font
     Dim start_pnt As Point
-    Public text_Renamed As String
-    Dim width_Renamed As Integer
-    Dim height_Renamed As Integer
+    Public symbol_text As String
+    Dim rect_width As Integer
+    Dim rect_height As Integer
     Dim start_pnt_X As Integer
     Dim start_pnt_Y As Integer
     ''' <summary>

@@ -182,7 +182,7 @@ Public Class frmSearch
         Me.Close()
 
     End Sub
-    Private Sub CheckBoxX1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkNam.CheckedChanged
+    Private Sub chkNam_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkNam.CheckedChanged
         If sender.CheckState = CheckState.Checked Then
             txtNamF.Enabled = True
             txtNamF.Focus()
@@ -282,9 +282,8 @@ Public Class frmSearch
         Dim dtAdapt As OleDbDataAdapter
         Dim dtSet As New DataSet
         Dim sorat As String
-        ' The flag i records whether a clause already exists, so " and" is only put before the
-        ' second and later clauses.
-        Dim i As Boolean
+        ' " and" is only put before the second and later clauses.
+        Dim hasClause As Boolean
         Dim myconnect As New OleDbConnection("provider=microsoft.jet.oledb.4.0;data source=" & Application.StartupPath & Bank)
         Dim strWhere As String = ""
         ' The ? markers are positional in OLE DB, so values must be added here in the same order
@@ -295,31 +294,31 @@ Public Class frmSearch
             ' Spaces are removed from the input and it is wrapped in %, so this is a substring
             ' match against the space-free name field.
             prms.Add("%" + txtNamF.Text.Replace(" ", "") + "%")
-            i = True
+            hasClause = True
         End If
-        If Trim(txtNmSh.Text) <> "" And chkNsh.CheckState = CheckState.Checked And i = True Then
+        If Trim(txtNmSh.Text) <> "" And chkNsh.CheckState = CheckState.Checked And hasClause = True Then
             strWhere = strWhere + " and numShasi like ?"
             ' No wildcards are added here, so the chassis number must match the stored text
             ' exactly.
             prms.Add(txtNmSh.Text)
-            i = True
+            hasClause = True
         End If
-        If Trim(txtNmSh.Text) <> "" And chkNsh.CheckState = CheckState.Checked And i = False Then
+        If Trim(txtNmSh.Text) <> "" And chkNsh.CheckState = CheckState.Checked And hasClause = False Then
             strWhere = strWhere + " numShasi like ?"
             prms.Add(txtNmSh.Text)
-            i = True
+            hasClause = True
         End If
-        If Trim(txtDate.Text) <> "" And chkTa.CheckState = CheckState.Checked And i = True Then
+        If Trim(txtDate.Text) <> "" And chkTa.CheckState = CheckState.Checked And hasClause = True Then
             strWhere = strWhere + " and  Tarikh like ?"
             prms.Add(txtDate.Text)
-            i = True
+            hasClause = True
         End If
-        If Trim(txtDate.Text) <> "" And chkTa.CheckState = CheckState.Checked And i = False Then
+        If Trim(txtDate.Text) <> "" And chkTa.CheckState = CheckState.Checked And hasClause = False Then
             strWhere = strWhere + "  Tarikh like ?"
             prms.Add(txtDate.Text)
-            i = True
+            hasClause = True
         End If
-        If (txtP1.Text <> "" Or txtP.Text <> "") And chkPe.CheckState = CheckState.Checked And i = True Then
+        If (txtP1.Text <> "" Or txtP.Text <> "") And chkPe.CheckState = CheckState.Checked And hasClause = True Then
             Dim pelak As String
             If txtP1.Text <> "" Then
                 ' This rebuilds the stored plate layout from the split boxes. For example, 12,
@@ -331,9 +330,9 @@ Public Class frmSearch
             End If
             strWhere = strWhere + " and   Pelak like ?"
             prms.Add(pelak)
-            i = True
+            hasClause = True
         End If
-        If (txtP1.Text <> "" Or txtP.Text <> "") And chkPe.CheckState = CheckState.Checked And i = False Then
+        If (txtP1.Text <> "" Or txtP.Text <> "") And chkPe.CheckState = CheckState.Checked And hasClause = False Then
             Dim pelak As String
             If txtP1.Text <> "" Then
                 pelak = txtP1.Text & " ایران " & txtP2.Text & " " & txtP3.Text & " " & txtP4.Text
@@ -342,18 +341,18 @@ Public Class frmSearch
             End If
             strWhere = strWhere + "   Pelak like ?"
             prms.Add(pelak)
-            i = True
+            hasClause = True
         End If
-        If Trim(txtSerial.Text) <> "" And chkSr.CheckState = CheckState.Checked And i = True Then
+        If Trim(txtSerial.Text) <> "" And chkSr.CheckState = CheckState.Checked And hasClause = True Then
             strWhere = strWhere + " and  Serial like ?"
             prms.Add(txtSerial.Text)
-            i = True
+            hasClause = True
         End If
 
-        If Trim(txtSerial.Text) <> "" And chkSr.CheckState = CheckState.Checked And i = False Then
+        If Trim(txtSerial.Text) <> "" And chkSr.CheckState = CheckState.Checked And hasClause = False Then
             strWhere = strWhere + "  Serial like ?"
             prms.Add(txtSerial.Text)
-            i = True
+            hasClause = True
         End If
         If strWhere <> "" Then
             sorat = "select * from SabtC where" & strWhere
@@ -435,11 +434,11 @@ Public Class frmSearch
     End Sub
 
     Private Sub txtP4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtP4.KeyPress
-        Dim veghted As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
+        Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
         ' Backspace always passes. Any other character is refused only if it is in the list, so
         ' anything not listed is accepted.
         If e.KeyChar <> ChrW(8) Then
-            If veghted.IndexOf(e.KeyChar) <> -1 Then
+            If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
         End If
@@ -447,27 +446,27 @@ Public Class frmSearch
 
     Private Sub txtP3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtP3.KeyPress
         ' This list also holds the digits, so txtP3 accepts the letter part of the plate only.
-        Dim veghted As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!1234567890~`@#$%^&*()_-+={[}]:;!><?/|\"
+        Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!1234567890~`@#$%^&*()_-+={[}]:;!><?/|\"
         If e.KeyChar <> ChrW(8) Then
-            If veghted.IndexOf(e.KeyChar) <> -1 Then
+            If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
         End If
     End Sub
 
     Private Sub txtP2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtP2.KeyPress
-        Dim veghted As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
+        Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
         If e.KeyChar <> ChrW(8) Then
-            If veghted.IndexOf(e.KeyChar) <> -1 Then
+            If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
         End If
     End Sub
 
     Private Sub txtP1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtP1.KeyPress
-        Dim veghted As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
+        Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
         If e.KeyChar <> ChrW(8) Then
-            If veghted.IndexOf(e.KeyChar) <> -1 Then
+            If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
         End If
@@ -602,7 +601,7 @@ Public Class frmSearch
         End If
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMablaghN.TextChanged
+    Private Sub txtMablaghN_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMablaghN.TextChanged
         sender.Text = Format(Val(sender.Text.Trim.Replace(",", "")), "#,0")
         sender.SelectionStart = sender.TextLength
         Dim A As Double

@@ -15,7 +15,7 @@ Public Class frmShasi
         Dim con As OleDbConnection
         Dim DA As OleDbDataAdapter
         Dim SQL As String
-        Dim serial As String
+        Dim lastRow As Integer
 
 
         '======Connection String============
@@ -33,8 +33,8 @@ Public Class frmShasi
         Dim Dt As New DataTable
         Dt = Dv.ToTable
         If Dt.Rows.Count <> 0 Then
-            serial = Dt.Rows.Count - 1
-            SerialA = Dt.Rows(serial)("Serial").ToString
+            lastRow = Dt.Rows.Count - 1
+            SerialA = Dt.Rows(lastRow)("Serial").ToString
 
         Else
             ' An empty table gives a starting serial of 0.
@@ -59,13 +59,12 @@ Public Class frmShasi
             End If
         End If
 
-        ' Despite its name, this string lists the characters that are blocked: a key found here is
-        ' swallowed, while digits, backspace and anything else pass through. Matching is
-        ' case-sensitive.
-        Dim AllowableChars As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ"
+        ' A key found here is swallowed, while digits, backspace and anything else pass through.
+        ' Matching is case-sensitive.
+        Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ"
         If e.KeyChar = ChrW(Keys.Back) Then
             '~~~> Its a backspace
-        ElseIf (AllowableChars.IndexOf(e.KeyChar) = -1) Then
+        ElseIf (blockedChars.IndexOf(e.KeyChar) = -1) Then
             '~~~> chars not in our list
         Else
             e.Handled = True

@@ -54,20 +54,20 @@ Partial Public Class frmTanzimat
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
         ' StartupPath has no trailing backslash, so the path is valid only if Variabalss.Bank
         ' begins with its own separator.
-        Dim cnnStr As New OleDb.OleDbConnection
-        cnnStr.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=" + System.Windows.Forms.Application.StartupPath + Variabalss.Bank
-        cnnStr.Open()
-        Dim CMd2 As New OleDb.OleDbCommand
-        CMd2.Connection = cnnStr
+        Dim con As New OleDb.OleDbConnection
+        con.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=" + System.Windows.Forms.Application.StartupPath + Variabalss.Bank
+        con.Open()
+        Dim cmd As New OleDb.OleDbCommand
+        cmd.Connection = con
         ' Jet OLE DB binds parameters by position, not by name, so the AddWithValue order must
         ' match the placeholder order.
-        CMd2.CommandText = "insert into NovColor (Collor) values( @Collor)"
-        CMd2.Parameters.AddWithValue("@Collor", txtColor.Text)
+        cmd.CommandText = "insert into NovColor (Collor) values( @Collor)"
+        cmd.Parameters.AddWithValue("@Collor", txtColor.Text)
         ' The text is inserted exactly as typed, including an empty string.
         Try
-            CMd2.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
         Finally
-            cnnStr.Close()
+            con.Close()
         End Try
         ' Clearing and refocusing lets the user type the next colour straight away.
         txtColor.Text = ""
@@ -81,18 +81,18 @@ Partial Public Class frmTanzimat
         txtColor.AutoCompleteCustomSource = ColorCollection
     End Sub
     Private Sub ButtonX3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
-        Dim cnnStr As New OleDb.OleDbConnection
-        cnnStr.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=" + System.Windows.Forms.Application.StartupPath + Variabalss.Bank
-        cnnStr.Open()
-        Dim CMd2 As New OleDb.OleDbCommand
-        CMd2.Connection = cnnStr
+        Dim con As New OleDb.OleDbConnection
+        con.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=" + System.Windows.Forms.Application.StartupPath + Variabalss.Bank
+        con.Open()
+        Dim cmd As New OleDb.OleDbCommand
+        cmd.Connection = con
         ' Same positional parameter binding as the colour insert.
-        CMd2.CommandText = "insert into NovCar (nCaar) values( @nCaar)"
-        CMd2.Parameters.AddWithValue("@nCaar", txtKhodro.Text)
+        cmd.CommandText = "insert into NovCar (nCaar) values( @nCaar)"
+        cmd.Parameters.AddWithValue("@nCaar", txtKhodro.Text)
         Try
-            CMd2.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
         Finally
-            cnnStr.Close()
+            con.Close()
         End Try
         txtKhodro.Text = ""
         txtKhodro.Focus()

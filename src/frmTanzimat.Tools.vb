@@ -49,13 +49,13 @@ Partial Public Class frmTanzimat
 
     Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
 
-        Dim Bank As New OleDb.OleDbConnection
+        Dim con As New OleDb.OleDbConnection
         Dim Com As OleDb.OleDbCommand
 
-        Bank.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=" & Application.StartupPath & Variabalss.Bank
-        Bank.Open()
+        con.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=" & Application.StartupPath & Variabalss.Bank
+        con.Open()
         Com = New OleDb.OleDbCommand
-        Com.Connection = Bank
+        Com.Connection = con
         ' Slots are filled in fixed order from k97 to k114, and each click takes the first slot
         ' whose variable is empty. Setting that variable straight away makes the next click move
         ' on to the following slot.
@@ -117,7 +117,7 @@ Partial Public Class frmTanzimat
             k114 = txtMatn.Text
         Else
             DevComponents.DotNetBar.MessageBoxEx.Show("شما قبلا 18 کلید به کیبورد اضافه کرده اید و دیگر نمی توانید کلیدی به کیبورد اضافه کنید", "هشدار", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            Bank.Close()
+            con.Close()
             Exit Sub
         End If
         Com.Parameters.AddWithValue("@Keyy", txtMatn.Text)
@@ -128,7 +128,7 @@ Partial Public Class frmTanzimat
         Try
             Com.ExecuteNonQuery()
         Finally
-            Bank.Close()
+            con.Close()
         End Try
         ' Clearing both boxes raises their TextChanged handlers, which disable ButtonX1 until both
         ' are filled in again.
@@ -239,7 +239,7 @@ Partial Public Class frmTanzimat
         Me.Close()
     End Sub
 
-    Private Sub TextBox10_TextChanged(sender As Object, e As EventArgs) Handles t56.TextChanged
+    Private Sub t56_TextChanged(sender As Object, e As EventArgs) Handles t56.TextChanged
 
     End Sub
 End Class
