@@ -53,13 +53,7 @@ Module Variabalss
     ''' directory, or a file the process cannot see, so False does not prove the file is absent.
     ''' </summary>
     Public Function CheckFileExists(ByVal FilePath As String) As Boolean
-        Dim FileExists As Boolean = False
-        If System.IO.File.Exists(FilePath) = True Then
-            FileExists = True
-        Else
-            FileExists = False
-        End If
-        Return FileExists
+        Return System.IO.File.Exists(FilePath)
     End Function
     ''' <summary>
     ''' Twelve groups of seven layout values, all kept as String; callers convert them before

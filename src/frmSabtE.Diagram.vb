@@ -121,64 +121,64 @@ Partial Public Class frmSabtE
         ' Every click that drew without error ends here, outside the Try, so a snapshot is stored
         ' even when no mode drew anything; a drawing error is shown and stores none. Slots fill in
         ' order from 1 to 15, one per click, and the list's item count decides which slot is next.
-        If ListB1.Items.Count.ToString() = 0 Then
+        If ListB1.Items.Count = 0 Then
             bmp_image1 = New Bitmap(bmp_image)
             ListB1.Items.Add("تصویر 1")
-        ElseIf ListB1.Items.Count.ToString() = 1 Then
+        ElseIf ListB1.Items.Count = 1 Then
             bmp_image2 = New Bitmap(bmp_image)
             ListB1.Items.Add("تصویر 2")
-        ElseIf ListB1.Items.Count.ToString() = 2 Then
+        ElseIf ListB1.Items.Count = 2 Then
             bmp_image3 = New Bitmap(bmp_image)
 
             ListB1.Items.Add("تصویر 3")
-        ElseIf ListB1.Items.Count.ToString() = 3 Then
+        ElseIf ListB1.Items.Count = 3 Then
             bmp_image4 = New Bitmap(bmp_image)
 
             ListB1.Items.Add("تصویر 4")
-        ElseIf ListB1.Items.Count.ToString() = 4 Then
+        ElseIf ListB1.Items.Count = 4 Then
             bmp_image5 = New Bitmap(bmp_image)
 
             ListB1.Items.Add("تصویر 5")
-        ElseIf ListB1.Items.Count.ToString() = 5 Then
+        ElseIf ListB1.Items.Count = 5 Then
             bmp_image6 = New Bitmap(bmp_image)
 
             ListB1.Items.Add("تصویر 6")
-        ElseIf ListB1.Items.Count.ToString() = 6 Then
+        ElseIf ListB1.Items.Count = 6 Then
             bmp_image7 = New Bitmap(bmp_image)
             ListB1.Items.Add("تصویر 7")
 
-        ElseIf ListB1.Items.Count.ToString() = 7 Then
+        ElseIf ListB1.Items.Count = 7 Then
 
             bmp_image8 = New Bitmap(bmp_image)
             ListB1.Items.Add("تصویر 8")
-        ElseIf ListB1.Items.Count.ToString() = 8 Then
+        ElseIf ListB1.Items.Count = 8 Then
             bmp_image9 = New Bitmap(bmp_image)
             ListB1.Items.Add("تصویر 9")
 
-        ElseIf ListB1.Items.Count.ToString() = 9 Then
+        ElseIf ListB1.Items.Count = 9 Then
 
             bmp_image10 = New Bitmap(bmp_image)
             ListB1.Items.Add("تصویر 10")
 
 
-        ElseIf ListB1.Items.Count.ToString() = 10 Then
+        ElseIf ListB1.Items.Count = 10 Then
             bmp_image11 = New Bitmap(bmp_image)
 
             ListB1.Items.Add("تصویر 11")
-        ElseIf ListB1.Items.Count.ToString() = 11 Then
+        ElseIf ListB1.Items.Count = 11 Then
             bmp_image12 = New Bitmap(bmp_image)
 
 
             ListB1.Items.Add("تصویر 12")
-        ElseIf ListB1.Items.Count.ToString() = 12 Then
+        ElseIf ListB1.Items.Count = 12 Then
             bmp_image13 = New Bitmap(bmp_image)
 
             ListB1.Items.Add("تصویر 13")
-        ElseIf ListB1.Items.Count.ToString() = 13 Then
+        ElseIf ListB1.Items.Count = 13 Then
 
             bmp_image14 = New Bitmap(bmp_image)
             ListB1.Items.Add("تصویر 14")
-        ElseIf ListB1.Items.Count.ToString() = 14 Then
+        ElseIf ListB1.Items.Count = 14 Then
 
             bmp_image15 = New Bitmap(bmp_image)
             ListB1.Items.Add("تصویر 15")
@@ -403,7 +403,7 @@ Partial Public Class frmSabtE
                     action = "خط"
 
                 Case "color"
-                    RangSatl = "128"
+                    RangSatl = 128
                     Fill(e)
 
 

@@ -117,7 +117,7 @@ Partial Public Class frmSabtE
             txtNumShasi.Text = Variabalss.shomareShasi
             ' Val returns 0 for non-numeric text, so a missing serial gives 1.
             LabelX17.Text = Val(Variabalss.SerialA) + 1
-            If Variabalss.SerialA = "0" Then
+            If Variabalss.SerialA = 0 Then
                 lblSerial.Text = "0000001"
             Else
                 ' The next serial is left-padded with zeros to 7 digits, for example SerialA "41"
@@ -262,7 +262,6 @@ Partial Public Class frmSabtE
             PictureBox1.Image = ConvertByteToImage(dt.Rows(0).Item(1))
             bmp_image = New Bitmap(PictureBox1.Image)
             g = Graphics.FromImage(bmp_image)
-            Dim A As Integer = 0
         End If
         con.Close()
 
@@ -280,7 +279,6 @@ Partial Public Class frmSabtE
             ' Column 2 of the first row is shown in PictureBox2. An empty table leaves PictureBox2
             ' unchanged.
             PictureBox2.Image = ConvertByteToImage(dt.Rows(0).Item(2))
-            Dim A As Integer = 0
         End If
         con.Close()
     End Sub
@@ -296,7 +294,6 @@ Partial Public Class frmSabtE
         If dt.Rows.Count > 0 Then
             ' Column 3 of the first row is shown in PictureBox2.
             PictureBox2.Image = ConvertByteToImage(dt.Rows(0).Item(3))
-            Dim A As Integer = 0
         End If
         con.Close()
     End Sub

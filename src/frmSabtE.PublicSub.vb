@@ -11,7 +11,7 @@ Partial Public Class frmSabtE
     ''' </summary>
     Private Sub txtNP4_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNP4.GotFocus, txtNP3.GotFocus, txtNP2.GotFocus, txtNP1.GotFocus
         If sender.text = "" Then
-            Dim n As String = sender.name.ToString
+            Dim n As String = sender.name
             If n = "txtNP1" Then
                 lbl1.Visible = False
             ElseIf n = "txtNP2" Then
@@ -32,7 +32,7 @@ Partial Public Class frmSabtE
     ''' never show together.
     ''' </summary>
     Private Sub txtNP4_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNP4.LostFocus, txtNP3.LostFocus, txtNP2.LostFocus, txtNP1.LostFocus
-        Dim name As String = sender.name.ToString
+        Dim name As String = sender.name
         If sender.text = "" Then
             If name = "txtNP1" Then
                 lbl1.Visible = True
@@ -51,7 +51,7 @@ Partial Public Class frmSabtE
     ''' Otherwise the click does nothing.
     ''' </summary>
     Private Sub lbl4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbl4.Click, lbl3.Click, lbl2.Click, lbl1.Click
-        Dim name As String = sender.Name.ToString
+        Dim name As String = sender.Name
         If TxtP.Text = "" Then
             sender.visible = False
             If name = "lbl1" Then

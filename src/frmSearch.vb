@@ -22,8 +22,7 @@ Public Class frmSearch
         ' The grid is given a copy sorted by ID instead of the table in database order.
         dsDataView.Sort = "ID"
 
-        Dim dt As DataTable = New DataTable()
-        dt = dsDataView.ToTable()
+        Dim dt As DataTable = dsDataView.ToTable()
         DataGridView1.DataSource = dt
         sumD()
         ' User row adding is off, so RowCount equals the number of records shown.
@@ -162,8 +161,7 @@ Public Class frmSearch
         Dim dsDataView As DataView = New DataView(ds.Tables("SabtC"))
         dsDataView.Sort = "ID"
 
-        Dim dt As DataTable = New DataTable()
-        dt = dsDataView.ToTable()
+        Dim dt As DataTable = dsDataView.ToTable()
         DataGridView1.DataSource = dt
 
         txtNamF.Text = ""
@@ -511,13 +509,13 @@ Public Class frmSearch
                 ' With no TColor value, fileDelet points at ImgA.jpg and no image is copied.
                 Taghyir = False
 
-                fileDelet = Application.StartupPath.ToString & "\Tasavir\ImgA.jpg"
+                fileDelet = Application.StartupPath & "\Tasavir\ImgA.jpg"
             Else
                 Taghyir = True
                 fileDelet = Application.StartupPath & "\Tasavir\ImgVirayesh.jpg"
                 ' This overwrites ImgVirayesh.jpg with the image named after the row's serial, and
                 ' throws if that source file does not exist.
-                File.Copy(Application.StartupPath.ToString & "\Tasavir\" & DataGridView1.CurrentRow.Cells("Serial").Value.ToString & ".jpg", fileDelet, True)
+                File.Copy(Application.StartupPath & "\Tasavir\" & DataGridView1.CurrentRow.Cells("Serial").Value.ToString & ".jpg", fileDelet, True)
             End If
 
             frmSabtE.MdiParent = Main

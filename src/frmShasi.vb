@@ -30,8 +30,7 @@ Public Class frmShasi
         ' Rows are ordered by ID so the last row holds the latest serial; with 5 rows, index 4 is
         ' read.
         Dv.Sort = "ID"
-        Dim Dt As New DataTable
-        Dt = Dv.ToTable
+        Dim Dt As DataTable = Dv.ToTable
         If Dt.Rows.Count <> 0 Then
             lastRow = Dt.Rows.Count - 1
             SerialA = Dt.Rows(lastRow)("Serial").ToString

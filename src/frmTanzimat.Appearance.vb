@@ -23,16 +23,15 @@ Partial Public Class frmTanzimat
             ' Column 2 must hold the picture's bytes. Column 5 is read into RamzFeli, column 3
             ' into the greeting box and column 4 into the office name.
             PictureBox1.Image = ConvertByteToImage(dt.Rows(0).Item(2))
-            Dim RoundControl As Integer = 0
             RamzFeli = dt.Rows(0).Item(5).ToString
             txtSalem.Text = dt.Rows(0).Item(3).ToString
             txtNamM.Text = dt.Rows(0).Item(4).ToString
             ' Positions and sizes are stored in twips and shown in centimetres after dividing by
             ' TwipCm. For example, a stored top of 3 × TwipCm shows as 3.
-            t1.Text = CDbl(t1Topp / TwipCm)
-            t2.Text = CDbl(t1Leftt / TwipCm)
-            t3.Text = CDbl(t1Widthh / TwipCm)
-            t4.Text = CDbl(t1Heigthh / TwipCm)
+            t1.Text = t1Topp / TwipCm
+            t2.Text = t1Leftt / TwipCm
+            t3.Text = t1Widthh / TwipCm
+            t4.Text = t1Heigthh / TwipCm
             If t1FontBb = "1" Then
                 CheckBoxX1.CheckState = CheckState.Checked
             Else
@@ -42,10 +41,10 @@ Partial Public Class frmTanzimat
             lstFont1.Text = t1FontNn
 
 
-            t6.Text = CDbl(t2Topp / TwipCm)
-            t7.Text = CDbl(t2Leftt / TwipCm)
-            t8.Text = CDbl(t2Widthh / TwipCm)
-            t9.Text = CDbl(t2Heigthh / TwipCm)
+            t6.Text = t2Topp / TwipCm
+            t7.Text = t2Leftt / TwipCm
+            t8.Text = t2Widthh / TwipCm
+            t9.Text = t2Heigthh / TwipCm
             If t2FontBb = "1" Then
                 CheckBoxX2.CheckState = CheckState.Checked
             Else
@@ -55,10 +54,10 @@ Partial Public Class frmTanzimat
             lstFont2.Text = t2FontNn
 
 
-            t11.Text = CDbl(t4Topp / TwipCm)
-            t12.Text = CDbl(t4Leftt / TwipCm)
-            t13.Text = CDbl(t4Widthh / TwipCm)
-            t14.Text = CDbl(t4Heigthh / TwipCm)
+            t11.Text = t4Topp / TwipCm
+            t12.Text = t4Leftt / TwipCm
+            t13.Text = t4Widthh / TwipCm
+            t14.Text = t4Heigthh / TwipCm
 
 
             If t4FontBb = "1" Then
@@ -70,10 +69,10 @@ Partial Public Class frmTanzimat
             lstFont3.Text = t4FontNn
 
 
-            t16.Text = CDbl(t5Topp / TwipCm)
-            t17.Text = CDbl(t5Leftt / TwipCm)
-            t18.Text = CDbl(t5Widthh / TwipCm)
-            t19.Text = CDbl(t5Heigthh / TwipCm)
+            t16.Text = t5Topp / TwipCm
+            t17.Text = t5Leftt / TwipCm
+            t18.Text = t5Widthh / TwipCm
+            t19.Text = t5Heigthh / TwipCm
 
             If t5FontBb = "1" Then
                 CheckBoxX4.CheckState = CheckState.Checked
@@ -85,10 +84,10 @@ Partial Public Class frmTanzimat
 
 
 
-            t21.Text = CDbl(t6Topp / TwipCm)
-            t22.Text = CDbl(t6Leftt / TwipCm)
-            t23.Text = CDbl(t6Widthh / TwipCm)
-            t24.Text = CDbl(t6Heigthh / TwipCm)
+            t21.Text = t6Topp / TwipCm
+            t22.Text = t6Leftt / TwipCm
+            t23.Text = t6Widthh / TwipCm
+            t24.Text = t6Heigthh / TwipCm
 
             If t6FontBb = "1" Then
                 CheckBoxX5.CheckState = CheckState.Checked
@@ -102,10 +101,10 @@ Partial Public Class frmTanzimat
 
             ' The text boxes do not follow record order. Record t3 fills t26–t30, after records t4
             ' to t6 have filled t11–t25.
-            t26.Text = CDbl(t3Topp / TwipCm)
-            t27.Text = CDbl(t3Leftt / TwipCm)
-            t28.Text = CDbl(t3Widthh / TwipCm)
-            t29.Text = CDbl(t3Heigthh / TwipCm)
+            t26.Text = t3Topp / TwipCm
+            t27.Text = t3Leftt / TwipCm
+            t28.Text = t3Widthh / TwipCm
+            t29.Text = t3Heigthh / TwipCm
             If t3FontBb = "1" Then
                 CheckBoxX6.CheckState = CheckState.Checked
             Else
@@ -115,10 +114,10 @@ Partial Public Class frmTanzimat
             lstFont6.Text = t3FontNn
 
 
-            t31.Text = CDbl(t7Topp / TwipCm)
-            t32.Text = CDbl(t7Leftt / TwipCm)
-            t33.Text = CDbl(t7Widthh / TwipCm)
-            t34.Text = CDbl(t7Heigthh / TwipCm)
+            t31.Text = t7Topp / TwipCm
+            t32.Text = t7Leftt / TwipCm
+            t33.Text = t7Widthh / TwipCm
+            t34.Text = t7Heigthh / TwipCm
             If t7FontBb = "1" Then
                 CheckBoxX7.CheckState = CheckState.Checked
             Else
@@ -128,10 +127,10 @@ Partial Public Class frmTanzimat
             lstFont7.Text = t7FontNn
 
 
-            t36.Text = CDbl(t8Topp / TwipCm)
-            t37.Text = CDbl(t8Leftt / TwipCm)
-            t38.Text = CDbl(t8Widthh / TwipCm)
-            t39.Text = CDbl(t8Heigthh / TwipCm)
+            t36.Text = t8Topp / TwipCm
+            t37.Text = t8Leftt / TwipCm
+            t38.Text = t8Widthh / TwipCm
+            t39.Text = t8Heigthh / TwipCm
 
             If t8FontBb = "1" Then
                 CheckBoxX8.CheckState = CheckState.Checked
@@ -141,10 +140,10 @@ Partial Public Class frmTanzimat
             t40.Text = t8FontSs
             lstFont8.Text = t8FontNn
 
-            t41.Text = CDbl(t9Topp / TwipCm)
-            t42.Text = CDbl(t9Leftt / TwipCm)
-            t43.Text = CDbl(t9Widthh / TwipCm)
-            t44.Text = CDbl(t9Heigthh / TwipCm)
+            t41.Text = t9Topp / TwipCm
+            t42.Text = t9Leftt / TwipCm
+            t43.Text = t9Widthh / TwipCm
+            t44.Text = t9Heigthh / TwipCm
             If t9FontBb = "1" Then
                 CheckBoxX9.CheckState = CheckState.Checked
             Else
@@ -153,10 +152,10 @@ Partial Public Class frmTanzimat
             t45.Text = t9FontSs
             lstFont9.Text = t9FontNn
 
-            t51.Text = CDbl(t11Topp / TwipCm)
-            t52.Text = CDbl(t11Leftt / TwipCm)
-            t53.Text = CDbl(t11Widthh / TwipCm)
-            t54.Text = CDbl(t11Heigthh / TwipCm)
+            t51.Text = t11Topp / TwipCm
+            t52.Text = t11Leftt / TwipCm
+            t53.Text = t11Widthh / TwipCm
+            t54.Text = t11Heigthh / TwipCm
             If t11FontBb = "1" Then
                 CheckBoxX11.CheckState = CheckState.Checked
             Else
@@ -164,10 +163,10 @@ Partial Public Class frmTanzimat
             End If
             t55.Text = t11FontSs
             lstFont11.Text = t11FontNn
-            t56.Text = CDbl(t12Topp / TwipCm)
-            t57.Text = CDbl(t12Leftt / TwipCm)
-            t58.Text = CDbl(t12Widthh / TwipCm)
-            t59.Text = CDbl(t12Heigthh / TwipCm)
+            t56.Text = t12Topp / TwipCm
+            t57.Text = t12Leftt / TwipCm
+            t58.Text = t12Widthh / TwipCm
+            t59.Text = t12Heigthh / TwipCm
             If t12FontBb = "1" Then
                 CheckBoxX12.CheckState = CheckState.Checked
             Else
@@ -178,10 +177,10 @@ Partial Public Class frmTanzimat
 
             ' Record t10 has only position and size boxes here, with no bold, size or font
             ' controls.
-            t46.Text = CDbl(t10Topp / TwipCm)
-            t47.Text = CDbl(t10Leftt / TwipCm)
-            t48.Text = CDbl(t10Widthh / TwipCm)
-            t49.Text = CDbl(t10Heigthh / TwipCm)
+            t46.Text = t10Topp / TwipCm
+            t47.Text = t10Leftt / TwipCm
+            t48.Text = t10Widthh / TwipCm
+            t49.Text = t10Heigthh / TwipCm
             ' Any value other than "A4" checks A5. Neither box is ever unchecked here.
             If A4A5 = "A4" Then
                 ChkA4.CheckState = CheckState.Checked

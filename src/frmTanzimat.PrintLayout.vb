@@ -374,7 +374,7 @@ Partial Public Class frmTanzimat
                 ' The background picture is stretched over the page content area, with a height
                 ' one less than PageContentHeight. EnableCanGrow is turned off below so it keeps
                 ' that size.
-                pic5 = CType(rpt1.ReportDefinition.Sections(2).ReportObjects("Picture1"), CrystalDecisions.CrystalReports.Engine.PictureObject)
+                pic5 = rpt1.ReportDefinition.Sections(2).ReportObjects("Picture1")
                 pic5.Width = rpt1.PrintOptions.PageContentWidth
                 pic5.Height = rpt1.PrintOptions.PageContentHeight - 1
             Else
@@ -398,7 +398,7 @@ Partial Public Class frmTanzimat
                 txtRptName = rpt1.ReportDefinition.Sections(3).ReportObjects("txtRptName")
                 txtRptTel = rpt1.ReportDefinition.Sections(3).ReportObjects("txtRptTel")
                 ImgA1 = rpt1.ReportDefinition.Sections(3).ReportObjects("ImgA1")
-                pic5 = CType(rpt1.ReportDefinition.Sections(2).ReportObjects("Picture1"), CrystalDecisions.CrystalReports.Engine.PictureObject)
+                pic5 = rpt1.ReportDefinition.Sections(2).ReportObjects("Picture1")
                 pic5.Width = rpt1.PrintOptions.PageContentWidth
                 pic5.Height = rpt1.PrintOptions.PageContentHeight - 1
             End If
@@ -438,7 +438,7 @@ Partial Public Class frmTanzimat
                 txtRptName = rpt1.ReportDefinition.Sections(3).ReportObjects("txtRptName")
                 txtRptTel = rpt1.ReportDefinition.Sections(3).ReportObjects("txtRptTel")
                 ImgA1 = rpt1.ReportDefinition.Sections(3).ReportObjects("ImgA1")
-                pic5 = CType(rpt1.ReportDefinition.Sections(2).ReportObjects("Picture1"), CrystalDecisions.CrystalReports.Engine.PictureObject)
+                pic5 = rpt1.ReportDefinition.Sections(2).ReportObjects("Picture1")
                 pic5.Width = rpt1.PrintOptions.PageContentWidth
                 pic5.Height = rpt1.PrintOptions.PageContentHeight - 1
             Else
@@ -460,7 +460,7 @@ Partial Public Class frmTanzimat
                 txtRptName = rpt1.ReportDefinition.Sections(3).ReportObjects("txtRptName")
                 txtRptTel = rpt1.ReportDefinition.Sections(3).ReportObjects("txtRptTel")
                 ImgA1 = rpt1.ReportDefinition.Sections(3).ReportObjects("ImgA1")
-                pic5 = CType(rpt1.ReportDefinition.Sections(2).ReportObjects("Picture1"), CrystalDecisions.CrystalReports.Engine.PictureObject)
+                pic5 = rpt1.ReportDefinition.Sections(2).ReportObjects("Picture1")
                 pic5.Width = rpt1.PrintOptions.PageContentWidth
                 pic5.Height = rpt1.PrintOptions.PageContentHeight - 1
             End If

@@ -166,7 +166,6 @@ Partial Public Class frmTanzimat
             ' lblMasir.Text is the folder that both backup and restore read, so it must be chosen
             ' here before either runs.
             lblMasir.Text = FolderDialog.SelectedPath
-            Dim SF As Environment.SpecialFolder = FolderDialog.RootFolder
         End If
 
     End Sub
