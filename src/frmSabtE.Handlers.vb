@@ -66,14 +66,14 @@ Partial Public Class frmSabtE
 
     Private Sub txtNumShasi_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNumShasi.KeyPress
         ' Enter moves on to the owner's name. The key is then checked against the list below.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtNam.Focus()
         End If
         ' Any key in this list is swallowed: lowercase Latin letters, punctuation and the Persian
         ' letters. Digits and uppercase Latin letters still go through.
         Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
         ' Backspace is never blocked, so the chassis number can always be corrected.
-        If e.KeyChar <> Chr(8) Then
+        If e.KeyChar <> ChrW(Keys.Back) Then
             If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If

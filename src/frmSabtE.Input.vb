@@ -16,7 +16,7 @@ Partial Public Class frmSabtE
     'Required by the Windows Form Designer
 
     Private Sub TxtP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtP.KeyPress
-        If e.KeyChar = Chr(13) Then 'Enter
+        If e.KeyChar = ChrW(Keys.Enter) Then
 
             Me.cmbNcar.Focus()
         End If
@@ -49,14 +49,14 @@ Partial Public Class frmSabtE
         sender.SelectionLength = sender.Text.Length()
     End Sub
     Private Sub txtMablaghK_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMablaghK.KeyPress, txtMablagh.KeyPress
-        If e.KeyChar = Chr(13) Then 'Enter
+        If e.KeyChar = ChrW(Keys.Enter) Then
 
             Me.txtNam.Focus()
         End If
         ' Blocklist, not allowlist: any character not listed here, such as digits, is accepted.
         Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ~`@#$%^&*()_-={[}]:;'.><?| /\" & Chr(46) & "!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
         ' Backspace is always let through, so the amount can still be edited.
-        If e.KeyChar = Chr(8) Then
+        If e.KeyChar = ChrW(Keys.Back) Then
 
         Else
             If blockedChars.IndexOf(e.KeyChar) <> -1 Then

@@ -67,13 +67,13 @@ Partial Public Class frmSabtE
     End Sub
 
     Private Sub txtNam_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNam.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtTell.Focus()
         End If
         Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!1234567890~`@#$%^&*()_-+={[}]:;!><?/|\"
         ' Backspace always gets through, so the user can delete text even though other keys are
         ' filtered.
-        If e.KeyChar <> Chr(8) Then
+        If e.KeyChar <> ChrW(Keys.Back) Then
             If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
@@ -85,11 +85,11 @@ Partial Public Class frmSabtE
     ''' boxes.
     ''' </summary>
     Private Sub txtTell_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTell.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtNP4.Focus()
         End If
         Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
-        If e.KeyChar <> Chr(8) Then
+        If e.KeyChar <> ChrW(Keys.Back) Then
             If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
@@ -97,11 +97,11 @@ Partial Public Class frmSabtE
     End Sub
 
     Private Sub txtNP1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNP1.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             cmbNcar.Focus()
         End If
         Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
-        If e.KeyChar <> Chr(8) Then
+        If e.KeyChar <> ChrW(Keys.Back) Then
             If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
@@ -112,11 +112,11 @@ Partial Public Class frmSabtE
     ''' cmbNcar.
     ''' </summary>
     Private Sub txtNP4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNP4.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtNP3.Focus()
         End If
         Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
-        If e.KeyChar <> Chr(8) Then
+        If e.KeyChar <> ChrW(Keys.Back) Then
             If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
@@ -124,24 +124,24 @@ Partial Public Class frmSabtE
     End Sub
 
     Private Sub txtNP3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNP3.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtNP2.Focus()
         End If
         ' This box uses the same blocked list as the name field. txtNP1, txtNP2 and txtNP4 share a
         ' different list that lets digits through.
         Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!1234567890~`@#$%^&*()_-+={[}]:;!><?/|\"
-        If e.KeyChar <> Chr(8) Then
+        If e.KeyChar <> ChrW(Keys.Back) Then
             If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
         End If
     End Sub
     Private Sub txtNP2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNP2.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtNP1.Focus()
         End If
         Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
-        If e.KeyChar <> Chr(8) Then
+        If e.KeyChar <> ChrW(Keys.Back) Then
             If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If

@@ -435,7 +435,7 @@ Public Class frmSearch
         Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
         ' Backspace always passes. Any other character is refused only if it is in the list, so
         ' anything not listed is accepted.
-        If e.KeyChar <> ChrW(8) Then
+        If e.KeyChar <> ChrW(Keys.Back) Then
             If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
@@ -445,7 +445,7 @@ Public Class frmSearch
     Private Sub txtP3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtP3.KeyPress
         ' This list also holds the digits, so txtP3 accepts the letter part of the plate only.
         Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!1234567890~`@#$%^&*()_-+={[}]:;!><?/|\"
-        If e.KeyChar <> ChrW(8) Then
+        If e.KeyChar <> ChrW(Keys.Back) Then
             If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
@@ -454,7 +454,7 @@ Public Class frmSearch
 
     Private Sub txtP2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtP2.KeyPress
         Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
-        If e.KeyChar <> ChrW(8) Then
+        If e.KeyChar <> ChrW(Keys.Back) Then
             If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
@@ -463,7 +463,7 @@ Public Class frmSearch
 
     Private Sub txtP1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtP1.KeyPress
         Dim blockedChars As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-={[}]:;'.><?|/\.!,÷پچجحخهعغفقثصضگکمنتالبیسشوئدذرزطظ؟ءأإؤژية»«آۀَُِّـ+"
-        If e.KeyChar <> ChrW(8) Then
+        If e.KeyChar <> ChrW(Keys.Back) Then
             If blockedChars.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If

@@ -49,7 +49,7 @@ Public Class frmShasi
     End Sub
     Private Sub txtNuShasiV_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNuShasiV.KeyPress
         ' Enter does the same as the confirm button.
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If txtNuShasiV.Text <> "" Then
                 shomareShasi = txtNuShasiV.Text
                 DataBand()

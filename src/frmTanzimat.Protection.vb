@@ -144,7 +144,7 @@ Partial Public Class frmTanzimat
     End Sub
 
     Private Sub txtRamz1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRamz1.KeyPress
-        If e.KeyChar = Chr(13) And passE = False Then
+        If e.KeyChar = ChrW(Keys.Enter) And passE = False Then
             Me.txtRamzt.Focus()
         End If
     End Sub
@@ -167,7 +167,7 @@ Partial Public Class frmTanzimat
     End Sub
 
     Private Sub txtRamzt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRamzt.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             Me.txtRamz1.Focus()
         End If
     End Sub
@@ -177,7 +177,7 @@ Partial Public Class frmTanzimat
     End Sub
 
     Private Sub txtRamzTTF_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRamzTTF.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             Me.txtRamzTTJ.Focus()
         End If
     End Sub
@@ -187,7 +187,7 @@ Partial Public Class frmTanzimat
     End Sub
 
     Private Sub txtRamzTTJ_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRamzTTJ.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             Me.txtRamzTTT.Focus()
         End If
     End Sub
@@ -197,7 +197,7 @@ Partial Public Class frmTanzimat
     End Sub
 
     Private Sub txtRamzTTT_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRamzTTT.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             Me.txtRamzTTF.Focus()
         End If
     End Sub
