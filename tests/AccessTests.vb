@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Jobs 3 (update code), 4 (login), 5 (Main window) and the cm/twips conversion at start-up.</summary>
+''' <summary>The update code, the login, the Main window and the cm/twips conversion at start-up.</summary>
 Public Class AccessTests
     Public Sub New()
         Fresh()

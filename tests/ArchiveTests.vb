@@ -1,6 +1,6 @@
 Imports HM_FarsiCalendar
 
-''' <summary>Job 12 (archive, frmSearch) and the rule of its combined search conditions.</summary>
+''' <summary>The archive (frmSearch) and the rule of its combined search conditions.</summary>
 Public Class ArchiveTests
     Private ReadOnly today As String = FarsiDate.FarsiToday
 

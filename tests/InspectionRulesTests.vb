@@ -2,7 +2,7 @@ Imports System.IO
 Imports CrystalDecisions.CrystalReports.Engine
 Imports Karshenasi.Tests.InspectionTests
 
-''' <summary>The rules under jobs 6 to 10: serial padding, price grouping and net price, report branch and options.</summary>
+''' <summary>The rules of a new inspection: serial padding, price grouping and net price, report branch and options.</summary>
 Public Class InspectionRulesTests
     Public Sub New()
         Fresh()

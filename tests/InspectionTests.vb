@@ -1,7 +1,7 @@
 Imports System.IO
 Imports CrystalDecisions.CrystalReports.Engine
 
-''' <summary>Jobs 6 to 11: a new inspection from the chassis number to the saved row and the report, and its edit from the archive.</summary>
+''' <summary>A new inspection from the chassis number to the saved row and the report, and its edit from the archive.</summary>
 Public Class InspectionTests
     Public Sub New()
         Fresh()

@@ -1,4 +1,4 @@
-''' <summary>Jobs 13 (password protection) and 14 (appearance) in frmTanzimat.</summary>
+''' <summary>Password protection and appearance in frmTanzimat.</summary>
 Public Class SettingsTests
     Public Sub New()
         Fresh()

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports CrystalDecisions.CrystalReports.Engine
 
-''' <summary>Jobs 15 (print layout), 16 (keyboard) and 17 (backup) in frmTanzimat, with the 18-key limit and the backup round trip.</summary>
+''' <summary>Print layout, keyboard and backup in frmTanzimat, with the 18-key limit and the backup round trip.</summary>
 Public Class SettingsToolsTests
     Implements IDisposable
     Private ReadOnly backup As String = Path.Combine(Path.GetTempPath(), "karshenasi-backup-" & Guid.NewGuid().ToString("N"))

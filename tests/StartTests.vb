@@ -1,4 +1,4 @@
-''' <summary>Job 1 (start-up) and the activation check behind which every other job runs.</summary>
+''' <summary>Start-up and the activation check behind which everything else runs.</summary>
 Public Class StartTests
     Public Sub New()
         Fresh()
