@@ -110,7 +110,7 @@ Partial Public Class frmSabtE
         cmdd.Fill(DS, "ImgAsli")
         cnn.Close()
 
-        Dim t1, t2, t3, t4, t5, t6, t7, t8, t9, t11, t12 As CrystalDecisions.CrystalReports.Engine.TextObject
+        Dim txtRptDate, txtRptSaat, txtRptPelak, txtRptNamCar, txtRptColorCar, txtRptShasi, txtRptBazdid, txtRptTovzihat, txtRptSerial, txtRptName, txtRptTel As CrystalDecisions.CrystalReports.Engine.TextObject
         Dim ImgA1 As BlobFieldObject
         Dim Pic1 As PictureObject
 
@@ -125,17 +125,17 @@ Partial Public Class frmSabtE
                 rptDoc.SetDataSource(DS)
                 ' Objects are found by a fixed section index and by name. If the report design
                 ' renames or moves any of them, this lookup breaks.
-                t1 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptDate")
-                t2 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptSaat")
-                t3 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptPelak")
-                t4 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptNamCar")
-                t5 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptColorCar")
-                t6 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptShasi")
-                t7 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptBazdid")
-                t8 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptTovzihat")
-                t9 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptSerial")
-                t11 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptName")
-                t12 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptTel")
+                txtRptDate = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptDate")
+                txtRptSaat = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptSaat")
+                txtRptPelak = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptPelak")
+                txtRptNamCar = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptNamCar")
+                txtRptColorCar = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptColorCar")
+                txtRptShasi = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptShasi")
+                txtRptBazdid = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptBazdid")
+                txtRptTovzihat = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptTovzihat")
+                txtRptSerial = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptSerial")
+                txtRptName = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptName")
+                txtRptTel = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptTel")
                 ImgA1 = rptDoc.ReportDefinition.Sections(3).ReportObjects("ImgA1")
                 ' The background picture sits in section 2 and is stretched to the printable area.
                 ' Its height is one unit less than the content height.
@@ -149,17 +149,17 @@ Partial Public Class frmSabtE
                 rptDoc = New rptColorA4
                 frmRptVeiw.CrystalReportViewer1.ReportSource = rptDoc
                 rptDoc.SetDataSource(DS)
-                t1 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptDate")
-                t2 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptSaat")
-                t3 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptPelak")
-                t4 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptNamCar")
-                t5 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptColorCar")
-                t6 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptShasi")
-                t7 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptBazdid")
-                t8 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptTovzihat")
-                t9 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptSerial")
-                t11 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptName")
-                t12 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptTel")
+                txtRptDate = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptDate")
+                txtRptSaat = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptSaat")
+                txtRptPelak = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptPelak")
+                txtRptNamCar = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptNamCar")
+                txtRptColorCar = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptColorCar")
+                txtRptShasi = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptShasi")
+                txtRptBazdid = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptBazdid")
+                txtRptTovzihat = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptTovzihat")
+                txtRptSerial = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptSerial")
+                txtRptName = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptName")
+                txtRptTel = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptTel")
                 ImgA1 = rptDoc.ReportDefinition.Sections(3).ReportObjects("ImgA1")
                 Pic1 = rptDoc.ReportDefinition.Sections(2).ReportObjects("Picture1")
                 Pic1.Width = rptDoc.PrintOptions.PageContentWidth
@@ -167,8 +167,7 @@ Partial Public Class frmSabtE
 
             End If
 
-            ' The photo object takes the t10 layout settings, which is why t10 is skipped among
-            ' the text objects.
+            ' The photo object takes the t10 layout settings.
             ImgA1.Top = t10Topp
             ImgA1.Left = t10Leftt
             ImgA1.Height = t10Heigthh
@@ -195,17 +194,17 @@ Partial Public Class frmSabtE
                 rptDoc = New rptColorA5_Portrait
                 frmRptVeiw.CrystalReportViewer1.ReportSource = rptDoc
                 rptDoc.SetDataSource(DS)
-                t1 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptDate")
-                t2 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptSaat")
-                t3 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptPelak")
-                t4 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptNamCar")
-                t5 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptColorCar")
-                t6 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptShasi")
-                t7 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptBazdid")
-                t8 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptTovzihat")
-                t9 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptSerial")
-                t11 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptName")
-                t12 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptTel")
+                txtRptDate = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptDate")
+                txtRptSaat = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptSaat")
+                txtRptPelak = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptPelak")
+                txtRptNamCar = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptNamCar")
+                txtRptColorCar = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptColorCar")
+                txtRptShasi = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptShasi")
+                txtRptBazdid = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptBazdid")
+                txtRptTovzihat = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptTovzihat")
+                txtRptSerial = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptSerial")
+                txtRptName = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptName")
+                txtRptTel = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptTel")
                 ImgA1 = rptDoc.ReportDefinition.Sections(3).ReportObjects("ImgA1")
                 Pic1 = rptDoc.ReportDefinition.Sections(2).ReportObjects("Picture1")
                 Pic1.Width = rptDoc.PrintOptions.PageContentWidth
@@ -217,17 +216,17 @@ Partial Public Class frmSabtE
                 rptDoc = New rptColorA5
                 frmRptVeiw.CrystalReportViewer1.ReportSource = rptDoc
                 rptDoc.SetDataSource(DS)
-                t1 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptDate")
-                t2 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptSaat")
-                t3 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptPelak")
-                t4 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptNamCar")
-                t5 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptColorCar")
-                t6 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptShasi")
-                t7 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptBazdid")
-                t8 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptTovzihat")
-                t9 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptSerial")
-                t11 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptName")
-                t12 = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptTel")
+                txtRptDate = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptDate")
+                txtRptSaat = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptSaat")
+                txtRptPelak = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptPelak")
+                txtRptNamCar = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptNamCar")
+                txtRptColorCar = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptColorCar")
+                txtRptShasi = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptShasi")
+                txtRptBazdid = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptBazdid")
+                txtRptTovzihat = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptTovzihat")
+                txtRptSerial = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptSerial")
+                txtRptName = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptName")
+                txtRptTel = rptDoc.ReportDefinition.Sections(3).ReportObjects("txtRptTel")
                 ImgA1 = rptDoc.ReportDefinition.Sections(3).ReportObjects("ImgA1")
                 Pic1 = rptDoc.ReportDefinition.Sections(2).ReportObjects("Picture1")
                 Pic1.Width = rptDoc.PrintOptions.PageContentWidth
@@ -250,150 +249,150 @@ Partial Public Class frmSabtE
 
         End If
 
-        ' A4A5 must be "A4" or "A5". Otherwise t1 to t12, ImgA1 and Pic1 stay Nothing and the
+        ' A4A5 must be "A4" or "A5". Otherwise the text objects, ImgA1 and Pic1 stay Nothing and the
         ' assignments from here on fail.
         If Aks = "N" Then
             ImgA1.Width = 0
             ImgA1.Height = 0
         End If
 
-        t1.Text = txtDate.Text
-        t2.Text = lblSaat.Text
-        t3.Text = Pe
-        t4.Text = cmbNcar.Text
-        t5.Text = cmbNcolor.Text
-        t6.Text = lblShasi.Text
-        t7.Text = txtShBcolor.Text
-        t8.Text = txtTovzihat.Text
-        t9.Text = lblSerial.Text
+        txtRptDate.Text = txtDate.Text
+        txtRptSaat.Text = lblSaat.Text
+        txtRptPelak.Text = Pe
+        txtRptNamCar.Text = cmbNcar.Text
+        txtRptColorCar.Text = cmbNcolor.Text
+        txtRptShasi.Text = lblShasi.Text
+        txtRptBazdid.Text = txtShBcolor.Text
+        txtRptTovzihat.Text = txtTovzihat.Text
+        txtRptSerial.Text = lblSerial.Text
 
         ' Only "Y" prints the name. Any other value blanks it on the report, while the database
         ' still keeps the name.
         If NameM = "Y" Then
-            t11.Text = txtNam.Text
+            txtRptName.Text = txtNam.Text
         Else
-            t11.Text = ""
+            txtRptName.Text = ""
         End If
 
         ' The phone follows the same rule as the name: only "Y" prints it.
         If TelM = "Y" Then
-            t12.Text = txtTell.Text
+            txtRptTel.Text = txtTell.Text
         Else
-            t12.Text = ""
+            txtRptTel.Text = ""
         End If
 
         ' Crystal Reports measures positions and sizes in twips, so a Top of 1440 means one inch
         ' down from the top of the section.
-        t1.Top = t1Topp
-        t1.Left = t1Leftt
-        t1.Height = t1Heigthh
-        t1.Width = t1Widthh
+        txtRptDate.Top = t1Topp
+        txtRptDate.Left = t1Leftt
+        txtRptDate.Height = t1Heigthh
+        txtRptDate.Width = t1Widthh
         ' Sizes pass through Convert.ToInt32, so a fractional or non-numeric string throws. An
         ' empty string also throws, and Nothing gives size 0, which the Font constructor rejects.
         If t1FontBb = "1" Then
-            t1.ApplyFont(New Font(t1FontNn, Convert.ToInt32(t1FontSs), FontStyle.Bold))
+            txtRptDate.ApplyFont(New Font(t1FontNn, Convert.ToInt32(t1FontSs), FontStyle.Bold))
         Else
-            t1.ApplyFont(New Font(t1FontNn, Convert.ToInt32(t1FontSs), FontStyle.Regular))
+            txtRptDate.ApplyFont(New Font(t1FontNn, Convert.ToInt32(t1FontSs), FontStyle.Regular))
         End If
 
-        t2.Top = t2Topp
-        t2.Left = t2Leftt
-        t2.Height = t2Heigthh
-        t2.Width = t2Widthh
+        txtRptSaat.Top = t2Topp
+        txtRptSaat.Left = t2Leftt
+        txtRptSaat.Height = t2Heigthh
+        txtRptSaat.Width = t2Widthh
         If t2FontBb = "1" Then
-            t2.ApplyFont(New Font(t2FontNn, Convert.ToInt32(t2FontSs), FontStyle.Bold))
+            txtRptSaat.ApplyFont(New Font(t2FontNn, Convert.ToInt32(t2FontSs), FontStyle.Bold))
         Else
-            t2.ApplyFont(New Font(t2FontNn, Convert.ToInt32(t2FontSs), FontStyle.Regular))
+            txtRptSaat.ApplyFont(New Font(t2FontNn, Convert.ToInt32(t2FontSs), FontStyle.Regular))
         End If
 
-        t3.Top = t3Topp
-        t3.Left = t3Leftt
-        t3.Height = t3Heigthh
-        t3.Width = t3Widthh
+        txtRptPelak.Top = t3Topp
+        txtRptPelak.Left = t3Leftt
+        txtRptPelak.Height = t3Heigthh
+        txtRptPelak.Width = t3Widthh
         If t3FontBb = "1" Then
-            t3.ApplyFont(New Font(t3FontNn, Convert.ToInt32(t3FontSs), FontStyle.Bold))
+            txtRptPelak.ApplyFont(New Font(t3FontNn, Convert.ToInt32(t3FontSs), FontStyle.Bold))
         Else
-            t3.ApplyFont(New Font(t3FontNn, Convert.ToInt32(t3FontSs), FontStyle.Regular))
+            txtRptPelak.ApplyFont(New Font(t3FontNn, Convert.ToInt32(t3FontSs), FontStyle.Regular))
         End If
 
-        t4.Top = t4Topp
-        t4.Left = t4Leftt
-        t4.Height = t4Heigthh
-        t4.Width = t4Widthh
+        txtRptNamCar.Top = t4Topp
+        txtRptNamCar.Left = t4Leftt
+        txtRptNamCar.Height = t4Heigthh
+        txtRptNamCar.Width = t4Widthh
         If t4FontBb = "1" Then
-            t4.ApplyFont(New Font(t4FontNn, Convert.ToInt32(t4FontSs), FontStyle.Bold))
+            txtRptNamCar.ApplyFont(New Font(t4FontNn, Convert.ToInt32(t4FontSs), FontStyle.Bold))
         Else
-            t4.ApplyFont(New Font(t4FontNn, Convert.ToInt32(t4FontSs), FontStyle.Regular))
+            txtRptNamCar.ApplyFont(New Font(t4FontNn, Convert.ToInt32(t4FontSs), FontStyle.Regular))
         End If
 
-        t5.Top = t5Topp
-        t5.Left = t5Leftt
-        t5.Height = t5Heigthh
-        t5.Width = t5Widthh
+        txtRptColorCar.Top = t5Topp
+        txtRptColorCar.Left = t5Leftt
+        txtRptColorCar.Height = t5Heigthh
+        txtRptColorCar.Width = t5Widthh
         If t5FontBb = "1" Then
-            t5.ApplyFont(New Font(t5FontNn, Convert.ToInt32(t5FontSs), FontStyle.Bold))
+            txtRptColorCar.ApplyFont(New Font(t5FontNn, Convert.ToInt32(t5FontSs), FontStyle.Bold))
         Else
-            t5.ApplyFont(New Font(t5FontNn, Convert.ToInt32(t5FontSs), FontStyle.Regular))
+            txtRptColorCar.ApplyFont(New Font(t5FontNn, Convert.ToInt32(t5FontSs), FontStyle.Regular))
         End If
 
-        t6.Top = t6Topp
-        t6.Left = t6Leftt
-        t6.Height = t6Heigthh
-        t6.Width = t6Widthh
+        txtRptShasi.Top = t6Topp
+        txtRptShasi.Left = t6Leftt
+        txtRptShasi.Height = t6Heigthh
+        txtRptShasi.Width = t6Widthh
         If t6FontBb = "1" Then
-            t6.ApplyFont(New Font(t6FontNn, Convert.ToInt32(t6FontSs), FontStyle.Bold))
+            txtRptShasi.ApplyFont(New Font(t6FontNn, Convert.ToInt32(t6FontSs), FontStyle.Bold))
         Else
-            t6.ApplyFont(New Font(t6FontNn, Convert.ToInt32(t6FontSs), FontStyle.Regular))
+            txtRptShasi.ApplyFont(New Font(t6FontNn, Convert.ToInt32(t6FontSs), FontStyle.Regular))
         End If
 
-        t7.Top = t7Topp
-        t7.Left = t7Leftt
-        t7.Height = t7Heigthh
-        t7.Width = t7Widthh
+        txtRptBazdid.Top = t7Topp
+        txtRptBazdid.Left = t7Leftt
+        txtRptBazdid.Height = t7Heigthh
+        txtRptBazdid.Width = t7Widthh
         If t7FontBb = "1" Then
-            t7.ApplyFont(New Font(t7FontNn, Convert.ToInt32(t7FontSs), FontStyle.Bold))
+            txtRptBazdid.ApplyFont(New Font(t7FontNn, Convert.ToInt32(t7FontSs), FontStyle.Bold))
         Else
-            t7.ApplyFont(New Font(t7FontNn, Convert.ToInt32(t7FontSs), FontStyle.Regular))
+            txtRptBazdid.ApplyFont(New Font(t7FontNn, Convert.ToInt32(t7FontSs), FontStyle.Regular))
         End If
 
-        t8.Top = t8Topp
-        t8.Left = t8Leftt
-        t8.Height = t8Heigthh
-        t8.Width = t8Widthh
+        txtRptTovzihat.Top = t8Topp
+        txtRptTovzihat.Left = t8Leftt
+        txtRptTovzihat.Height = t8Heigthh
+        txtRptTovzihat.Width = t8Widthh
         If t8FontBb = "1" Then
-            t8.ApplyFont(New Font(t8FontNn, Convert.ToInt32(t8FontSs), FontStyle.Bold))
+            txtRptTovzihat.ApplyFont(New Font(t8FontNn, Convert.ToInt32(t8FontSs), FontStyle.Bold))
         Else
-            t8.ApplyFont(New Font(t8FontNn, Convert.ToInt32(t8FontSs), FontStyle.Regular))
+            txtRptTovzihat.ApplyFont(New Font(t8FontNn, Convert.ToInt32(t8FontSs), FontStyle.Regular))
         End If
 
-        t9.Top = t9Topp
-        t9.Left = t9Leftt
-        t9.Height = t9Heigthh
-        t9.Width = t9Widthh
+        txtRptSerial.Top = t9Topp
+        txtRptSerial.Left = t9Leftt
+        txtRptSerial.Height = t9Heigthh
+        txtRptSerial.Width = t9Widthh
         If t9FontBb = "1" Then
-            t9.ApplyFont(New Font(t9FontNn, Convert.ToInt32(t9FontSs), FontStyle.Bold))
+            txtRptSerial.ApplyFont(New Font(t9FontNn, Convert.ToInt32(t9FontSs), FontStyle.Bold))
         Else
-            t9.ApplyFont(New Font(t9FontNn, Convert.ToInt32(t9FontSs), FontStyle.Regular))
+            txtRptSerial.ApplyFont(New Font(t9FontNn, Convert.ToInt32(t9FontSs), FontStyle.Regular))
         End If
 
-        t11.Top = t11Topp
-        t11.Left = t11Leftt
-        t11.Height = t11Heigthh
-        t11.Width = t11Widthh
+        txtRptName.Top = t11Topp
+        txtRptName.Left = t11Leftt
+        txtRptName.Height = t11Heigthh
+        txtRptName.Width = t11Widthh
         If t11FontBb = "1" Then
-            t11.ApplyFont(New Font(t11FontNn, Convert.ToInt32(t11FontSs), FontStyle.Bold))
+            txtRptName.ApplyFont(New Font(t11FontNn, Convert.ToInt32(t11FontSs), FontStyle.Bold))
         Else
-            t11.ApplyFont(New Font(t11FontNn, Convert.ToInt32(t11FontSs), FontStyle.Regular))
+            txtRptName.ApplyFont(New Font(t11FontNn, Convert.ToInt32(t11FontSs), FontStyle.Regular))
         End If
 
-        t12.Top = t12Topp
-        t12.Left = t12Leftt
-        t12.Height = t12Heigthh
-        t12.Width = t12Widthh
+        txtRptTel.Top = t12Topp
+        txtRptTel.Left = t12Leftt
+        txtRptTel.Height = t12Heigthh
+        txtRptTel.Width = t12Widthh
         If t12FontBb = "1" Then
-            t12.ApplyFont(New Font(t12FontNn, Convert.ToInt32(t12FontSs), FontStyle.Bold))
+            txtRptTel.ApplyFont(New Font(t12FontNn, Convert.ToInt32(t12FontSs), FontStyle.Bold))
         Else
-            t12.ApplyFont(New Font(t12FontNn, Convert.ToInt32(t12FontSs), FontStyle.Regular))
+            txtRptTel.ApplyFont(New Font(t12FontNn, Convert.ToInt32(t12FontSs), FontStyle.Regular))
         End If
 
         ' The report viewer is shown before this form closes, so it is already set up by the time
