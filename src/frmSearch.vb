@@ -276,7 +276,6 @@ Public Class frmSearch
             txtSerial.Enabled = False
         End If
 
-        Dim StrSearch As String
         Dim dtAdapt As OleDbDataAdapter
         Dim dtSet As New DataSet
         Dim sorat As String
